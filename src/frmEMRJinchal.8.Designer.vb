@@ -1,0 +1,57 @@
+Partial Class frmEMRJinchal
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents TabItem5 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabPl_YScode As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem7 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents Splitter7 As System.Windows.Forms.Splitter
+    Public WithEvents txt_Joje As System.Windows.Forms.RichTextBox
+    Public WithEvents txt_Special As RichTextBoxEx
+    Friend WithEvents TabItem9 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabItem10 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabItem12 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabItem13 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabItem14 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControl1 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel11 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem16 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel10 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem15 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents lbl_Juso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Tel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Jumin As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Jongbl As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Piboname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_LDRG As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblSagoYmd As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblHpTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_XrayNo As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Saupmyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Pno As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_Saupkiho As DevComponents.DotNetBar.Controls.TextBoxX
+    Public WithEvents chk조제료미산정 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Menu1 As melriLin.ClinicMenu
+    Friend WithEvents btn열람관리 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents txtLDRGName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkS As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk투석 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents UserPatientBunryu1 As pelnodexControls.UserPatientBunryu
+    Friend WithEvents FlowLayoutPanel4 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents btn_ddnonftf As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents chk감염X As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents setting As JinchalSetting
+    Public WithEvents txt_Jungsang1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnTop종료 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnTop재저장 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTop취소 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTop저장 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnTop영수증 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnTop조회 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnTopPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnTop삭제 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents popTop저장 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bBtn입원으로저장 As DevExpress.XtraBars.BarButtonItem
+End Class

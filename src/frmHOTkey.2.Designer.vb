@@ -1,0 +1,60 @@
+Imports pelnodexControls
+Partial Class frmHotKey
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents txt2_item As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lbl버튼 As System.Windows.Forms.Label
+    Friend WithEvents btn1_추가 As System.Windows.Forms.Button
+    Friend WithEvents txt1_tab As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl탭 As System.Windows.Forms.Label
+    Friend WithEvents cpBack As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cpFont As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents pnl1 As System.Windows.Forms.Panel
+    Friend WithEvents pnl2 As System.Windows.Forms.Panel
+    Friend WithEvents btn2_추가 As System.Windows.Forms.Button
+    Friend WithEvents tab약수가 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents pnlYsCodes As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tabi약수가 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents spr약수가 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents spr약수가_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents spr상병 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents spr상병_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents TabControlPanel1 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tabi상병 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents btn2_수정 As System.Windows.Forms.Button
+    Friend WithEvents btn1_수정 As System.Windows.Forms.Button
+    Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tabi묶음 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents UserSkSearch1 As UserSkSearch
+    Friend WithEvents UserYsSearch1 As UserYsSearch
+    Friend WithEvents UserMcSearch1 As UserMcSearch
+    Friend WithEvents TagMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 삭제 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chk2_세부항목만표시 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents 탭이동 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel2 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents btnExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnImportSettings As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grpSearch As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Splitter1 As Splitter
+    Friend WithEvents pnlBody As Panel
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Splitter3 As Splitter
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Splitter2 As Splitter
+    Friend WithEvents btnDown As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUp As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tabi첩약 As DevComponents.DotNetBar.TabItem
+End Class

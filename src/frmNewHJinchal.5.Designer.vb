@@ -1,0 +1,56 @@
+Partial Class frmNewHJinchal
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents pnl_Top0 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnTop_Pacs As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_초진차트 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_서식관리 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_Consult As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_차트 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_판독 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_방사 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_검사 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_EMR뷰어 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_당직일지 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_당직인계사항입력 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents pnl_Top1 As DevComponents.DotNetBar.PanelEx
+    Public WithEvents txt_SmartCheck As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents UserPatientBunryu1 As pelnodexControls.UserPatientBunryu
+    Public WithEvents com_Consult As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblTop_적용 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_HD As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents FlowLayoutPanel1 As FlowLayoutPanel
+    Friend WithEvents chk_Gongdong As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_SjHuhyu As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Request As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_NotIbwon As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Pregnant As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Restrict As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Duty As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Stat As DevComponents.DotNetBar.Controls.CheckBoxX
+    Public WithEvents com_SjGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_Mansung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txt_Yewe As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_Kwamyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_Byungsil As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txt_Ibymd As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_InOut As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_Gongsang As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_Jinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_ExamIndex As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_Chojae As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblTop_초재진 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_SexAge As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txt_Suname As DevComponents.DotNetBar.Controls.TextBoxX
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmNewJinchal
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents pnl_Top0 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents pnl_Top1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txt_Sexage As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txt_Suname As DevComponents.DotNetBar.Controls.TextBoxX
+    Public WithEvents com_Yuhyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblTop2_차트 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnTop_EMR뷰어 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents com_ExamIndex As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_Chojae As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblTop_초재진 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_Jinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_Gongsang As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_SjGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Public WithEvents com_Mansung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnTop2_일수 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents chkTop2_추가 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Public WithEvents com_Gyobu As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_Gigan As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_Kwamyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_Byungsil As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Public WithEvents com_InOut As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents chk_Gongdong As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_SjHuhyu As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Request As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_NotIbwon As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Pregnant As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Restrict As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_Duty As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents ControlContainerItem1 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents chkPulv As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txt_HD As DevComponents.DotNetBar.Controls.TextBoxX
+    Public WithEvents com_Consult As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblTop_적용 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txt_Chart As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents btnTop_수술예약 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_Pacs As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnTop_초진차트 As DevComponents.DotNetBar.ButtonX
+End Class

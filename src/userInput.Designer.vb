@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class userInput
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl은 구성 요소 목록을 정리하는 Dispose를 재정의합니다.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows Form 디자이너에 필요합니다.
+    Private components As System.ComponentModel.IContainer
+
+    '참고: 다음 프로시저는 Windows Form 디자이너에 필요합니다.
+    '수정하려면 Windows Form 디자이너를 사용하십시오.  
+    '코드 편집기를 사용하여 수정하지 마십시오.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.InputTab = New cspControls.UserInputWithTab()
+        Me.SuspendLayout()
+        '
+        'InputTab
+        '
+        Me.InputTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.InputTab.Location = New System.Drawing.Point(0, 0)
+        Me.InputTab.Name = "InputTab"
+        Me.InputTab.SelectedTabIndex = 0
+        Me.InputTab.Size = New System.Drawing.Size(1039, 340)
+        Me.InputTab.TabIndex = 0
+        '
+        'userInput
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.InputTab)
+        Me.Name = "userInput"
+        Me.Size = New System.Drawing.Size(1039, 340)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents InputTab As cspControls.UserInputWithTab
+End Class
