@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports DevExpress.XtraCharts
 Imports DevExpress.XtraEditors
 Imports MySql.Data.MySqlClient

@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 Imports cspControls
 Imports cspModels
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports cspRefInterface
 
 

@@ -1,4 +1,4 @@
-Imports cspCalculateStructure
+Imports pelnodexCalculateStructure
 Imports cspCalculateStructure.BwTable
 
 ''' <summary>

@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Public Class InPrintSettingBase
     Protected Property Yakguk As New InPrintSet
     Protected Property Jusa As New InPrintSet

@@ -1,5 +1,5 @@
 Imports ComPublic
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports cspModels
 
 Partial Public Class JinModule
@@ -176,7 +176,7 @@ Partial Public Class JinModule
             Me.waitControl = waitControl
         End Sub
         Public Sub Delete(kind As DeleteLib.Kind, JrSet As Action(Of String, String, String, String))
-            If Not cspModCommon.modCommon.AuthChk(mUsrR, "한방진료실", "D", True) Then Exit Sub
+            If Not pelnodexModCommon.modCommon.AuthChk(mUsrR, "한방진료실", "D", True) Then Exit Sub
             If JR.Chart = "" Then Exit Sub
 
             Dim myYmd As String = Format(Schedule, "yyyyMMdd")

@@ -1,5 +1,5 @@
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 Imports cspModels
 Partial Public Class PatientHistoryForm
     Inherits System.Windows.Forms.Form

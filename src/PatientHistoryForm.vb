@@ -86,7 +86,7 @@ Partial Public Class PatientHistoryForm
     ''' This Public field, unlike the controls above, is not WithEvents, and any code holding the
     ''' form can replace it at any time.
     ''' </summary>
-    Public sUsrR As cspVarSetup.clsVarSetup.userRecord
+    Public sUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 
     Private _view As IAdmissionRecord
 

@@ -1,6 +1,6 @@
-Imports cspModCommon.modCommon
-Imports cspCalculateStructure
-Imports cspVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexCalculateStructure
+Imports pelnodexVarSetup
 Public Class LegacyFontManager
     Private ReadOnly _textBoxType As LegacyFontTextBoxType
 

@@ -1,5 +1,5 @@
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon.modCommon
 
 Imports ComPublic
 Imports ComPublic.Prescription
@@ -198,10 +198,10 @@ Partial Public Class frmEMRJinchal
         wTable = Nothing
 
     End Function
-    Public Sub InsertMessageSending(wJr As cspCalculateStructure.clsCalculateStructure.jrRecord, bsCode As String, ysCode As String, ysMyung As String, bCode As String, Optional minusTrue As Boolean = False, Optional Symd As String = "", Optional Eymd As String = "") Implements IPublicMainJin.InsertMessageSending
+    Public Sub InsertMessageSending(wJr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord, bsCode As String, ysCode As String, ysMyung As String, bCode As String, Optional minusTrue As Boolean = False, Optional Symd As String = "", Optional Eymd As String = "") Implements IPublicMainJin.InsertMessageSending
 
     End Sub
-    Public Sub UpdateMessageSending(wJr As cspCalculateStructure.clsCalculateStructure.jrRecord, bsCode As String, ysCode As String, ysMyung As String, bCode As String, Optional minusTrue As Boolean = False, Optional Symd As String = "", Optional Eymd As String = "") Implements IPublicMainJin.UpdateMessageSending
+    Public Sub UpdateMessageSending(wJr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord, bsCode As String, ysCode As String, ysMyung As String, bCode As String, Optional minusTrue As Boolean = False, Optional Symd As String = "", Optional Eymd As String = "") Implements IPublicMainJin.UpdateMessageSending
     End Sub
 
 #Region "진료기록지 자동출력 기능"

@@ -1,9 +1,9 @@
 Imports FarPoint.Win.Spread
 Imports ComPublic
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports HiraDur
 
-Imports cspCalculateStructure.clsCalculateStructure
+Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports cspModCommon.JsonModels
 Imports cspModels.EmrDrPrescriptionRequest
 Imports cspControls
@@ -124,10 +124,10 @@ Partial Public Class frmEMRJinchal
                 result = $"custid=YOUR_CUSTID&CustNo={WKSREC(JrRecord.Saup).Yoyangno}
     &menuid=mediguidesearch
     &patient={JrRecord.Chart}|{Format(Val(JrRecord.birthDay), "0000-00-00")}|{JrRecord.Suname}|{JrRecord.Sex}
-    &Presc={JrRecord.jinchalName}|{JrRecord.Auto}|{Format(Val(JrRecord.Ymd), "0000-00-00")}||{Mid(ItRecord.Bscode, 1, 3)}|{Mid(ItRecord.Bscode, 4, 4)}|{Mid(ItRecord.Bscode, 6, 2)}|{cspModCommon.modCommon.doctorNameSeek(JrRecord.Jinchal, ItRecord.Startymd)}||8
+    &Presc={JrRecord.jinchalName}|{JrRecord.Auto}|{Format(Val(JrRecord.Ymd), "0000-00-00")}||{Mid(ItRecord.Bscode, 1, 3)}|{Mid(ItRecord.Bscode, 4, 4)}|{Mid(ItRecord.Bscode, 6, 2)}|{pelnodexModCommon.modCommon.doctorNameSeek(JrRecord.Jinchal, ItRecord.Startymd)}||8
     {medInfo}
     &cUse=1
-    &HospitalName={cspModCommon.modCommon.WSREC.HosName} "
+    &HospitalName={pelnodexModCommon.modCommon.WSREC.HosName} "
             Case "2"
                 Dim guideStringUrl As String = "?Type=PATIENTGUIDEDETAIL"
 
@@ -139,7 +139,7 @@ Partial Public Class frmEMRJinchal
                 Dim Regist As String = "&number="
                 Dim diseaseIdx As String = "&diseaseidx="
                 Dim hname As String = "&hname=" & WKSREC(JrRecord.Saup).SangHo
-                Dim Doctor As String = "&doctor=" & cspModCommon.modCommon.doctorNameSeek(JrRecord.Jinchal, JrRecord.Ymd)
+                Dim Doctor As String = "&doctor=" & pelnodexModCommon.modCommon.doctorNameSeek(JrRecord.Jinchal, JrRecord.Ymd)
                 Dim ward As String = "&ward=" & Mid(ItRecord.Bscode, 1, 3)
                 Dim wardnum As String = "&wardnum=" & Mid(ItRecord.Bscode, 4, 4)
                 Dim department As String = "&department=" & modDataSeek.ktNameSeek("16", JrRecord.Kwamok, HANBANG)

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModCommon
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
 Imports DevComponents.DotNetBar
 Imports ComPublic
 Imports Dapper

@@ -1,14 +1,14 @@
 Imports cspControls
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports MySql.Data.MySqlClient
-Imports cspModCommon.ClickColor
+Imports pelnodexModCommon.ClickColor
 
 Partial Public Class frmHotKey
     Inherits DevExpress.XtraEditors.XtraForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     Private FormLoadChk As Boolean
 
@@ -210,7 +210,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         SetCellType(e.Row)
     End Sub
 
-    Public Sub OrderLink(jy As cspCalculateStructure.clsCalculateStructure.jyRecord, isHanbang As Boolean) Implements cspModCommon.OrderLink.IOrderLink.OrderLink
+    Public Sub OrderLink(jy As pelnodexCalculateStructure.clsCalculateStructure.jyRecord, isHanbang As Boolean) Implements pelnodexModCommon.OrderLink.IOrderLink.OrderLink
 
         ' Orders from the other medicine mode are ignored, so herbal and regular hotkeys never
         ' mix.
@@ -223,7 +223,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         End With
     End Sub
 
-    Private Sub SetSheetViewValues(row As Integer, jy As cspCalculateStructure.clsCalculateStructure.jyRecord)
+    Private Sub SetSheetViewValues(row As Integer, jy As pelnodexCalculateStructure.clsCalculateStructure.jyRecord)
         With spr약수가.Sheets(0)
             .Cells(row, .Columns("코드").Index).Value = jy.ysCode
             .Cells(row, .Columns("명칭").Index).Value = jy.Myung

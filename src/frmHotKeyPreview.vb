@@ -3,9 +3,9 @@ Imports FarPoint.Win
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread
 Imports pelnodexCalculateStructure.clsCalculateStructure
-Imports pelnodexHerbs.modDataSeek
+Imports pelnodexModCommon.modDataSeek
 Imports pelnodexModCommon
-Imports pelnodexModComRecord.clsHotKey
+Imports pelnodexModCommon.modCommon.clsHotKey
 Imports pelnodexModComSpread.modComSpread
 Imports pelnodexModCommon.modCommon
 

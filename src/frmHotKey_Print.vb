@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 
 Public Class frmHotKey_Print
     Private ReadOnly ID As String

@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Public Class frmHotkeyList
     ReadOnly dispSet As New DisplaySettings(Me)
     Dim DlgSend As [Delegate] 'Sub 데이터 보내기

@@ -1,9 +1,9 @@
 Imports System.Windows.Forms
 Imports ComPubToolKit
 Imports ComPubToolKit.User
-Imports cspCalculateStructure
+Imports pelnodexCalculateStructure
 Imports cspControls
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class frmNewHJinchal
     Inherits DevComponents.DotNetBar.OfficeForm

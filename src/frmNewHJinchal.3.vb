@@ -1,10 +1,10 @@
 Imports ComPublic
-Imports cspCalculateStructure
+Imports pelnodexCalculateStructure
 Imports cspHerbs
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports cspModels
 Imports cspModComRecord
-Imports cspVarSetup
+Imports pelnodexVarSetup
 Imports DevComponents.DotNetBar
 Imports DevExpressLib.BarButtonItemL.Extensions
 Imports Methods

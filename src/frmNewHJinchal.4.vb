@@ -1,5 +1,5 @@
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon
 Imports ComPublic
 Imports ComPublic.Prescription.Models
 Imports cspRefInterface

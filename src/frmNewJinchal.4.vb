@@ -1,7 +1,7 @@
 Imports ComPublic
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModCommon
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
 Imports DevExpressLib.BarButtonItemL.Extensions
 
 Partial Public Class frmNewJinchal
@@ -144,13 +144,13 @@ Partial Public Class frmNewJinchal
         bBtn마약류의료쇼핑방지키등록.Visibility = Visibility(mUsrR.Bu = "06")
 
         Dim useKunkun As Boolean = WSREC.JuyoKwamok = "1"
-        Dim toosukSangtai As Boolean = cspModCommon.modCommon.BaseListR.투석실.투석오더사용여부
+        Dim toosukSangtai As Boolean = pelnodexModCommon.modCommon.BaseListR.투석실.투석오더사용여부
 
         btnTop검안저장.Visible = useKunkun
         btnTop_검안결과.Visible = useKunkun Or toosukSangtai
         btnTop_검안결과.Text = If(useKunkun, "검안결과", "투석결과")
         btnTop_src.Visible = useKunkun
-        btnTop_안과검사.Visible = useKunkun AndAlso cspModCommon.modCommon.BaseListR.검안실.안과검사환자연동
+        btnTop_안과검사.Visible = useKunkun AndAlso pelnodexModCommon.modCommon.BaseListR.검안실.안과검사환자연동
 
         If WSREC.Setup153 <> "Y" Then btnTop_EMR뷰어.Visible = False
 
@@ -260,7 +260,7 @@ Partial Public Class frmNewJinchal
         Dim viewNaewon As Boolean = frmCalendar.opt_Ib.Checked
 
         stabi_opHistory.Visible = WSREC.JuyoKwamok = "1"
-        stabi_안과검사.Visible = WSREC.JuyoKwamok = "1" AndAlso cspModCommon.modCommon.BaseListR.검안실.안과검사환자연동
+        stabi_안과검사.Visible = WSREC.JuyoKwamok = "1" AndAlso pelnodexModCommon.modCommon.BaseListR.검안실.안과검사환자연동
         stabi_인슐린.Visible = UCase(Strings.Left(WSREC.NewByEntry, 1)) = "Y"
 
         stabi_처방내역.Visible = True
@@ -286,7 +286,7 @@ Partial Public Class frmNewJinchal
             stabi_정신치료내역.Visible = False
         End If
 
-        Me._isToosuk = cspModCommon.modCommon.BaseListR.투석실.투석오더사용여부
+        Me._isToosuk = pelnodexModCommon.modCommon.BaseListR.투석실.투석오더사용여부
         If Me._isToosuk Then
             stabi_투석실경과기록.Visible = True
         Else

@@ -1,8 +1,8 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModCommon.clsCalcModule
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.clsCalcModule
 Imports FarPoint.Win.Spread
-Imports cspCalculateStructure.clsCalculateStructure
+Imports pelnodexCalculateStructure.clsCalculateStructure
 
 Partial Public Class frmReviewGetData
     Inherits System.Windows.Forms.Form

@@ -1,10 +1,10 @@
-Imports cspVarSetup.clsVarSetup
-Imports cspModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
+Imports pelnodexModCommon.modCommon
 Imports ComPublic
 Imports DevComponents.DotNetBar
 Imports cspModComRecord
 Imports cspModComRecord.modCommonByMysql
-Imports cspModComSpread
+Imports pelnodexModComSpread
 Imports cspModComRecord.modCommonRecord
 Imports ComDbB
 Imports cspModCommon.common

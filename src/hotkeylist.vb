@@ -1,4 +1,4 @@
-Imports pelnodexCalculateStructure.clsHotKey
+Imports pelnodexModCommon.modCommon.clsHotKey
 Imports pelnodexModCommon
 Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win.Spread

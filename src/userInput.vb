@@ -1,6 +1,6 @@
 Imports cspControls
-Imports cspModCommon
-Imports cspVarSetup
+Imports pelnodexModCommon
+Imports pelnodexVarSetup
 
 Public Class userInput
     Private mUsrR As clsVarSetup.userRecord
