@@ -26,8 +26,11 @@ install_packages() {
 build() {
   dotnet build "$ROOT/tests/melriLin.Tests.vbproj" -nologo -v q -clp:ErrorsOnly
   # plug-in stand-ins are built next to melriLin.exe
-  for p in "$ROOT"/stubs/plugins/*/*.vbproj "$ROOT"/stubs/HiraDur/*.vbproj; do
-    [ -e "$p" ] && dotnet build "$p" -nologo -v q -clp:ErrorsOnly -o "$ROOT/bin"
+  # the plug-in stand-ins (stubs/plugins/<Name>/<Name>.vbproj -> <Name>.dll), next to melriLin.exe and to the tests
+  for p in "$ROOT"/stubs/plugins/*/*.vbproj; do
+    [ -e "$p" ] || continue
+    dotnet build "$p" -nologo -v q -clp:ErrorsOnly -o "$ROOT/bin"
+    cp "$ROOT/bin/$(basename "$p" .vbproj).dll" "$ROOT/tests/bin/"
   done
   return 0
 }

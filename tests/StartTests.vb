@@ -12,4 +12,5 @@ Public Class StartTests
         Assert.Equal("김의사", mUsrR.Name)
         Assert.False(Program.LoadSession("nobody"))
     End Sub
+
 End Class
