@@ -291,3 +291,7 @@ CREATE TABLE IF NOT EXISTS dntp LIKE cstemplate.dntp;
 CREATE TABLE IF NOT EXISTS hotkey LIKE cstemplate.hotkey;
 CREATE TABLE IF NOT EXISTS hotkeylist LIKE cstemplate.hotkeylist;
 CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
+
+USE cs2002;
+-- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
+CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));

@@ -22,7 +22,7 @@ Public Class LegacyFontManager
     Public Function GetSettingFont() As Font
         Dim mySet As New My.MySettings
         Select Case _textBoxType
-            Case LegacyFontTextBoxType.Basic
+            Case LegacyFontTextBoxType.Cc
                 If Not String.IsNullOrEmpty(mySet.TxtSjcFont) AndAlso Not String.IsNullOrEmpty(mySet.TxtSjcFontSize) Then
                     Return New Font(mySet.TxtSjcFont, CType(mySet.TxtSjcFontSize, Single))
                 Else
@@ -40,12 +40,12 @@ Public Class LegacyFontManager
     End Function
 
     ''' <summary>
-    ''' Only Basic and Special are written; any other type still calls Save with nothing changed.
+    ''' Only Cc and Special are written; any other type still calls Save with nothing changed.
     ''' </summary>
     Public Sub SaveFont(font As Font)
         Dim mySet As New My.MySettings
         Select Case _textBoxType
-            Case LegacyFontTextBoxType.Basic
+            Case LegacyFontTextBoxType.Cc
                 mySet.TxtSjcFont = font.FontFamily.Name
                 mySet.TxtSjcFontSize = font.Size.ToString()
             Case LegacyFontTextBoxType.Special
@@ -81,7 +81,7 @@ End Class
 ''' </summary>
 Public Class CertificateControlManager
     Private _isDropDownOpened As Boolean
-    Private _certificateListControl As cspControls.UserCertificateList
+    Private _certificateListControl As pelnodexControls.UserCertificateList
     Private _certificateTimer As Timer
 
     Public ReadOnly Property IsDropDownOpened As Boolean
@@ -118,7 +118,7 @@ Public Class CertificateControlManager
         Dim isAlreadyCreated As Boolean = _certificateListControl IsNot Nothing
 
         If Not isAlreadyCreated Then
-            _certificateListControl = New cspControls.UserCertificateList
+            _certificateListControl = New pelnodexControls.UserCertificateList
             AddHandler _certificateListControl.OnHide, AddressOf HandleHideCertificateControl
         End If
 

@@ -50,8 +50,8 @@ Partial Class frm진료수정이력조회
         Me.TabControlPanel2 = New DevComponents.DotNetBar.TabControlPanel()
         Me.User경과기록이력1 = New User경과기록이력()
         Me.tabi경과기록 = New DevComponents.DotNetBar.TabItem(Me.components)
-        Me.ltxtChart = New cspControls.LabeldTextBox()
-        Me.ltxtSuname = New cspControls.LabeldTextBox()
+        Me.ltxtChart = New pelnodexControls.LabeldTextBox()
+        Me.ltxtSuname = New pelnodexControls.LabeldTextBox()
         Me.PanelEx1.SuspendLayout()
         CType(Me.dtiEymd, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dtiSymd, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -554,6 +554,6 @@ Partial Class frm진료수정이력조회
     Friend WithEvents User투약주사기록1 As User투약주사기록
     Friend WithEvents tabi투약주사기록 As DevComponents.DotNetBar.TabItem
     Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents ltxtSuname As cspControls.LabeldTextBox
-    Friend WithEvents ltxtChart As cspControls.LabeldTextBox
+    Friend WithEvents ltxtSuname As pelnodexControls.LabeldTextBox
+    Friend WithEvents ltxtChart As pelnodexControls.LabeldTextBox
 End Class

@@ -347,6 +347,11 @@ Namespace DevComponents.DotNetBar
     ' A tab: selecting it shows its AttachedControl and hides the other tabs' controls.
     Public Class TabItem
         Inherits BaseItem
+        Public Sub New()
+        End Sub
+        Public Sub New(container As System.ComponentModel.IContainer)
+            container?.Add(Me)
+        End Sub
         Public Property AttachedControl As Control
         Public Property BackColor As Color
         Public Property TextColor As Color
