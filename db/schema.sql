@@ -295,3 +295,32 @@ CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
 USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
+
+-- issue 12
+USE cs2002;
+-- The change history the saves of the records leave, one row per entry, change or cancel (<p>_action 입력/수정/삭제, by
+-- <p>_user at <p>_uptime yyyyMMddHHmmss, of the record of date <p>_ymd); read by the tabs of 진료수정이력조회.
+CREATE TABLE IF NOT EXISTS jinryohis (
+  jh_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, jh_chart VARCHAR(100) DEFAULT '', jh_ymd VARCHAR(100) DEFAULT '', jh_weibgu VARCHAR(100) DEFAULT '', jh_gubun VARCHAR(100) DEFAULT '',
+  jh_code VARCHAR(100) DEFAULT '', jh_myung VARCHAR(100) DEFAULT '', jh_memo TEXT, jh_action VARCHAR(100) DEFAULT '', jh_user VARCHAR(100) DEFAULT '', jh_uptime VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS tuyakhis (
+  ty_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, ty_chart VARCHAR(100) DEFAULT '', ty_ymd VARCHAR(100) DEFAULT '', ty_time VARCHAR(100) DEFAULT '', ty_code VARCHAR(100) DEFAULT '',
+  ty_myung VARCHAR(100) DEFAULT '', ty_memo TEXT, ty_action VARCHAR(100) DEFAULT '', ty_user VARCHAR(100) DEFAULT '', ty_uptime VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS proghis (
+  ph_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, ph_chart VARCHAR(100) DEFAULT '', ph_gubun VARCHAR(100) DEFAULT '', ph_ymd VARCHAR(100) DEFAULT '', ph_memo TEXT,
+  ph_action VARCHAR(100) DEFAULT '', ph_user VARCHAR(100) DEFAULT '', ph_uptime VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS ganhohis (
+  gh_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, gh_chart VARCHAR(100) DEFAULT '', gh_ymd VARCHAR(100) DEFAULT '', gh_time VARCHAR(100) DEFAULT '', gh_memo TEXT,
+  gh_action VARCHAR(100) DEFAULT '', gh_user VARCHAR(100) DEFAULT '', gh_uptime VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS fchis (
+  fc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, fc_chart VARCHAR(100) DEFAULT '', fc_ymd VARCHAR(100) DEFAULT '', fc_item VARCHAR(100) DEFAULT '', fc_memo TEXT,
+  fc_action VARCHAR(100) DEFAULT '', fc_user VARCHAR(100) DEFAULT '', fc_uptime VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS formhis (
+  fh_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, fh_chart VARCHAR(100) DEFAULT '', fh_ymd VARCHAR(100) DEFAULT '', fh_code VARCHAR(100) DEFAULT '', fh_myung VARCHAR(100) DEFAULT '',
+  fh_memo TEXT, fh_action VARCHAR(100) DEFAULT '', fh_user VARCHAR(100) DEFAULT '', fh_uptime VARCHAR(100) DEFAULT ''
+);
