@@ -10,7 +10,7 @@ Imports ComDbB
 Imports cspModCommon.common
 Imports DevExpress.Utils.Behaviors.BehaviorManager
 Imports FarPoint.Win.Spread
-Imports cspControls
+Imports pelnodexControls
 Imports melriLin.frm간호기록장
 Imports cspRefInterface
 Imports cspHerbs
