@@ -85,7 +85,7 @@ Public Class ChildGrowthGraphController
             '만 3세 이상
         ElseIf AgeAll >= 36 Then
             If Wm.sex = "M" Then
-                If GrowthDic("1P").Count < 96 Then
+                If GrowthDic("1P").Count < 97 Then
                     BaseMinValueY = GrowthDic("1P")(0) - 1
                     BaseMaxValueY = GrowthDic("99P")(I99Max) + 1
                 Else
@@ -126,11 +126,11 @@ Public Class ChildGrowthGraphController
         Dim SaveSage As Double = Sage
 
         If TypeGubun = "0" Then
-            ' The category count follows the row count of the group "5" table for this sex, even
-            ' under 36 months. Under 36 months the step is 0.5: Sage 45 with 131 rows gives
+            ' The category count follows the row count of the age group's table for this sex.
+            ' Under 36 months the step is 0.5: Sage 45 with 131 rows gives
             ' "45cm", "45.5cm" … "110cm". 0.5 is exact in binary, so the running Double does not
             ' drift.
-            Dim WeightData As List(Of Double) = DataOfValue1(Gender)
+            Dim WeightData As List(Of Double) = DataOfValue1(AgeGub, Gender)
             '만 3세 미만
             If AgeAll < 36 Then
                 'Weight 0.5 범위 
@@ -149,7 +149,7 @@ Public Class ChildGrowthGraphController
                 Next
             End If
         Else
-            ' In the all-records mode both age branches step by 0.5 and take their count from the
+            ' In the all-records mode the branches step as above and take their count from the
             ' 1P series just loaded, so the labels track the filtered reference rows.
             If AgeAll < 36 Then
 
@@ -161,7 +161,7 @@ Public Class ChildGrowthGraphController
                 Next
                 '만3세 이상
             ElseIf AgeAll >= 36 Then
-                For I As Double = SaveSage To SaveSage + (GrowthDic("1P").Count - 1) * 0.5 Step 0.5
+                For I As Double = SaveSage To SaveSage + (GrowthDic("1P").Count - 1)
 
                     CateList.Add(I & "cm")
                     SaveSage += 1
@@ -399,7 +399,8 @@ Public Class ChildGrowthGraphController
         PDic = PatientData(Chart, TypeGubun)
         If PDic.Count = 0 Then
             Msg("환자의 검사기록이 없습니다.", MessageBoxButtons.OK, 1, "")
-            Return
+            ' Without records the curves are drawn alone (the all-records way, over no records).
+            TypeGubun = "1"
         End If
 
         Dim GrowthDic As New Dictionary(Of String, List(Of Double))
@@ -682,8 +683,6 @@ Public Class ChildGrowthGraphController
 
                 Dim PatientList As List(Of String)
                 Dim PatientYList As New List(Of Double)
-                ' Each record adds its age label before its measurement is checked for being
-                ' empty.
                 For I As Integer = 0 To PDic.Count - 1
                     PatientList = New List(Of String)
                     PatientList = PDic(I)
@@ -691,6 +690,8 @@ Public Class ChildGrowthGraphController
                     Dim AgeY As String = NowAge(0)
                     Dim AgeM As String = NowAge(1)
                     Dim AgeAll As Double = (Val(AgeY) * 12) + Val(NowAge(1))
+                    ' A record without this measurement gets no age label either, so the lists stay paired.
+                    If PatientList(CInt(Gubun)) = "" Then Continue For
                     ' With RangeSelect, records outside Sage..Eage months (inclusive) are skipped.
                     If RangeSelect Then
                         If Not (AgeAll >= Sage And AgeAll <= Eage) Then
@@ -728,9 +729,8 @@ Public Class ChildGrowthGraphController
                             End If
                     End Select
                 Next
-                If PatientYList.Count = 0 Then
+                If PatientYList.Count = 0 And PDic.Count > 0 Then
                     Msg("등록된 데이터가 없습니다.", MessageBoxButtons.OK, 1, "")
-                    Return
                 End If
                 AddSeries(cc, PatientXList, PatientYList, "환자기록", Color.Red, ViewType.Line, GraphGubun, BaseMinValueY, BaseMaxValueY, False, 0, 0, "", "")
             End If
@@ -1342,8 +1342,6 @@ Public Class ChildGrowthGraphController
             ChartDiagram.AxisY.VisualRange.Auto = False
             ChartDiagram.AxisY.VisualRange.SetMinMaxValues(MinY, MaxY)
             ChartDiagram.AxisX.Label.TextPattern = "{V:F1}"
-            ' Floor(0.1) and Ceiling(0.9) give 0 and 1, so the X whole range is set to 0..1.
-            ChartDiagram.AxisX.WholeRange.SetMinMaxValues(Math.Floor(0.1), Math.Ceiling(0.9))
             ChartDiagram.EnableAxisXScrolling = True
             ChartDiagram.ZoomingOptions.UseMouseWheel = True
         End If
@@ -1496,14 +1494,14 @@ Public Class ChildGrowthGraphController
     End Function
 
     ''' <summary>
-    ''' Always reads the group "5" values for the sex; Sage and Eage are not applied. Callers use
-    ''' only the row count.
+    ''' Reads the values of the age group (3, 4 or 5) for the sex; Sage and Eage are not applied.
+    ''' Callers use only the row count.
     ''' </summary>
-    Private Function DataOfValue1(Gender As String, Optional Sage As Double = 0.0, Optional Eage As Double = 0.0) As List(Of Double)
+    Private Function DataOfValue1(AgeGub As String, Gender As String, Optional Sage As Double = 0.0, Optional Eage As Double = 0.0) As List(Of Double)
         Dim YList As New List(Of Double)
         Dim WhereGubun As String = ""
         Dim SafeGender As String = MySqlHelper.EscapeString(If(Gender, ""))
-        WhereGubun = $" SELECT grow_value1 FROM growthtable WHERE grow_gubun = '5'
+        WhereGubun = $" SELECT grow_value1 FROM growthtable WHERE grow_gubun = '{AgeGub}'
              And grow_sex = '{SafeGender}' "
         Dim ReadTable As DataTable = My_SELECT(myCon, WhereGubun, WSREC.DBDir)
         If Not ReadTable.Rows.Count = 0 Then
