@@ -69,10 +69,6 @@ Public Class ChildGrowthGraphTests
         Dim cc = Pnl.Controls.OfType(Of ChartControl)().Single()
         Return cc.Series.ToDictionary(Function(s) s.Name, Function(s) CType(s.DataSource, IEnumerable).Cast(Of Object)().Select(Function(d) New KeyValuePair(Of String, Double)(d.Category, d.Value)).ToList())
     End Function
-    Private Function Thick(name As String) As Boolean
-        Dim s = Pnl.Controls.OfType(Of ChartControl)().Single().Series.First(Function(x) x.Name = name)
-        Return TypeOf s.View Is LineSeriesView AndAlso CType(s.View, LineSeriesView).LineStyle.Thickness = 3
-    End Function
 
     <Fact>
     Public Sub WindowDrawsTheHeightCurvesWithTheLatestPointInItsBand()
@@ -105,8 +101,9 @@ Public Class ChildGrowthGraphTests
     <Fact>
     Public Sub HeadCurveSkipsTheRecordWithoutHeadSize()
         Growth.GraphByDev(Pnl, "03", "GRW10A", 0, 0, False, "1")
-        Assert.Equal({"1세", "3세2개월"}, Drawn()("환자기록").Select(Function(p) p.Key))
-        Assert.Equal({46.0, 49.8}, Drawn()("환자기록").Select(Function(p) p.Value))
+        Dim d = Drawn()("환자기록")
+        Assert.Equal({"1세", "3세2개월"}, d.Select(Function(p) p.Key))
+        Assert.Equal({46.0, 49.8}, d.Select(Function(p) p.Value))
     End Sub
 
     <Fact>
