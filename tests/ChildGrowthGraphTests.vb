@@ -4,7 +4,7 @@ Imports pelnodexModCommon.modCommon
 Imports melriLin
 
 ' Reference rows of a made-up boys' growth table (the program ships none), the base-list rows naming the kc columns,
-' and three boys: GRW10A (born 2020-01-15, records at 12, 25 and 38 months, the 25-month one without head size),
+' and four boys: GRW10A (born 2020-01-15, records at 12, 25 and 38 months, the 25-month one without head size),
 ' GRW10B (born 2022-01-10, one record at 9 months), GRW10C (born 2018-01-01, records at 50 and 62 months) and
 ' GRW10D (no records).
 Public Class GrowthFixture
