@@ -295,3 +295,9 @@ CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
 USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
+
+-- issue 9
+USE cs2002;
+-- The saved column order of a spread (pelnodexControls.cls스프레드칼럼수정), by user and spread.
+CREATE TABLE IF NOT EXISTS spreadcol (sc_id VARCHAR(100) NOT NULL DEFAULT '', sc_key VARCHAR(200) NOT NULL DEFAULT '', sc_seq INT NOT NULL DEFAULT 0,
+  sc_column VARCHAR(100) DEFAULT '', PRIMARY KEY (sc_id, sc_key, sc_seq));

@@ -620,7 +620,7 @@ Partial Class frmSeperateVital
         Me.btnPrint.SymbolSize = 13.0!
         Me.btnPrint.TabIndex = 18
         Me.btnPrint.Text = "출력"
-        Me.btnPrint.Visible = False
+        Me.btnPrint.Visible = True
         '
         'btnChtSearch
         '

@@ -218,7 +218,7 @@ Public Class frmSeperateVital
         Dim vBot As Integer = sprVitalHis.GetViewportBottomRow(0)
         With sprVitalHis.Sheets(0)
             If .RowCount < 1 Then GoTo cc_Exit
-            If vBot = sprVitalHis.Sheets(0).RowCount Then
+            If vBot >= sprVitalHis.Sheets(0).RowCount - 1 Then
                 Dim tR As vitalSignRecord = .Cells(.RowCount - 1, .Columns("일자").Index).Tag
                 History(tR.Ymd, True)
             End If
@@ -726,7 +726,7 @@ cc_Exit:
     ''' Page 0 reloads the history from the care date and starts again from scratch. Any other page
     ''' redraws the graph.
     ''' </summary>
-    Private Sub XtraTabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles XtraTabControl1.TabIndexChanged
+    Private Sub XtraTabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles XtraTabControl1.SelectedPageChanged
         If XtraTabControl1.SelectedTabPageIndex = 0 Then
             History(Gan.Ymd, False)
         Else

@@ -714,6 +714,12 @@ Namespace FarPoint.Win.Spread
             Rows.List.RemoveAt(fromIndex) : Rows.List.Insert(toIndex, r)
             Touch()
         End Sub
+        ' The column takes its cells and header cells along (they are kept by column).
+        Public Sub MoveColumn(fromIndex As Integer, toIndex As Integer, moveHeaders As Boolean)
+            Dim c = Columns.List(fromIndex)
+            Columns.List.RemoveAt(fromIndex) : Columns.List.Insert(toIndex, c)
+            Touch()
+        End Sub
 
         Public Sub AddSpanCell(row As Integer, column As Integer, rowCount As Integer, columnCount As Integer)
             Dim c = Cells(row, column)
