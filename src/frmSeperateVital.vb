@@ -300,9 +300,9 @@ cc_Exit:
                 preKey = Trim(tVSS.Ymd)
             End If
 
-            ' The record is stored in column 0's tag. TopChange reads it back to find the next
+            ' The record is stored in the 일자 column's tag. TopChange reads it back to find the next
             ' page's date.
-            sheet.Cells(R, 0).Tag = tVSS
+            sheet.Cells(R, sheet.Columns("일자").Index).Tag = tVSS
             ' An Etc3 value of "1" ticks the C column; anything else leaves it clear.
             sheet.Cells(R, sheet.Columns("C").Index).Value = IIf(tVSS.Etc3 = "1", True, False)
             sheet.Cells(R, sheet.Columns("시간").Index).Value = TimeSet(tVSS.Time)
