@@ -324,3 +324,8 @@ CREATE TABLE IF NOT EXISTS formhis (
   fh_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, fh_chart VARCHAR(100) DEFAULT '', fh_ymd VARCHAR(100) DEFAULT '', fh_code VARCHAR(100) DEFAULT '', fh_myung VARCHAR(100) DEFAULT '',
   fh_memo TEXT, fh_action VARCHAR(100) DEFAULT '', fh_user VARCHAR(100) DEFAULT '', fh_uptime VARCHAR(100) DEFAULT ''
 );
+-- issue 9
+USE cs2002;
+-- The saved column order of a spread (pelnodexControls.cls스프레드칼럼수정), by user and spread.
+CREATE TABLE IF NOT EXISTS spreadcol (sc_id VARCHAR(100) NOT NULL DEFAULT '', sc_key VARCHAR(200) NOT NULL DEFAULT '', sc_seq INT NOT NULL DEFAULT 0,
+  sc_column VARCHAR(100) DEFAULT '', PRIMARY KEY (sc_id, sc_key, sc_seq));

@@ -218,7 +218,7 @@ Public Class frmSeperateVital
         Dim vBot As Integer = sprVitalHis.GetViewportBottomRow(0)
         With sprVitalHis.Sheets(0)
             If .RowCount < 1 Then GoTo cc_Exit
-            If vBot = sprVitalHis.Sheets(0).RowCount Then
+            If vBot >= sprVitalHis.Sheets(0).RowCount - 1 Then
                 Dim tR As vitalSignRecord = .Cells(.RowCount - 1, .Columns("일자").Index).Tag
                 History(tR.Ymd, True)
             End If
@@ -300,9 +300,9 @@ cc_Exit:
                 preKey = Trim(tVSS.Ymd)
             End If
 
-            ' The record is stored in column 0's tag. TopChange reads it back to find the next
+            ' The record is stored in the 일자 column's tag. TopChange reads it back to find the next
             ' page's date.
-            sheet.Cells(R, 0).Tag = tVSS
+            sheet.Cells(R, sheet.Columns("일자").Index).Tag = tVSS
             ' An Etc3 value of "1" ticks the C column; anything else leaves it clear.
             sheet.Cells(R, sheet.Columns("C").Index).Value = IIf(tVSS.Etc3 = "1", True, False)
             sheet.Cells(R, sheet.Columns("시간").Index).Value = TimeSet(tVSS.Time)
@@ -726,7 +726,7 @@ cc_Exit:
     ''' Page 0 reloads the history from the care date and starts again from scratch. Any other page
     ''' redraws the graph.
     ''' </summary>
-    Private Sub XtraTabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles XtraTabControl1.TabIndexChanged
+    Private Sub XtraTabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles XtraTabControl1.SelectedPageChanged
         If XtraTabControl1.SelectedTabPageIndex = 0 Then
             History(Gan.Ymd, False)
         Else
