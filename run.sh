@@ -8,7 +8,7 @@ export MONO_IOMAP=all
 install_packages() {
   local need=()
   command -v mono >/dev/null || need+=(mono-runtime)
-  for p in libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil libmono-system-windows-forms-datavisualization4.0a-cil \
+  for p in libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil \
            libmono-system-drawing4.0-cil libmono-system-xml-linq4.0-cil libmono-system-configuration4.0-cil libmono-system-transactions4.0-cil \
            libmono-system-runtime4.0-cil libmono-system-numerics4.0-cil libmono-system-management4.0-cil libmono-system-core4.0-cil \
            libmono-system-data-datasetextensions4.0-cil libmono-system-net-http4.0-cil libmono-system-io-compression4.0-cil \
