@@ -295,3 +295,7 @@ CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
 USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
+
+-- issue 8
+-- The diagnosis code of a visit's diagnosis row (the admission record's diagnosis pick reads it).
+ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_skcode VARCHAR(100) DEFAULT '';

@@ -1,6 +1,6 @@
 Imports pelnodexModCommon.modCommon
 Imports pelnodexModComSpread.modComSpread
-Imports cspModels
+Imports pelnodexModels
 Partial Public Class PatientHistoryForm
     Inherits System.Windows.Forms.Form
 
