@@ -619,7 +619,7 @@ Public Class EMRSsAadController
             .Cells(0, 49).Value = " "
 
             AddSpanSet(sprObj.ActiveSheet, 3, 17, 2, 31, "입 퇴 원 기 록 지", New Font("돋움", 22, FontStyle.Bold), 2, 2)
-            AddSpanSet(sprObj.ActiveSheet, 5, 17, 2, 31, "ADMIISSION AND DISCHARGE", New Font("돋움", 16, FontStyle.Bold), 2, 2)
+            AddSpanSet(sprObj.ActiveSheet, 5, 17, 2, 31, "ADMISSION AND DISCHARGE", New Font("돋움", 16, FontStyle.Bold), 2, 2)
             AddSpanSet(sprObj.ActiveSheet, 7, 17, 1, 3, "주 소 :", pFont, 1, 2)
             AddSpanSet(sprObj.ActiveSheet, 7, 20, 1, 28, _EMRSsAadModel.pJuso, pFont, 1, 2)
 
@@ -636,7 +636,7 @@ Public Class EMRSsAadController
             AddSpanSet(sprObj.ActiveSheet, 6, 12, 1, 5, _EMRSsAadModel.pGender, pFont, 1, 2)
 
             AddSpanSet(sprObj.ActiveSheet, 7, 1, 1, 3, "병동 :", pFont, 1, 2)
-            AddSpanSet(sprObj.ActiveSheet, 7, 4, 1, 5, Mid(_EMRSsAadModel.BirthDate, 1, 1), pFont, 1, 2)
+            AddSpanSet(sprObj.ActiveSheet, 7, 4, 1, 5, Mid(_EMRSsAadModel.BirthDate, 1, 3), pFont, 1, 2)
             AddSpanSet(sprObj.ActiveSheet, 7, 9, 1, 3, "병실 :", pFont, 1, 2)
             AddSpanSet(sprObj.ActiveSheet, 7, 12, 1, 5, Mid(_EMRSsAadModel.BirthDate, 5, 4), pFont, 1, 2)
 

@@ -167,4 +167,135 @@ Public Class AdmissionRecordTests
             Sql(db, "DELETE FROM " & t2 & " WHERE js_chart = @p0", Chart)
         End Try
     End Sub
+    <Fact>
+    Public Sub SearchesADiagnosisCodeThroughCspSeek()
+        Using f = Open()
+            Driving(Function(x) x.Text = "상병검색",
+                    Sub(dlg)
+                        Dim txt = dlg.Controls("txtSeek"), grid = DirectCast(dlg.Controls("grdSk"), DataGridView)
+                        txt.Text = "상병 둘"
+                        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(txt, {New KeyEventArgs(Keys.Enter)})
+                        Assert.Equal(1, grid.RowCount)
+                        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+                    End Sub,
+                    Sub() Handler(f, "sprSk_ButtonClicked", X(f, "sprSk"), New EditorNotifyEventArgs(3, 2, Nothing)))
+            Assert.Equal("I8A02", Cell(X(f, "sprSk_Sheet1"), 3, "코드"))
+            Assert.Equal("팔번상병 둘", Cell(X(f, "sprSk_Sheet1"), 3, "명칭"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavesAndPicksAProcedureTextInfrmDnTpSave()
+        Using f = Open()
+            Driving(Function(x) TypeOf x Is frmDnTpSave,
+                    Sub(dn)
+                        X(dn, "txtCode").Text = "I8P1" : X(dn, "rtxContents").Text = "팔번 처치 설명"
+                        X(dn, "btnSave").PerformClick()
+                        Dim sv As SheetView = X(dn, "sprDnTP_Sheet1")
+                        Dim row = Enumerable.Range(0, sv.RowCount).First(Function(i) Cell(sv, i, "코드") = "I8P1")
+                        Handler(dn, "sprDnTP_CellDoubleClick", X(dn, "sprDnTP"), New CellClickEventArgs(row, 0, 0, 0, MouseButtons.Left, False, False))
+                    End Sub,
+                    Sub() Handler(f, "sprYs_ButtonClicked", X(f, "sprYs"), New EditorNotifyEventArgs(1, 2, Nothing)))
+            Assert.Equal("doctor1", Scalar("cs2002", "SELECT dntp_user FROM dntp WHERE dntp_code = 'I8P1' AND dntp_myung = '팔번 처치 설명'"))
+            Assert.Equal("I8P1", Cell(X(f, "sprYs_Sheet1"), 1, "코드"))
+            Assert.Equal("팔번 처치 설명", Cell(X(f, "sprYs_Sheet1"), 1, "명칭"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LooksUpACodesNameByEnterAndDeletesRowsFromTheMenus()
+        Using f = Open()
+            Dim sk As SheetView = X(f, "sprSk_Sheet1"), ys As SheetView = X(f, "sprYs_Sheet1")
+            For Each r In {0, 1, 2}
+                sk.SetActiveCell(r, 1) : CellX(sk, r, 1).Value = "I8A0" & (r Mod 2 + 1)
+                Handler(f, "sprSk_DialogKey", X(f, "sprSk"), New DialogKeyEventArgs(Keys.Enter))
+            Next
+            ys.SetActiveCell(0, 1) : CellX(ys, 0, 1).Value = "I8Y1"
+            Handler(f, "sprYs_DialogKey", X(f, "sprYs"), New DialogKeyEventArgs(Keys.Enter))
+            Assert.Equal({"팔번상병 하나", "팔번상병 둘", "팔번상병 하나"}, {0, 1, 2}.Select(Function(r) Cell(sk, r, "명칭")).ToArray())
+            Assert.Equal("팔번절차", Cell(ys, 0, "명칭"))
+
+            sk.SetActiveCell(1, 0)
+            X(f, "줄삭제ToolStripMenuItem").PerformClick()
+            Assert.Equal({"I8A01", "", "I8A01"}, {0, 1, 2}.Select(Function(r) Cell(sk, r, "코드")).ToArray())
+            X(f, "전체삭제ToolStripMenuItem").PerformClick()
+            Assert.Equal({"", "", ""}, {0, 1, 2}.Select(Function(r) Cell(sk, r, "코드")).ToArray())
+            X(f, "줄삭제ToolStripMenuItem1").PerformClick()
+            Assert.Equal("", Cell(ys, 0, "명칭"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadsAnEarlierRecordFromTheHistoryByDoubleClick()
+        For Each r In {({IbYmd, "I8A01"}), ({Date.Today.AddDays(-1).ToString("yyyyMMdd"), "I8A02"})}
+            Sql("cs2002", "INSERT INTO ssaad (aad_ymd, aad_chart, aad_yuhyung, aad_check, aad_jinchal, aad_ibymd, aad_skcode1, aad_skmyung1) VALUES (@p0, @p1, '04', '1', '01', @p2, @p3, @p3)", r(0), Chart, IbYmd, r(1))
+        Next
+        Using f = Open()
+            Dim his As SheetView = X(f, "sprHistory_Sheet1")
+            Assert.Equal("I8A02", Cell(X(f, "sprSk_Sheet1"), 0, "코드"))
+            Assert.Equal(2, his.RowCount)
+            Assert.Equal(Date.Today.AddDays(-9).ToString("yyyy-MM-dd"), Cell(his, 1, "과거력"))
+            Handler(f, "sprHistory_CellDoubleClick", X(f, "sprHistory"), New CellClickEventArgs(1, 0, 0, 0, MouseButtons.Left, False, False))
+            Assert.Equal("I8A01", Cell(X(f, "sprSk_Sheet1"), 0, "코드"))
+        End Using
+    End Sub
+
+    ' The form prints the ward (the first group of the bed code 000/0000/00) and the room under the spelled title.
+    <Fact>
+    Public Sub LaysOutWardRoomAndTitleOnTheAdmissionForm()
+        Dim rep As New frmEMRSsAadPrint
+        Dim spr As FpSpread = rep.sprPrint
+        Dim c As New EMRSsAadController
+        c.PrintSsAaD(spr, New EMRSsAadModel With {.pChart = Chart, .BirthDate = "001/0203/01", .PatientType = "05", .ReadmissionFlag = "0", .SkCode1 = "I8A01", .SkMyung1 = "팔번상병 하나"})
+        Dim sv = spr.ActiveSheet
+        Assert.Equal("001", sv.Cells(7, 4).Value)
+        Assert.Equal("0203", sv.Cells(7, 12).Value)
+        Assert.Equal("ADMISSION AND DISCHARGE", sv.Cells(5, 17).Value)
+        Assert.Equal("팔번상병 하나", sv.Cells(15, 3).Value)
+        rep.Dispose()
+    End Sub
+
+    ' The two procedure rows may not hold the same code, or, both without a code, the same text.
+    <Fact>
+    Public Sub RefusesToSaveDuplicateProcedures()
+        Using f = Open()
+            Dim ys As SheetView = X(f, "sprYs_Sheet1")
+            For Each codes In {({"I8Y1", "I8Y1"}), ({"", ""})}
+                For r = 0 To 1
+                    CellX(ys, r, "코드").Value = codes(r) : CellX(ys, r, "명칭").Value = "같은 절차"
+                Next
+                Assert.Contains("진단 및 치료절차 코드가 같습니다. 같은 내용은 삭제해주세요!", String.Join("|", Answering(DialogResult.OK, Sub() X(f, "btnSave").PerformClick())))
+                Assert.Equal(0L, CLng(Scalar("cs2002", "SELECT COUNT(*) FROM ssaad WHERE aad_chart = @p0", Chart)))
+            Next
+            CellX(ys, 1, "코드").Value = "I8Y2"
+            Assert.Contains("저장이 완료되었습니다.", String.Join("|", Answering(DialogResult.OK, Sub() X(f, "btnSave").PerformClick())))
+            Assert.Equal("I8Y2", Scalar("cs2002", "SELECT aad_sucode2 FROM ssaad WHERE aad_chart = @p0", Chart))
+        End Using
+    End Sub
+
+    ' Days in hospital count both end days; an open stay (no date, 0001 or 9999) counts to today.
+    <Fact>
+    Public Sub CountsTheDaysInHospital()
+        Dim c As New EMRSsAadController
+        Assert.Equal(1, c.IlsuChk("20261130", "20261130"))
+        Assert.Equal(3, c.IlsuChk("20261130", "20261202"))
+        For Each teYmd In {"", "00010101", "99991231"}
+            Assert.Equal(10, c.IlsuChk(IbYmd, teYmd))
+        Next
+    End Sub
+
+    ' Phone numbers kept as digits are shown grouped: mobile and area codes, Seoul's 02, and local numbers.
+    <Fact>
+    Public Sub FormatsPhoneNumbers()
+        Dim c As New EMRSsAadController
+        Assert.Equal("010-1234-5678", c.TelDisplay("01012345678"))
+        Assert.Equal("011-123-4567", c.TelDisplay("0111234567"))
+        Assert.Equal("02-123-4567", c.TelDisplay("021234567"))
+        Assert.Equal("02-1234-5678", c.TelDisplay("0212345678"))
+        Assert.Equal("031-123-4567", c.TelDisplay("0311234567"))
+        Assert.Equal("031-1234-5678", c.TelDisplay("03112345678"))
+        Assert.Equal("123-4567", c.TelDisplay("1234567"))
+        Assert.Equal("1234-5678", c.TelDisplay("12345678"))
+        Assert.Equal("123", c.TelDisplay("123"))
+    End Sub
 End Class
