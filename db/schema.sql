@@ -329,3 +329,6 @@ USE cs2002;
 -- The saved column order of a spread (pelnodexControls.cls스프레드칼럼수정), by user and spread.
 CREATE TABLE IF NOT EXISTS spreadcol (sc_id VARCHAR(100) NOT NULL DEFAULT '', sc_key VARCHAR(200) NOT NULL DEFAULT '', sc_seq INT NOT NULL DEFAULT 0,
   sc_column VARCHAR(100) DEFAULT '', PRIMARY KEY (sc_id, sc_key, sc_seq));
+-- issue 8
+-- The diagnosis code of a visit's diagnosis row (the admission record's diagnosis pick reads it).
+ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_skcode VARCHAR(100) DEFAULT '';
