@@ -5,7 +5,9 @@ Imports pelnodexModCommon.modCommon
 ' and opens the screen named on the command line (mono melriLin.exe <screen> <user id>).
 Public Module Program
     ' The screens the start can open, by the name given on the command line.
-    Public ReadOnly Screens As New Dictionary(Of String, Func(Of Form))
+    Public ReadOnly Screens As New Dictionary(Of String, Func(Of Form)) From {
+        {"퇴원심사", Function() New frmEMRReview()}
+    }
 
     <STAThread>
     Public Sub Main(args As String())

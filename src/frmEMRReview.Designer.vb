@@ -46,7 +46,7 @@ Partial Class frmEMRReview
         Me.LabelX2 = New DevComponents.DotNetBar.LabelX()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-        Me.UserCalendar1 = New cspControls.UserCalendar()
+        Me.UserCalendar1 = New pelnodexControls.UserCalendar()
         Me.DateTimeInput1 = New DevComponents.Editors.DateTimeAdv.DateTimeInput()
         Me.btnListload = New DevComponents.DotNetBar.ButtonX()
         Me.FpSpread1 = New FarPoint.Win.Spread.FpSpread()
@@ -921,7 +921,7 @@ Partial Class frmEMRReview
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents UserCalendar1 As cspControls.UserCalendar
+    Friend WithEvents UserCalendar1 As pelnodexControls.UserCalendar
     Friend WithEvents FpSpread1 As FarPoint.Win.Spread.FpSpread
     Friend WithEvents FpSpread1_Sheet1 As FarPoint.Win.Spread.SheetView
     Friend WithEvents btnGetData As DevComponents.DotNetBar.ButtonX

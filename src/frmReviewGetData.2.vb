@@ -116,7 +116,7 @@ Partial Public Class frmReviewGetData
             Return False
         End If
         ' Rows must exist before listSpreadInsert writes to them by index.
-        sprChartCode.ActiveSheet.RowCount = dT.Rows.Count
+        sprList.ActiveSheet.RowCount = dT.Rows.Count
 
         For Each dR As DataRow In dT.Rows
             lstR = lstSettingIn(dR, selR)
@@ -149,7 +149,7 @@ Partial Public Class frmReviewGetData
     End Function
 
     Private Sub listSpreadInsert(ByVal Row As Integer, ByVal rvslS As rvSubjectListStructure)
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             ' The full structure is kept on the row Tag, and listCheck reads it back from there.
             ' The cells are for display only.
             .Rows(Row).Tag = rvslS
@@ -197,7 +197,7 @@ Partial Public Class frmReviewGetData
         End If
 
         ' Rows must exist before listSpreadInsert writes to them by index.
-        sprChartCode.ActiveSheet.RowCount = dT.Rows.Count
+        sprList.ActiveSheet.RowCount = dT.Rows.Count
         For Each dR As DataRow In dT.Rows
             rvslS = lstSettingOut(dR, selR)
             Row += 1 : listSpreadInsert(Row, rvslS)
@@ -242,9 +242,9 @@ Partial Public Class frmReviewGetData
                 AND jr_dc <> '1'
                 ORDER BY jr_chart ASC, jr_ymd ASC, jr_yuhyung ASC, jr_jinchal ASC ) "
     End Function
-    Private Sub sprList_CellClick(ByVal sender As System.Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprChartCode.CellClick
+    Private Sub sprList_CellClick(ByVal sender As System.Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprList.CellClick
         If e.ColumnHeader = True Then
-            With sprChartCode.ActiveSheet
+            With sprList.ActiveSheet
                 Select Case e.Column
                     Case 0
                         ' The header Tag records the last state. The first click ticks every row,
@@ -263,7 +263,7 @@ Partial Public Class frmReviewGetData
     Private Sub allChecked(ByVal nChecked As Boolean)
         Dim Row As Integer
 
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             ' Rows after the last row holding data are not touched.
             For Row = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
                 oneChecked(Row, nChecked)
@@ -272,7 +272,7 @@ Partial Public Class frmReviewGetData
 
     End Sub
     Private Sub oneChecked(ByVal Row As Integer, ByVal nChecked As Boolean)
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             .Cells(Row, .Columns("C").Index).Value = nChecked
         End With
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class frmReviewGetData
     Private Sub blockChecked(ByVal nChecked As Boolean)
         Dim LastRow As Integer = 0, Row As Integer = 0
 
-        LastRow = sprChartCode.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
+        LastRow = sprList.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
 
         For Row = 0 To LastRow
             ' Only rows that have at least one selected cell are changed.
@@ -298,7 +298,7 @@ Partial Public Class frmReviewGetData
     Private Function isColumnSelected(ByVal Row As Integer)
         Dim isS As Boolean = False, Col As Integer
 
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             For Col = 0 To .ColumnCount - 1
                 If .IsSelected(Row, Col) Then
                     isS = True : Exit For
@@ -316,7 +316,7 @@ Partial Public Class frmReviewGetData
     Private Sub spreadSetting(ByVal Weibgu As String)
         spreadClear()
 
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             ' Outpatient rows show only the visit date. The inpatient stay, room and billing
             ' columns are hidden.
             If Trim(Weibgu) = "2" Then
@@ -347,7 +347,7 @@ Partial Public Class frmReviewGetData
     End Sub
 
     Private Sub spreadClear()
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             If .RowCount > 0 Then .RemoveRows(0, .RowCount)
             .RowCount = 0
         End With
@@ -357,7 +357,7 @@ Partial Public Class frmReviewGetData
         Dim Row As Integer, Cnt As Integer = 0
         Dim lstR As New rvSubjectListStructure
 
-        With sprChartCode.ActiveSheet
+        With sprList.ActiveSheet
             For Row = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
                 ' A cell that was never ticked has no value, which compares equal to False, so
                 ' that row is skipped as well.

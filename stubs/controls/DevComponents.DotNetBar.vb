@@ -169,6 +169,10 @@ Namespace DevComponents.DotNetBar
     End Class
 
     Public Class RoundRectangleShapeDescriptor
+        Public Sub New()
+        End Sub
+        Public Sub New(cornerSize As Integer)
+        End Sub
     End Class
 
     ' A button; with sub-items it shows a drop-down arrow at its right edge that opens them as a menu.

@@ -620,13 +620,13 @@ Namespace FarPoint.Win.Spread
             Reset()
         End Sub
 
-        ' Back to an empty sheet, as a designer expects before it sets everything.
+        ' Back to an empty sheet of the default size (500 rows, 500 columns), as a designer expects before it sets everything.
         Public Sub Reset()
             Rows.List.Clear() : Columns.List.Clear() : Spans.Clear() : Selections.Clear()
             For Each h In {ColumnHeader, ColumnFooter, FilterBar}
                 For Each r In h.Rows.List : r.Cells.Clear() : Next
             Next
-            RowCount = 0 : ColumnCount = 0
+            RowCount = 500 : ColumnCount = 500
             _ar = -1 : _ac = -1
             Touch()
         End Sub
