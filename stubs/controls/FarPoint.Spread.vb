@@ -102,7 +102,7 @@ Namespace FarPoint.Win.Spread
         Public Sub New(behaviors As LegacyBehaviors, resource As Object)
             Me.New()
             Dim s = TryCast(resource, SheetView)
-            Sheets.Add(If(s, New SheetView))
+            Sheets.Add(If(s, New SheetView With {.RowCount = 0, .ColumnCount = 0}))
         End Sub
 
         Public Function GetSheet(index As Integer) As SheetView
