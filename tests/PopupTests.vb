@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports pelnodexModCommon.modCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports melriLin
+
+' The popups the consultation screens open (issue 13), each made as its opener would make it.
+Public Class PopupTests
+    Private Shared Sub Handler(target As Object, name As String, Optional args As Object() = Nothing)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, If(args, {Nothing, EventArgs.Empty}))
+    End Sub
+
+    Private Shared Function Chk(f As Control, name As String) As CheckBox
+        Return CType(f.Controls.Find(name, True)(0), CheckBox)
+    End Function
+    Private Shared Function Txt(f As Control, name As String) As TextBox
+        Return CType(f.Controls.Find(name, True)(0), TextBox)
+    End Function
+
+    Private Shared Function Visit(chart As String) As jrRecord
+        Dim jr As New jrRecord
+        jr.Initialize()
+        jr.Saup = "1" : jr.Weibgu = "2" : jr.Chart = chart : jr.Yuhyung = "00" : jr.Ymd = "20240115" : jr.Jinchal = "01" : jr.Suname = "참고환자"
+        Return jr
+    End Function
+
+    ' 참고 tab → frmChamgoAdd (as JinModule.FormsLib.Show_참고사항 makes it): the saved JT018 note ticks its boxes,
+    ' 저장 writes the joined note over the grid's JT018 row.
+    <Fact>
+    Public Sub ReferenceNoteLoadsSavedNoteAndWritesItToTheGrid()
+        Session()
+        Sql("csjinryo1", "CREATE TABLE IF NOT EXISTS jc202401 LIKE cstemplate.jc")
+        Sql("csjinryo1", "DELETE FROM jc202401 WHERE jc_chart = 'I13C01'")
+        Sql("csjinryo1", "INSERT INTO jc202401 (jc_saup, jc_weibgu, jc_chart, jc_yuhyung, jc_ymd, jc_chgubun, jc_spgubun, jc_spcode, jc_jydup, jc_chamgo) VALUES ('1','2','I13C01','00','20240115','1','2','JT018',0,'A/////F/사유에프//')")
+        Sql("cs2002", "REPLACE INTO br (br_code, br_myung) VALUES ('07JT018', '특정내역 참고사항')")
+        Dim cons As New ComPublic.frmConsultation
+        Dim frm As New frmChamgoAdd With {.mUsrR = mUsrR, .DbName = "csjinryo", .JCTABLE = "jc"}
+        Try
+            frm.ChamgoLoad(Visit("I13C01"), cons, "JT018")
+            Assert.Equal("특정내역 참고사항", Txt(frm, "txtName").Text)
+            Assert.True(Chk(frm, "chkA").Checked And Chk(frm, "chkF").Checked)
+            Assert.False(Chk(frm, "chkB").Checked Or Chk(frm, "chkG").Checked)
+            Assert.Equal("사유에프", Txt(frm, "txtF").Text)
+            frm.Show()
+            Chk(frm, "chkG").Checked = True : Txt(frm, "txtG").Text = "기타"
+            Handler(frm, "btnSave_Click")
+            Assert.True(frm.Added)
+            With cons.sprCham1.Sheets(0)
+                Assert.Equal(1, .RowCount)
+                Assert.Equal("JT018", .Cells(0, .Columns("분류").Index).Value)
+                Assert.Equal("A/////F/사유에프/G/기타", .Cells(0, .Columns("참고사항").Index).Value)
+                Assert.Equal("2", .Cells(0, .Columns("구분").Index).Value)
+            End With
+        Finally
+            frm.Dispose() : cons.Dispose()
+            Sql("csjinryo1", "DELETE FROM jc202401 WHERE jc_chart = 'I13C01'")
+        End Try
+    End Sub
+
+    ' The note's rules: one of A–G, F and G each need a reason; a second save overwrites the JT018 row (Dup 0)
+    ' and leaves the other rows.
+    <Fact>
+    Public Sub ReferenceNoteValidatesChoicesAndOverwritesItsRow()
+        Session()
+        Dim cons As New ComPublic.frmConsultation
+        With cons.sprCham1.Sheets(0)
+            .RowCount = 2
+            .Cells(0, 0).Value = "CT001" : .Cells(0, 2).Value = 0 : .Cells(0, 3).Value = "내복약 중복"
+            .Cells(1, 0).Value = "jt018" : .Cells(1, 2).Value = 0 : .Cells(1, 3).Value = "B////////"
+        End With
+        Dim frm As New frmChamgoAdd With {.DbName = "csjinryo", .JCTABLE = "jc"}
+        frm.ChamgoLoad(Visit("I13C02"), cons, "JT018")
+        Try
+            Dim save = Function() Answering(DialogResult.OK, Sub() Handler(frm, "btnSave_Click"))
+            Assert.Contains("A~G중 하나는", save().Single())
+            Chk(frm, "chkF").Checked = True
+            Assert.Contains("F.행위비급여", save().Single())
+            Txt(frm, "txtF").Text = "사유" : Chk(frm, "chkG").Checked = True
+            Assert.Contains("G.A~F에", save().Single())
+            Assert.False(frm.Added)
+            Assert.Equal("B////////", cons.sprCham1.Sheets(0).Cells(1, 3).Value)
+            Chk(frm, "chkF").Checked = False : Txt(frm, "txtG").Text = "그외"
+            Assert.Empty(save())
+            With cons.sprCham1.Sheets(0)
+                Assert.Equal(2, .RowCount)
+                Assert.Equal("내복약 중복", .Cells(0, 3).Value)
+                Assert.Equal("JT018", .Cells(1, 0).Value)
+                Assert.Equal("///////G/그외", .Cells(1, 3).Value)
+            End With
+        Finally
+            frm.Dispose() : cons.Dispose()
+        End Try
+    End Sub
+End Class
