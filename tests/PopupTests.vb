@@ -90,4 +90,39 @@ Public Class PopupTests
             frm.Dispose() : cons.Dispose()
         End Try
     End Sub
+    Private Shared Function Text(f As Control, name As String) As String
+        Return f.Controls.Find(name, True)(0).Text
+    End Function
+
+    ' 차트 label → wjForm for the current patient (as lblTop2_차트.Click makes it): the card shows the patient and
+    ' the view is logged first.
+    <Fact>
+    Public Sub IdentityCardShowsThePatientAndLogsTheView()
+        Session()
+        Sql("cs2002", "DELETE FROM bh WHERE bh_chart = 'I13W01'")
+        Sql("cs2002", "DELETE FROM bohoja WHERE bo_chart = 'I13W01'")
+        Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = 'I13W01'")
+        Sql("cs2002", "INSERT INTO bh (bh_chart, bh_yuhyung, bh_etc2) VALUES ('I13W01', '07', '20240331')")
+        Sql("cs2002", "INSERT INTO bohoja (bo_chart, bo_seq, bo_name, bo_kwange, bo_tel) VALUES ('I13W01', '1', '김보호', '부', '010-1'), ('I13W01', '2', '이보호', '', '010-2')")
+        Sql("cs2002", "REPLACE INTO yj (ys_code, jk_ymd, jk_kormyung) VALUES ('I13YJ01', '20000101', '장기요양약')")
+        Dim rec As New wjForm.WJR_Record With {.Chart = "I13W01", .Jumin = "9001011234567", .Suname = "인적환자", .CaseType = "07", .SagoYmd = "20240110",
+            .ReferenceDate = New Date(2024, 1, 15), .DrugCodeType = "1", .DrugCodeFlag = "y", .DrugCode = "I13YJ01", .Gender = "M", .Birthday = "19900101"}
+        Dim frm As New wjForm With {.CurrentUser = mUsrR, .LogAuto = 7, .CurrentRecord = rec}
+        Try
+            frm.Show()
+            Assert.Equal("900101-1234567", Text(frm, "txtJumin"))
+            Assert.Equal("2024-01-10", Text(frm, "txtSagoYmd"))
+            Assert.Equal("6", Text(frm, "txtSagoPeriod"))
+            Assert.Equal("2024-03-31", Text(frm, "txtJaboEnd"))
+            Assert.Equal("장기요양약", Text(frm, "txtJName"))
+            Assert.Equal(" > 김보호(부) / 010-1" & vbCrLf & " > 이보호 / 010-2" & vbCrLf, Text(frm, "Meboholist"))
+            Assert.Equal("doctor1|7.0000|진료실환자인적확인|열람|인적환자|M|19900101",
+                         Scalar("cs2002", "SELECT CONCAT_WS('|', lal_id, lal_logauto, lal_screen, lal_action, lal_suname, lal_gender, lal_birthday) FROM loginacclog WHERE lal_chart = 'I13W01'"))
+        Finally
+            frm.Close() : frm.Dispose()
+            Sql("cs2002", "DELETE FROM bh WHERE bh_chart = 'I13W01'")
+            Sql("cs2002", "DELETE FROM bohoja WHERE bo_chart = 'I13W01'")
+            Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = 'I13W01'")
+        End Try
+    End Sub
 End Class
