@@ -125,4 +125,22 @@ Public Class PopupTests
             Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = 'I13W01'")
         End Try
     End Sub
+    ' The screens' wait overlay (JinModule.DeleteLib, JrSet): the saving box shows the message over the middle of the
+    ' screen and goes away on Hide.
+    <Fact>
+    Public Sub WaitOverlayShowsTheMessageOverTheScreenUntilHidden()
+        Using host As New Form With {.ClientSize = New Size(800, 600)}
+            host.Controls.Add(New Panel With {.Dock = DockStyle.Fill})
+            host.Show()
+            Dim wait As New WaitControlLib(host)
+            wait.Show("삭제 중입니다.")
+            Dim box As AlertBox = host.Controls.OfType(Of AlertBox)().Single()
+            Assert.True(box.Visible)
+            Assert.Equal(0, host.Controls.GetChildIndex(box))
+            Assert.Equal("삭제 중입니다.", box.Controls(0).Text)
+            Assert.Equal(New Point((800 - box.Width) \ 2, (600 - box.Height) \ 2), box.Location)
+            wait.Hide()
+            Assert.False(box.Visible)
+        End Using
+    End Sub
 End Class
