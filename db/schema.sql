@@ -295,3 +295,12 @@ CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
 USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
+-- issue 13
+USE cs2002;
+CREATE TABLE IF NOT EXISTS inputtab (
+  it_seq INT NOT NULL DEFAULT 0, it_name VARCHAR(100) NOT NULL DEFAULT '', PRIMARY KEY (it_name)
+);
+CREATE TABLE IF NOT EXISTS inputhistory (
+  ih_chart VARCHAR(100) NOT NULL DEFAULT '', ih_ymd VARCHAR(100) NOT NULL DEFAULT '', ih_tab VARCHAR(100) NOT NULL DEFAULT '', ih_text TEXT,
+  ih_user VARCHAR(100) DEFAULT '', PRIMARY KEY (ih_chart, ih_ymd, ih_tab)
+);

@@ -22,7 +22,7 @@ Partial Class userInput
     '코드 편집기를 사용하여 수정하지 마십시오.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.InputTab = New cspControls.UserInputWithTab()
+        Me.InputTab = New pelnodexControls.UserInputWithTab()
         Me.SuspendLayout()
         '
         'InputTab
@@ -45,5 +45,5 @@ Partial Class userInput
 
     End Sub
 
-    Friend WithEvents InputTab As cspControls.UserInputWithTab
+    Friend WithEvents InputTab As pelnodexControls.UserInputWithTab
 End Class

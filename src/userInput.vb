@@ -1,4 +1,4 @@
-Imports cspControls
+Imports pelnodexControls
 Imports pelnodexModCommon
 Imports pelnodexVarSetup
 

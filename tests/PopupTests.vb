@@ -143,4 +143,31 @@ Public Class PopupTests
             Assert.False(box.Visible)
         End Using
     End Sub
+    ' Ctrl+Alt / 검안결과 → InputController.Show (as frmEMRJinchal_KeyDown calls it): the input panel lies over the
+    ' screen with the chart and date's history; 완료 saves it, hides the panel and hands the titled text back.
+    <Fact>
+    Public Sub InputPanelLoadsSavesAndHandsBackTheHistory()
+        Session()
+        Sql("cs2002", "DELETE FROM inputtab") : Sql("cs2002", "DELETE FROM inputhistory WHERE ih_chart = 'I13H01'")
+        Sql("cs2002", "INSERT INTO inputtab (it_seq, it_name) VALUES (1, '과거력'), (2, '가족력')")
+        Sql("cs2002", "INSERT INTO inputhistory (ih_chart, ih_ymd, ih_tab, ih_text) VALUES ('I13H01', '20240115', '과거력', '고혈압')")
+        Using host As New Form With {.ClientSize = New Size(900, 600)}
+            host.Show()
+            Dim handed As String = Nothing
+            Dim ctl As New InputController(host)
+            AddHandler ctl.HistoryToText, Sub(t) handed = t
+            ctl.Show(mUsrR, "I13H01", "20240115", 100, 50, 700, 300, True)
+            Dim panel As userInput = host.Controls.OfType(Of userInput)().Single()
+            Assert.True(panel.Visible)
+            Assert.Equal(New Rectangle(100, 50, 700, 300), panel.Bounds)
+            Dim pages = panel.Controls(0).Controls.OfType(Of TabControl)().Single().TabPages
+            Assert.Equal("고혈압", pages(0).Controls(0).Text)
+            pages(1).Controls(0).Text = "부: 당뇨"
+            panel.Controls(0).Controls.OfType(Of Panel)().Single().Controls.OfType(Of Button)().First(Function(b) b.Text = "완료").PerformClick()
+            Assert.False(panel.Visible)
+            Assert.Equal("[과거력] 고혈압" & vbCrLf & "[가족력] 부: 당뇨", handed)
+            Assert.Equal("부: 당뇨", Scalar("cs2002", "SELECT ih_text FROM inputhistory WHERE ih_chart = 'I13H01' AND ih_ymd = '20240115' AND ih_tab = '가족력'"))
+        End Using
+        Sql("cs2002", "DELETE FROM inputtab") : Sql("cs2002", "DELETE FROM inputhistory WHERE ih_chart = 'I13H01'")
+    End Sub
 End Class
