@@ -170,4 +170,22 @@ Public Class PopupTests
         End Using
         Sql("cs2002", "DELETE FROM inputtab") : Sql("cs2002", "DELETE FROM inputhistory WHERE ih_chart = 'I13H01'")
     End Sub
+    ' JinModule.FormsLib.ShowNonConfront → frmEMRNonConfront with its NonConfrontController: the visit's codes are
+    ' ticked, 확인 hands the new choice to OnSubmit (which keeps it on the visit) and closes the window.
+    <Fact>
+    Public Sub NonConfrontChoiceIsHandedBackForTheVisit()
+        Session()
+        Dim jr = Visit("I13N01")
+        jr.NonConfront = "A/D"
+        Dim frm As New frmEMRNonConfront
+        Dim controller = New NonConfrontController(frm, jr.NonConfront)
+        AddHandler controller.OnSubmit, Sub(result As String) jr.NonConfront = result
+        frm.Show()
+        Dim checks = frm.Controls(0).Controls.OfType(Of CheckBox)().ToList()
+        Assert.Equal({True, False, False, True, False}, checks.Select(Function(c) c.Checked).ToArray())
+        checks(0).Checked = False : checks(4).Checked = True
+        frm.Controls.OfType(Of Button)().Single().PerformClick()
+        Assert.Equal("D/E", jr.NonConfront)
+        Assert.True(frm.IsDisposed)
+    End Sub
 End Class
