@@ -11,7 +11,7 @@ Public Class MedinDataDialog
         Dim jys As New List(Of clsCalculateStructure.jyRecord)
         ' One call per month, keyed by the first six characters of Ymd, e.g. "20240315" gives
         ' "202403".
-        For Each mid In mids.GroupBy(Function(x) Left(x.Ymd, 6))
+        For Each mid As IGrouping(Of String, MedinDateModel) In mids.GroupBy(Function(x) Left(x.Ymd, 6))
             ' A month whose records fail to build is left out, and the other months are still
             ' shown.
             Try

@@ -188,4 +188,32 @@ Public Class PopupTests
         Assert.Equal("D/E", jr.NonConfront)
         Assert.True(frm.IsDisposed)
     End Sub
+    ' MedinDataDialog.Show for an outpatient visit: the earlier orders still being taken on the visit's date, newest
+    ' first, over the months; an inpatient visit shows nothing and closes the open list.
+    <Fact>
+    Public Sub MedicineStillTakenIsListedForOutpatients()
+        Session()
+        For Each m In {"202401", "202402"}
+            Sql("csjinryo1", "CREATE TABLE IF NOT EXISTS jy" & m & " LIKE cstemplate.jy")
+            Sql("csjinryo1", "DELETE FROM jy" & m & " WHERE jy_chart = 'I13M01'")
+        Next
+        Dim ins = "INSERT INTO {0} (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_yscode, jy_myung, jy_chongto) VALUES ('1','2','I13M01','00','01',@p0,@p1,@p2,@p3)"
+        Sql("csjinryo1", String.Format(ins, "jy202401"), "20240105", "Y1", "끝난약", 3)
+        Sql("csjinryo1", String.Format(ins, "jy202401"), "20240120", "Y2", "한달약", 30)
+        Sql("csjinryo1", String.Format(ins, "jy202402"), "20240205", "Y3", "일주약", 7)
+        Dim jr = Visit("I13M01")
+        jr.Ymd = "20240210"
+        Try
+            MedinDataDialog.Show(jr)
+            Dim frm = Application.OpenForms("FrmMedinDataDialog")
+            Dim grid = frm.Controls.OfType(Of DataGridView)().Single()
+            Assert.Equal({"2024-02-05 Y3 일주약", "2024-01-20 Y2 한달약"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value).ToArray())
+            jr.Weibgu = "1"
+            MedinDataDialog.Show(jr)
+            Assert.Null(Application.OpenForms("FrmMedinDataDialog"))
+        Finally
+            Application.OpenForms("FrmMedinDataDialog")?.Close()
+            Sql("csjinryo1", "DELETE FROM jy202401 WHERE jy_chart = 'I13M01'") : Sql("csjinryo1", "DELETE FROM jy202402 WHERE jy_chart = 'I13M01'")
+        End Try
+    End Sub
 End Class
