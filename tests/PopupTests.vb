@@ -216,4 +216,36 @@ Public Class PopupTests
             Sql("csjinryo1", "DELETE FROM jy202401 WHERE jy_chart = 'I13M01'") : Sql("csjinryo1", "DELETE FROM jy202402 WHERE jy_chart = 'I13M01'")
         End Try
     End Sub
+    ' frmEMRJinchal's LegacyFontContextSpecial over txt_Special: 글꼴 keeps the font for its kind through
+    ' LegacyFontManager (the next box of that kind opens with it, the other kind keeps its own), 저장 raises OnSave
+    ' with the kind.
+    <Fact>
+    Public Sub NoteFontIsKeptPerKindAndSaveNamesTheKind()
+        Dim settings = GetType(LegacyFontManager).Assembly.GetType("melriLin.My.MySettings")
+        Dim reset = Sub()
+                        Dim st = Activator.CreateInstance(settings, True)
+                        For Each p In {"TxtSpecialFont", "TxtSpecialFontSize", "TxtSjcFont", "TxtSjcFontSize"}
+                            settings.GetProperty(p).SetValue(st, "")
+                        Next
+                        settings.GetMethod("Save").Invoke(st, Nothing)
+                    End Sub
+        reset()
+        Try
+            Dim ctx As New LegacyFontContext With {.Name = "LegacyFontContextSpecial"}
+            ctx.RichTextBox = New RichTextBoxEx
+            Dim saved As New List(Of LegacyFontTextBoxType)
+            AddHandler ctx.OnSave, Sub(kind) saved.Add(kind)
+            ctx.GetType().GetMethod("ApplyFont", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctx, {New Font(FontFamily.GenericSansSerif, 14)})
+            Assert.Equal(14, ctx.RichTextBox.Font.Size)
+            Dim again As New LegacyFontContext With {.Name = "LegacyFontContextSpecial", .RichTextBox = New RichTextBoxEx}
+            Dim cc As New LegacyFontContext With {.Name = "LegacyFontContextCc", .RichTextBox = New RichTextBoxEx}
+            Assert.Equal(14, again.RichTextBox.Font.Size)
+            Assert.Equal(9, cc.RichTextBox.Font.Size)
+            AddHandler cc.OnSave, Sub(kind) saved.Add(kind)
+            ctx.Items(1).PerformClick() : cc.Items(1).PerformClick()
+            Assert.Equal({LegacyFontTextBoxType.Special, LegacyFontTextBoxType.Cc}, saved.ToArray())
+        Finally
+            reset()
+        End Try
+    End Sub
 End Class
