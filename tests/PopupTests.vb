@@ -5,8 +5,8 @@ Imports melriLin
 
 ' The popups the consultation screens open (issue 13), each made as its opener would make it.
 Public Class PopupTests
-    Private Shared Sub Handler(target As Object, name As String, Optional args As Object() = Nothing)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, If(args, {Nothing, EventArgs.Empty}))
+    Private Shared Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
     End Sub
 
     Private Shared Function Chk(f As Control, name As String) As CheckBox
