@@ -11,7 +11,7 @@ Public Class UserHistoryList
     Friend ReadOnly spr As New FpSpread With {.Dock = DockStyle.Fill}
 
     Public Sub New()
-        spr.Sheets.Add(New SheetView With {.OperationMode = OperationMode.ReadOnly})
+        spr.Sheets.Add(New SheetView With {.OperationMode = OperationMode.ReadOnly, .RowCount = 0, .ColumnCount = 0})
         Controls.Add(spr)
     End Sub
 
