@@ -295,3 +295,17 @@ CREATE TABLE IF NOT EXISTS infectlist LIKE cstemplate.infectlist;
 USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
+-- issue 7
+USE cs2002;
+-- The order codes the hotkey editor reads (ys western, hys Korean medicine) and the users' herbal (첩약) sets.
+CREATE TABLE IF NOT EXISTS ys (
+  ys_code VARCHAR(100) DEFAULT '', ys_kormyung VARCHAR(100) DEFAULT '', ys_gu VARCHAR(100) DEFAULT '', ys_yewe VARCHAR(100) DEFAULT '', ys_ilto DECIMAL(15,4) DEFAULT 1,
+  ys_haesu DECIMAL(15,4) DEFAULT 1, ys_chongto DECIMAL(15,4) DEFAULT 1, ys_yongbup VARCHAR(100) DEFAULT '', ys_jobang VARCHAR(100) DEFAULT '', ys_jungji VARCHAR(100) DEFAULT '', PRIMARY KEY (ys_code)
+);
+CREATE TABLE IF NOT EXISTS hys LIKE ys;
+CREATE TABLE IF NOT EXISTS hchoep (
+  hc_id VARCHAR(100) DEFAULT '', hc_code VARCHAR(100) DEFAULT '', hc_myung VARCHAR(100) DEFAULT '', PRIMARY KEY (hc_id, hc_code)
+);
+-- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
+ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);

@@ -1,4 +1,4 @@
-Imports cspControls
+Imports pelnodexControls
 Imports pelnodexModCommon
 Imports pelnodexModComSpread
 Imports FarPoint.Win.Spread
@@ -240,6 +240,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
             .Cells(row, .Columns("총투고정").Index).Value = jy.HotkeyChontoFix
             If Me.Hanbang Then
                 .Cells(row, .Columns("침술").Index).Value = jy.Chim
+                .Cells(row, .Columns("침술").Index).Tag = jy.Chim
                 .Cells(row, .Columns("혈1").Index).Tag = jy.Hyul1
                 .Cells(row, .Columns("혈2").Index).Tag = jy.Hyul2
                 .Cells(row, .Columns("혈3").Index).Tag = jy.Hyul3
@@ -265,17 +266,17 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         CellX(ChoepSheet, row, "Type").Value = "첩약"
     End Sub
 
-    Private Sub HChoepDataViewer1_Selected(sender As Object, e As HChopDataSelectedEventArgs)
+    Private Sub HChoepDataViewer1_Selected(sender As Object, e As HChopDataSelectedEventArgs) Handles HChoepDataViewer1.Selected
 
         ChoepSheet.RowCount += 1
         InputHCheop(NextRow, e.Cd.chCode, e.Cd.Myung)
     End Sub
 
-    Private Sub 경혈선택입력ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 경혈선택입력ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 처방경혈선택추가.Click
         InputHyul(0)
     End Sub
 
-    Private Sub 경혈선택입력혈2부터ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 경혈선택입력혈2부터ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 처방경혈선택추가2.Click
         Dim StartIndex As Integer = GetHyulIndex()
         InputHyul(StartIndex)
 
@@ -325,7 +326,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
             Return rslt
         End With
     End Function
-    Private Sub 준용명칭등록ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 준용명칭등록ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 준용명칭등록ToolStripMenuItem.Click
         With spr약수가.Sheets(0)
             Dim JunyongMyung As String = Trim(.Cells(.ActiveRowIndex, .Columns("준용산술").Index).Value)
             Dim fr As New ComPublic.frmJunYongName
@@ -344,7 +345,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         End With
     End Sub
 
-    Private Sub 투석실입력_Click(sender As Object, e As EventArgs)
+    Private Sub 투석실입력_Click(sender As Object, e As EventArgs) Handles 투석실입력.Click
         With spr약수가.Sheets(0)
             .Cells(.ActiveRowIndex, .Columns("jGubun").Index).Value = "di"
             .Cells(.ActiveRowIndex, .Columns("예").Index).BackColor =
@@ -352,7 +353,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         End With
     End Sub
 
-    Private Sub 투석실입력취소_Click(sender As Object, e As EventArgs)
+    Private Sub 투석실입력취소_Click(sender As Object, e As EventArgs) Handles 투석실입력취소.Click
         With spr약수가.Sheets(0)
             Dim BackColor As Color = .Cells(.ActiveRowIndex, .Columns("jGubun").Index).BackColor
             ' The back color of 예 is restored by copying the jGubun cell's color, which the
@@ -391,7 +392,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
         End If
     End Sub
 
-    Private Sub chkChongtoFix_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkChongtoFix_CheckedChanged(sender As Object, e As EventArgs) Handles chkChongtoFix.CheckedChanged
         ' This guard stops the saved flag, set during load, from rewriting the rows.
         If Not FormLoadChk Then Return
 

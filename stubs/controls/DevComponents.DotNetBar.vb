@@ -243,6 +243,7 @@ Namespace DevComponents.DotNetBar
     Public Class ColorPickerButton
         Inherits ButtonX
         Public Property SelectedColorImageRectangle As Rectangle
+        Public Property SelectedColor As Color
     End Class
 
     ' The items a button, strip or tab control holds; the owner repaints when they change.

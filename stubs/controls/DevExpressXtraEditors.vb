@@ -32,6 +32,11 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraForm
         Inherits Form
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel
+        Public ReadOnly Property IconOptions As New FormIconOptions
+        Public Class FormIconOptions
+            Public Property Icon As Icon
+        End Class
     End Class
 
     Public Class BaseButton
