@@ -180,7 +180,7 @@ Public Class frmHotKey_Bring
                     ' Only the first "hot_id" in the column list is replaced by the current user's
                     ' quoted ID, so the copied rows land under this user. This holds only while
                     ' hot_id comes before any other column whose name contains "hot_id".
-                    SQL &= $" REPLACE INTO hotkey({columns}) SELECT {Replace(columns, "hot_id", "'" + SqlText(ID) + "'", 1, 1)} FROM hotkey {deleteSql.Invoke(SelectID, tabStr, "")}; "            'hotkey 테이블 데이터 Insert
+                    SQL &= $" REPLACE INTO hotkey({columns}) SELECT {Replace(columns, "hot_id", "'" + SqlText(ID) + "'", 1, 1)} FROM hotkey {deleteSql.Invoke(SelectID, tabStr, "")} AND hot_button = ''; "            'hotkey 테이블 데이터 Insert
                     SQL &= $" REPLACE INTO hotkey({columns}) SELECT {Replace(columns, "hot_id", "'" + SqlText(ID) + "'", 1, 1)} FROM hotkey {deleteSql.Invoke(SelectID, tabStr, buttonStr)}; "            'hotkey 테이블 데이터 Insert
 
                     SQL &= $" REPLACE INTO hotkeylist({listcolumns})  SELECT {Replace(listcolumns, "hotl_id", "'" + SqlText(ID) + "'", 1, 1)} FROM hotkeylist {deleteListSql.Invoke(SelectID, tabStr, buttonStr)}; "       'hotkeylist 테이블 데이터 Insert
@@ -262,7 +262,7 @@ Public Class frmHotKey_Bring
                     Dim insertStr As String = Replace(Replace(columns, "hot_id", "'" + SqlText(ID) + "'", 1, 1), "hot_tab", "'" + SqlText(tab) + "'", 1, 1)
                     Dim listInsertStr As String = Replace(Replace(listcolumns, "hotl_id", "'" + SqlText(ID) + "'", 1, 1), "hotl_tab", "'" + SqlText(tab) + "'", 1, 1)
 
-                    SQL = $" REPLACE INTO hotkey({columns}) SELECT {insertStr} FROM hotkey WHERE hot_id = '{SqlText(SelectID)}' AND hot_tab = '{SqlText(tabStr)}' AND hot_button = '{SqlText(buttonStr)}'; "
+                    SQL = $" REPLACE INTO hotkey({columns}) SELECT {insertStr} FROM hotkey WHERE hot_id = '{SqlText(SelectID)}' AND hot_tab = '{SqlText(tabStr)}' AND hot_button = '{SqlText(buttonStr)}' AND hot_hanbang = '{hanbang}'; "
                     SQL &= $" REPLACE INTO  hotkeylist({listcolumns}) SELECT {listInsertStr} FROM hotkeylist {deleteListSql.Invoke(SelectID, tabStr, buttonStr)};" 'hotkeylist 테이블 데이터 Insert
 
 

@@ -39,13 +39,13 @@ Public Class frmHotkeyList
     Private Sub Hotkeylist1_CellDoubleClicked(hotKeyR As clsHotKey.HotkeyListRecord) Handles Hotkeylist1.CellDoubleClicked
         Dim data = {hotKeyR}
 
-        ' A double-click sends one record without closing the form; the other argument is Nothing,
+        ' A double-click sends one record without closing the form; the other argument is empty,
         ' and other Gubun values are ignored.
         Select Case hotKeyR.Gubun
             Case "약수가", "첩약"
-                DlgSend.DynamicInvoke(data, Nothing)
+                DlgSend.DynamicInvoke(data, New clsHotKey.HotkeyListRecord() {})
             Case "상병"
-                DlgSend.DynamicInvoke(Nothing, data)
+                DlgSend.DynamicInvoke(New clsHotKey.HotkeyListRecord() {}, data)
         End Select
     End Sub
 

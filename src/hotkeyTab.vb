@@ -130,7 +130,7 @@ Public Class hotkeyTab
 
     End Sub
     Private Sub Event_MouseUp(sender As Object, e As MouseEventArgs)
-        If SubForm Then Exit Sub
+        If SubForm Then NoCount = False : Exit Sub
         ' Click comes before MouseUp for the same press. A failed lookup in Click sets NoCount, so
         ' this handler skips its lookup and does not show the message twice. The flag stays set
         ' until the next Click or MouseUp clears it.

@@ -13,7 +13,8 @@ Namespace pelnodexModCommon
                 Public Gubun As String = "", Tab As String = "", Button As String = "", Code As String = "", Myung As String = "", EngMyung As String = ""
                 Public Gu As String = "", weCode As String = "", ilto As String = "", Haesu As String = "", Chongto As String = "", Yongbup As String = ""
                 Public Chamgo As String = "", Hanbang As String = "", Chim As String = "", Hyul1 As String = "", Hyul2 As String = "", Hyul3 As String = ""
-                Public oneDose As String = "", interval As String = "", maxHaesu As String = "", Junyong As String = "", Jgubun As String = ""
+                Public oneDose As String = "", interval As String = "", Junyong As String = "", Jgubun As String = ""
+                Public maxHaesu As Double
             End Class
 
             Private Shared Function Col(dr As DataRow, name As String) As String
@@ -29,7 +30,8 @@ Namespace pelnodexModCommon
             Public Shared Function HotkeyList_Read(dr As DataRow) As HotkeyListRecord
                 Dim r As New HotkeyListRecord
                 For Each f In GetType(HotkeyListRecord).GetFields()
-                    f.SetValue(r, Col(dr, "hotl_" & f.Name.ToLower()))
+                    Dim v As String = Col(dr, "hotl_" & f.Name.ToLower())
+                    f.SetValue(r, If(f.FieldType Is GetType(Double), CObj(Val(v)), v))
                 Next
                 Return r
             End Function
