@@ -133,7 +133,7 @@ Partial Public Class frmHotKey
                     .Hyul1 = rec.Hyul1, .Hyul2 = rec.Hyul2, .Hyul3 = rec.Hyul3, .JunyongMyung = rec.Junyong, .JGubun = rec.Jgubun, .HotkeyChontoFix = dr("hotl_chongtofix") & ""})
                 CellX(ChoepSheet, ysRow, "1회용량").Value = rec.oneDose
                 CellX(ChoepSheet, ysRow, "최소투여간격").Value = rec.interval
-                CellX(ChoepSheet, ysRow, "1일최대사용량").Value = Val(rec.maxHaesu)
+                If rec.maxHaesu > 0 Then CellX(ChoepSheet, ysRow, "1일최대사용량").Value = rec.maxHaesu
                 CellX(ChoepSheet, ysRow, "Type").Value = rec.Gubun
                 If rec.Gu = "M" Then ChoepSheet.Cells(ysRow, 0, ysRow, ChoepSheet.ColumnCount - 1).BackColor = Color.FromArgb(255, 224, 192)
                 If rec.Jgubun = "di" Then CellX(ChoepSheet, ysRow, "예").BackColor = ClickColor.ToosukOrder

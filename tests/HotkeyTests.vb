@@ -455,6 +455,21 @@ Public Class HotkeyTests
             Assert.Equal({"T", "T", "T", "U"}, {0, 1, 2, 3}.Select(Function(r) CStr(Cell(sv, r, "Tab"))).ToArray())
             Assert.Equal({"B1", "B2", "B3", "C"}, {0, 1, 2, 3}.Select(Function(r) CStr(Cell(sv, r, "Button"))).ToArray())
             Assert.Equal("cold7", Cell(sv, 0, "예"))
+            CType(Mem(f, "btnTop_출력"), Button).PerformClick()
+            Assert.Contains("원본의사(hk7src)", sv.PrintInfo.Header)
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "hk7list.xls")
+            IO.File.Delete(file)
+            Picking(Sub(fm)
+                        Dim q As New Queue(Of Control)({fm}), all As New List(Of Control)
+                        While q.Count > 0
+                            Dim c = q.Dequeue()
+                            all.Add(c)
+                            For Each k As Control In c.Controls : q.Enqueue(k) : Next
+                        End While
+                        all.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".xls") AndAlso c.Text.Contains("hk7src")).Text = file
+                        all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                    End Sub, Sub() CType(Mem(f, "btnTop_엑셀"), Button).PerformClick())
+            Assert.Contains("해열제7", IO.File.ReadAllText(file))
         Finally
             f.Close()
         End Try
