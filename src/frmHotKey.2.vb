@@ -181,6 +181,7 @@ ORDER BY skn_ymd DESC, skn_ilyun ASC ", MySqlHelper.EscapeString(Replace(Code, "
 
     Private Sub btnTop_출력_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         Dim fr As New frmHotKey_Print(CurrentUser.ID, Hanbang)
+        If fr.IsDisposed Then Return
         fr.Show()
     End Sub
 

@@ -444,9 +444,16 @@ Public Class HotkeyTests
     End Sub
 
     <Fact>
-    Public Sub PrintListGroupsAUsersItemsByButton()
+    Public Sub PrintListGroupsAUsersItemsByButton_SavesToExcel_NoListOpensNothing()
+        Dim ed = Editor(True)
+        Try
+            CType(Mem(ed, "btnPrint"), Button).PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of frmHotKey_Print)())
+        Finally
+            ed.Close()
+        End Try
+
         SeedImport()
-        Session()
         Dim f As New frmHotKey_Print(SRC, False)
         f.Show()
         Try
@@ -523,7 +530,7 @@ Public Class HotkeyTests
     End Sub
 
     <Fact>
-    Public Sub PickerWindowListsAButtonAllChecked_InputSendsThem()
+    Public Sub PickerWindowListsAButtonAllChecked_InputSendsThem_LayoutIsSavedAndCleared()
         SeedButton(U, "탭", "빈것")
         SeedButton(U, "탭", "감기")
         SeedItem(U, "탭", "감기", "상병", 1, "K7A01", "감기7")
@@ -546,8 +553,19 @@ Public Class HotkeyTests
             Assert.Equal(1, list.Get_skList().Count)
             CType(Mem(f, "btnTop_입력"), Button).PerformClick()
             Assert.Equal("1|1", sent.Single())
+
+            f.Bounds = New Rectangle(31, 42, 700, 500)
+            Run(f, "lnkDispSave_LinkClicked", Nothing, Nothing)
         Finally
             f.Close()
         End Try
+        Dim again As New frmHotkeyList2(New userRecord With {.ID = U}, False, Nothing)
+        Run(again, "DisplaySettingLoad")
+        Assert.Equal(New Rectangle(31, 42, 700, 500), again.Bounds)
+        Run(again, "lnkDispClear_LinkClicked", Nothing, Nothing)
+        Dim cleared As New frmHotkeyList2(New userRecord With {.ID = U}, False, Nothing)
+        Run(cleared, "DisplaySettingLoad")
+        Assert.NotEqual(New Point(31, 42), cleared.Location)
+        again.Dispose() : cleared.Dispose()
     End Sub
 End Class
