@@ -193,7 +193,7 @@ hotl_onedose, hotl_interval, hotl_maxhaesu, hotl_junyong, hotl_jgubun, hotl_chon
         End If
 
         hkData.ChangeTab(rcd.Tab, rcd.Button, newTab)
-        ListLoad_Hotkey2()
+        SelClear()
         SebuClear()
     End Sub
 

@@ -178,6 +178,9 @@ Public Class HotkeyTests
             Assert.Equal("첩약", Cell(YsSheet(f), 1, "Type"))
             Assert.True(YsSheet(f).Rows(1).Locked)
             Assert.True(CType(Mem(f, "chkChongtoFix"), CheckBox).Checked)
+            Assert.True(YsSheet(f).Columns(YsSheet(f).Columns("혈1").Index).Visible)
+            Assert.False(YsSheet(f).Columns(YsSheet(f).Columns("1회용량").Index).Visible)
+            Assert.True(CType(Mem(f, "tabi첩약"), DevComponents.DotNetBar.TabItem).Visible)
         Finally
             f.Close()
         End Try
@@ -229,6 +232,7 @@ Public Class HotkeyTests
             Assert.Equal("M", Cell(YsSheet(f), 1, "G"))
             Assert.Equal(1, YsSheet(f).GetLastNonEmptyRow(NonEmptyItemFlag.Data))
             Assert.Equal("cold7", Cell(SkSheet(f), 0, "영문명칭"))
+            Assert.False(CType(Mem(f, "tabi첩약"), DevComponents.DotNetBar.TabItem).Visible)
         Finally
             f.Close()
         End Try
@@ -267,6 +271,8 @@ Public Class HotkeyTests
         SeedButton(U, "나", "두통")
         Dim f = Editor(False)
         Try
+            ClickHotkey(f, "pnl1", "가")
+            ClickHotkey(f, "pnl2", "감기")
             Dim menu As ContextMenuStrip = Mem(f, "TagMenu")
             menu.Tag = clsHotKey.GetHotkeyList(U, "0", "가").First(Function(h) h.Button = "감기")
             Picking(Sub(fm)
@@ -276,6 +282,7 @@ Public Class HotkeyTests
                     End Sub, Sub() Run(f, "탭이동_Click", Nothing, EventArgs.Empty))
             Assert.Equal(1, Cnt("SELECT COUNT(*) FROM hotkey WHERE hot_id = @p0 AND hot_tab = '나' AND hot_button = '감기'", U))
             Assert.Equal(1, Cnt("SELECT COUNT(*) FROM hotkeylist WHERE hotl_id = @p0 AND hotl_tab = '나' AND hotl_button = '감기'", U))
+            Assert.Contains("버튼을 먼저", Answering(DialogResult.OK, Sub() CType(Mem(f, "btnSave"), Button).PerformClick()).Single())
 
             menu.Tag = New clsHotKey.HotkeyRecord With {.Tab = "나"}
             Answering(DialogResult.Yes, Sub() Run(f, "삭제_Click", Nothing, EventArgs.Empty))

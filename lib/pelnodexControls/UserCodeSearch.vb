@@ -27,14 +27,6 @@ Namespace pelnodexControls
             Me.Ymd = ymd : Me.Hanbang = hanbang
             grid.DataSource = My_SELECT(myCon, ListSql(), WSREC.DBDir, New MySqlParameter("@t", "%" & Trim(txtSearch.Text) & "%"), New MySqlParameter("@d", ymd))
         End Sub
-        Public Property SearchText As String
-            Get
-                Return txtSearch.Text
-            End Get
-            Set(value As String)
-                txtSearch.Text = value
-            End Set
-        End Property
     End Class
 
     Public Class UserYsSearch
