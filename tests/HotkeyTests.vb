@@ -191,7 +191,6 @@ Public Class HotkeyTests
         Dim f = Editor(False)
         Try
             Dim sk = SkSheet(f), ys = YsSheet(f)
-            ys.RowCount = 10
             For Each t In {(sk, "spr상병", "K7A01", 0), (sk, "spr상병", "NOPE7", 1), (ys, "spr약수가", "HK7Y1", 0), (ys, "spr약수가", "NOPE7", 1)}
                 t.Item1.Cells(t.Item4, t.Item1.Columns("코드").Index).Value = t.Item3
                 t.Item1.SetActiveCell(t.Item4, t.Item1.Columns("코드").Index)

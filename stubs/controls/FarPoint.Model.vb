@@ -620,13 +620,14 @@ Namespace FarPoint.Win.Spread
             Reset()
         End Sub
 
-        ' Back to an empty sheet, as a designer expects before it sets everything.
+        ' Back to an empty sheet, as a designer expects before it sets everything; it has FarPoint's default 500 rows,
+        ' which a designer leaves unwritten.
         Public Sub Reset()
             Rows.List.Clear() : Columns.List.Clear() : Spans.Clear() : Selections.Clear()
             For Each h In {ColumnHeader, ColumnFooter, FilterBar}
                 For Each r In h.Rows.List : r.Cells.Clear() : Next
             Next
-            RowCount = 0 : ColumnCount = 0
+            RowCount = 500 : ColumnCount = 0
             _ar = -1 : _ac = -1
             Touch()
         End Sub
