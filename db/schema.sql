@@ -365,3 +365,41 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sC
+USE cs2002;
+-- The nursing and record panels the consultation screens embed (ComPublic.frmDoctorRecords, frmNurseRecords2, frmTreatment,
+-- frmPTresult, frmFoods, frmSymptom, frmPsyList, frmInsulinData, frmTsProg); frmVital, frmIOSheet and frmTPR use vs.
+ALTER TABLE progressnote ADD COLUMN IF NOT EXISTS prog_gubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS prog_memo TEXT, ADD COLUMN IF NOT EXISTS prog_user VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS prog_indate VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS prog_update VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS prog_dc VARCHAR(100) DEFAULT '';
+CREATE TABLE IF NOT EXISTS nurserecord (
+  nr_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, nr_chart VARCHAR(100) DEFAULT '', nr_ymd VARCHAR(100) DEFAULT '', nr_time VARCHAR(100) DEFAULT '', nr_weibgu VARCHAR(100) DEFAULT '',
+  nr_memo TEXT, nr_user VARCHAR(100) DEFAULT '', nr_indate VARCHAR(100) DEFAULT '', nr_dc VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS ptresult (
+  pr_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, pr_saup VARCHAR(100) DEFAULT '', pr_chart VARCHAR(100) DEFAULT '', pr_ymd VARCHAR(100) DEFAULT '', pr_memo TEXT,
+  pr_user VARCHAR(100) DEFAULT '', pr_indate VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS foods (
+  fd_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, fd_saup VARCHAR(100) DEFAULT '', fd_chart VARCHAR(100) DEFAULT '', fd_ymd VARCHAR(100) DEFAULT '', fd_kind VARCHAR(100) DEFAULT '',
+  fd_memo TEXT, fd_user VARCHAR(100) DEFAULT '', fd_indate VARCHAR(100) DEFAULT '', fd_dc VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS symptom (
+  sy_code VARCHAR(100) NOT NULL DEFAULT '', sy_myung VARCHAR(200) DEFAULT '', sy_seq INT DEFAULT 0, PRIMARY KEY (sy_code)
+);
+CREATE TABLE IF NOT EXISTS psylist (
+  ps_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, ps_saup VARCHAR(100) DEFAULT '', ps_chart VARCHAR(100) DEFAULT '', ps_ymd VARCHAR(100) DEFAULT '', ps_kind VARCHAR(100) DEFAULT '',
+  ps_memo TEXT, ps_user VARCHAR(100) DEFAULT '', ps_indate VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS insulin (
+  ins_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, ins_saup VARCHAR(100) DEFAULT '', ins_chart VARCHAR(100) DEFAULT '', ins_ibymd VARCHAR(100) DEFAULT '', ins_ymd VARCHAR(100) DEFAULT '',
+  ins_eymd VARCHAR(100) DEFAULT '', ins_gubun VARCHAR(100) DEFAULT '', ins_dup DECIMAL(15,4) DEFAULT 0, ins_code VARCHAR(100) DEFAULT '', ins_myung VARCHAR(100) DEFAULT '',
+  ins_ilto DECIMAL(15,4) DEFAULT 0, ins_haesu DECIMAL(15,4) DEFAULT 0, ins_chongto DECIMAL(15,4) DEFAULT 0, ins_yongbup VARCHAR(100) DEFAULT '', ins_username VARCHAR(100) DEFAULT '',
+  ins_dc VARCHAR(100) DEFAULT '', ins_indate VARCHAR(100) DEFAULT '', ins_dcdate VARCHAR(100) DEFAULT '', ins_dcuser VARCHAR(100) DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS tsprogress (
+  tp_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, tp_saup VARCHAR(100) DEFAULT '', tp_gubun VARCHAR(100) DEFAULT '', tp_chart VARCHAR(100) DEFAULT '', tp_ymd VARCHAR(100) DEFAULT '',
+  tp_memo TEXT, tp_user VARCHAR(100) DEFAULT '', tp_indate VARCHAR(100) DEFAULT '', tp_update VARCHAR(100) DEFAULT ''
+);
+-- Who carried out an order and when (the 간호및처치 panel's 실시).
+ALTER TABLE cstemplate.jy ADD COLUMN IF NOT EXISTS jy_actuser VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_actdate VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjy ADD COLUMN IF NOT EXISTS jy_actuser VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_actdate VARCHAR(100) DEFAULT '';
