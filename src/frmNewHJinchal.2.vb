@@ -10,7 +10,6 @@ Partial Public Class frmNewHJinchal
 
     Public WithEvents txt_tdbTime As DevExpress.XtraEditors.TextEdit
 
-    Public Property frmPTresult As ComPublic.frmPTresult
     Public Property frmsprSunap As ComPublic.frmsprSunap
     Public Property frmJinryoImage As ComPublic.frmJinryoImage
     Public Property frmChamgo As ComPublic.frmConsultation
