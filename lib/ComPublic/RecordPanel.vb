@@ -32,6 +32,7 @@ Namespace ComPublic
                 .ColumnCount = dt.Columns.Count - 1
                 For c As Integer = 1 To dt.Columns.Count - 1
                     .Columns(c - 1).Label = dt.Columns(c).ColumnName
+                    .Columns(c - 1).Width = If(dt.Rows.Cast(Of DataRow)().Any(Function(x) (x(c) & "").Length > 12), 300, 70)
                 Next
                 Dim r0 As Integer = .RowCount
                 .RowCount = r0 + dt.Rows.Count
