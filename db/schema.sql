@@ -365,3 +365,12 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sD
+-- The visit fields Methods.JRStructRead reads back, the patient's own doctor (Methods.WjRead), and the consultation
+-- screens' settings panel (JinchalSetting: one value per user, screen and key).
+ALTER TABLE cstemplate.jr ADD COLUMN IF NOT EXISTS jr_chojae VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_time VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jr_yewe VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_bohungubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_examindex VARCHAR(100) DEFAULT '';
+ALTER TABLE cs2002.wj ADD COLUMN IF NOT EXISTS wj_jinchal VARCHAR(100) DEFAULT '';
+USE cs2002;
+CREATE TABLE IF NOT EXISTS jinchalsetting (jst_id VARCHAR(100) NOT NULL DEFAULT '', jst_pgname VARCHAR(100) NOT NULL DEFAULT '', jst_key VARCHAR(100) NOT NULL DEFAULT '',
+  jst_value VARCHAR(100) DEFAULT '', PRIMARY KEY (jst_id, jst_pgname, jst_key));

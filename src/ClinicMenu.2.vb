@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 Imports cspControls
-Imports cspModels
+Imports pelnodexModels
 Imports pelnodexModCommon
 Imports cspRefInterface
 
