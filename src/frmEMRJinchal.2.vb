@@ -253,7 +253,7 @@ Partial Public Class frmEMRJinchal
     ''' <summary>
     ''' Items are "gyobu:days"; e.g. "3:7" with sGyobu 3 returns 7. Returns 0 when no item matches.
     ''' </summary>
-    Public Function CherbangIlsu(ByVal sGyobu As Integer) As Integer
+    Public Function CherbangIlsu(ByVal sGyobu As Integer) As Integer Implements IPublicMainJin.CherbangIlsu
         Dim ii As Integer
         Dim Temp() As String
         Dim IsuTemp0 As String
@@ -283,7 +283,7 @@ Partial Public Class frmEMRJinchal
         CherbangIlsu = iynsu
     End Function
 
-    Public Function medDuplicate(ByVal wJr As clsCalculateStructure.jrRecord, ByVal tJy() As clsCalculateStructure.jyRecord, ByVal Ymd As String) As Boolean
+    Public Function medDuplicate(ByVal wJr As clsCalculateStructure.jrRecord, ByVal tJy() As clsCalculateStructure.jyRecord, ByVal Ymd As String) As Boolean Implements IPublicMainJin.medDuplicate
         Dim ii As Integer
         Dim MsgString As String
         Dim iChk As Boolean

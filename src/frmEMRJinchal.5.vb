@@ -340,7 +340,7 @@ Partial Public Class frmEMRJinchal
 
     End Sub
 
-    Public Sub Read_CalDB()
+    Public Sub Read_CalDB() Implements IPublicMainJin.Read_CalDB
         '오늘진료환자 링크시 호출
         Dim sChart As String
         Dim sYuhyung As String

@@ -200,7 +200,7 @@ Partial Public Class frmNewHJinchal
     ''' <summary>
     ''' 진료실 진료계산
     ''' </summary>
-    Public Sub Read_JinryoGaesan(Optional SdCheck As Boolean = False)
+    Public Sub Read_JinryoGaesan(Optional SdCheck As Boolean = False, Optional preCheckStart As Boolean = False, Optional ByRef preCheckMessage As String = "") Implements IPublicMain.Read_JinryoGaesan
         ' Skipped for Weibgu "1" unless Setup110 is "Y", the same setting that shows pnl_Sunap
         ' for inpatients in Main_Display.
         If WSREC.Setup110 <> "Y" And Weibgu = "1" Then Exit Sub

@@ -297,7 +297,7 @@ Partial Public Class frmNewJinchal
         tabMoving.Hide_Tab()
     End Sub
 
-    Public Sub ChojaeSetting()
+    Public Sub ChojaeSetting() Implements IPublicMain.ChojaeSetting
         Dim mYmd As String = Format(Schedule, "yyyyMMdd")
 
         With com_Chojae

@@ -21,7 +21,7 @@ Partial Public Class frmNewJinchal
     ''' Returns "" when the visit can be opened, or a status message when it cannot. The checks run
     ''' in order and the first blocking one ends the call before any record is read.
     ''' </summary>
-    Public Function JinryoRead(ByVal Saup As String, ByVal Weibgu As String, ByVal Chart As String, ByVal Ibymd As String, ByVal Yuhyung As String, ByVal Jinchal As String, ByVal Ymd As String, Optional ByVal Chojae As String = "", Optional ByVal Gongsang As String = "", Optional ByVal jTime As String = "", Optional ByVal Yewe As String = "", Optional ByVal Chymd As String = "", Optional ByVal nDuty As String = "", Optional ByVal examIndex As String = "", Optional ByVal ykAuto As Double = 0, Optional ByVal jdER As String = "", Optional ByVal bohunGubun As String = "00", Optional ByVal itauto As Double = 0, Optional ByVal chauto As Double = 0) As String
+    Public Function JinryoRead(ByVal Saup As String, ByVal Weibgu As String, ByVal Chart As String, ByVal Ibymd As String, ByVal Yuhyung As String, ByVal Jinchal As String, ByVal Ymd As String, Optional ByVal Chojae As String = "", Optional ByVal Gongsang As String = "", Optional ByVal jTime As String = "", Optional ByVal Yewe As String = "", Optional ByVal Chymd As String = "", Optional ByVal nDuty As String = "", Optional ByVal examIndex As String = "", Optional ByVal ykAuto As Double = 0, Optional ByVal jdER As String = "", Optional ByVal bohunGubun As String = "00", Optional ByVal itauto As Double = 0, Optional ByVal chauto As Double = 0, Optional ByVal seekTrue As Boolean = False) As String Implements IPublicMain.jinryoRead
         Dim checkMsg As String
         Dim msgKind As String
         Dim resultMsg As String
