@@ -104,7 +104,7 @@ Public Module Methods
         Return k
     End Function
 
-    ' A care-supply (의료급여) patient without a valid approval gets a warning; "" when nothing to say.
+    ' The care-supply record of the visit (의료급여 types 02/03 mark it); "" as no further message is kept here.
     Public Function Message4Check(ByRef careR As careSupplyRecord, wj As wjtRecord, yuhyung As String, weibgu As String, ymd As String, saup As String, chart As String, jinchal As String) As String
         careR.Initialize()
         If Trim(yuhyung) = "02" Or Trim(yuhyung) = "03" Then careR.Gubun = Trim(yuhyung)
@@ -171,22 +171,30 @@ Public Module Methods
         If dt.Rows.Count > 0 Then jn.Gongsang = jr.Gongsang : jn.Jongbl = jr.Jongbl
     End Sub
 
-    ' The visit's notes (jc<yyyyMM>): the records, and the symptom (chgubun 1) and preparation (chgubun 2) texts into their boxes.
+    ' The visit's notes (jc<yyyyMM>): the records; the reference notes (chgubun 1) into frmChamgo's grid, the
+    ' preparation (2) and symptom (3) texts into their boxes.
     Public Sub JcStructRead(ByRef jc() As jcRecord, jr As jrRecord, dbName As String, table As String, frmChamgo As Object, frmPrescription As Object, txtJoje As Object, txtJungsang As Object, isSelfLoaded As Boolean)
         Dim db As String = dbName & jr.Saup
         ReDim jc(0)
         If txtJoje IsNot Nothing Then txtJoje.Text = ""
         If txtJungsang IsNot Nothing Then txtJungsang.Text = ""
+        If frmChamgo IsNot Nothing Then frmChamgo.sprCham1.Sheets(0).RowCount = 0
         If Not modCommon.TableExist(myCon, "jc", db, table) Then Return
-        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jc_saup = @s AND jc_chart = @c AND jc_ymd = @y AND jc_jinchal = @j AND jc_dc <> 'Y' ORDER BY jc_dup",
-                                   MP("@s", jr.Saup), MP("@c", jr.Chart), MP("@y", jr.Ymd), MP("@j", jr.Jinchal))
+        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jc_saup = @s AND jc_weibgu = @w AND jc_chart = @c AND jc_yuhyung = @u AND jc_ymd = @y AND jc_jinchal = @j AND jc_dc <> 'Y' ORDER BY jc_dup",
+                                   MP("@s", jr.Saup), MP("@w", jr.Weibgu), MP("@c", jr.Chart), MP("@u", jr.Yuhyung), MP("@y", jr.Ymd), MP("@j", jr.Jinchal))
         ReDim jc(dt.Rows.Count)
         For i As Integer = 1 To dt.Rows.Count
             Dim r As DataRow = dt.Rows(i - 1)
             jc(i).Saup = r("jc_saup") & "" : jc(i).Chart = r("jc_chart") & ""
             Select Case Trim(r("jc_chgubun") & "")
-                Case "1" : If txtJungsang IsNot Nothing Then txtJungsang.Text &= r("jc_chamgo") & ""
+                Case "1"
+                    If frmChamgo Is Nothing Then Continue For
+                    Dim sh As Object = frmChamgo.sprCham1.Sheets(0), n As Integer = sh.RowCount
+                    sh.RowCount = n + 1
+                    sh.Cells(n, 0).Value = r("jc_spcode") & "" : sh.Cells(n, 1).Value = "" : sh.Cells(n, 2).Value = Val(r("jc_jydup") & "")
+                    sh.Cells(n, 3).Value = r("jc_chamgo") & "" : sh.Cells(n, 4).Value = r("jc_spgubun") & ""
                 Case "2" : If txtJoje IsNot Nothing Then txtJoje.Text &= r("jc_chamgo") & ""
+                Case "3" : If txtJungsang IsNot Nothing Then txtJungsang.Text &= r("jc_chamgo") & ""
             End Select
         Next
     End Sub
