@@ -403,3 +403,12 @@ CREATE TABLE IF NOT EXISTS tsprogress (
 -- Who carried out an order and when (the 간호및처치 panel's 실시).
 ALTER TABLE cstemplate.jy ADD COLUMN IF NOT EXISTS jy_actuser VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_actdate VARCHAR(100) DEFAULT '';
 ALTER TABLE cstemplate.cjy ADD COLUMN IF NOT EXISTS jy_actuser VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_actdate VARCHAR(100) DEFAULT '';
+-- sD
+-- The visit fields Methods.JRStructRead reads back, the patient's own doctor (Methods.WjRead), and the consultation
+-- screens' settings panel (JinchalSetting: one value per user, screen and key).
+ALTER TABLE cstemplate.jr ADD COLUMN IF NOT EXISTS jr_chojae VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_time VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jr_yewe VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_bohungubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_examindex VARCHAR(100) DEFAULT '';
+ALTER TABLE cs2002.wj ADD COLUMN IF NOT EXISTS wj_jinchal VARCHAR(100) DEFAULT '';
+USE cs2002;
+CREATE TABLE IF NOT EXISTS jinchalsetting (jst_id VARCHAR(100) NOT NULL DEFAULT '', jst_pgname VARCHAR(100) NOT NULL DEFAULT '', jst_key VARCHAR(100) NOT NULL DEFAULT '',
+  jst_value VARCHAR(100) DEFAULT '', PRIMARY KEY (jst_id, jst_pgname, jst_key));
