@@ -365,3 +365,24 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sA
+-- The order sub-form (ComPublic.frmPrescriptions) saves and reloads these: the visit's header, its order lines (with
+-- the grid sheet a line sits on and its price and amount), the diagnoses and the reference notes; the codes' prices.
+ALTER TABLE cs2002.ys ADD COLUMN IF NOT EXISTS ys_danga DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cs2002.hys ADD COLUMN IF NOT EXISTS ys_danga DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cs2002.mc ADD COLUMN IF NOT EXISTS mc_danga DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cs2002.hmc ADD COLUMN IF NOT EXISTS mc_danga DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cstemplate.jr ADD COLUMN IF NOT EXISTS jr_chojae VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_time VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jr_chong DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jr_bon DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jr_gyobu DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cstemplate.cjr ADD COLUMN IF NOT EXISTS jr_chojae VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jr_time VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jr_chong DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jr_bon DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jr_gyobu DECIMAL(15,4) DEFAULT 0;
+ALTER TABLE cstemplate.jy ADD COLUMN IF NOT EXISTS jy_chamgo TEXT, ADD COLUMN IF NOT EXISTS jy_dpcode VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_send VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jy_gubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_danga DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jy_kumak DECIMAL(15,4) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS jy_sheet VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjy ADD COLUMN IF NOT EXISTS jy_chamgo TEXT, ADD COLUMN IF NOT EXISTS jy_dpcode VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_send VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jy_gubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jy_danga DECIMAL(15,4) DEFAULT 0, ADD COLUMN IF NOT EXISTS jy_kumak DECIMAL(15,4) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS jy_sheet VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_spcode VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjs ADD COLUMN IF NOT EXISTS js_skcode VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_spcode VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.jc ADD COLUMN IF NOT EXISTS jc_yscode VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjc ADD COLUMN IF NOT EXISTS jc_yscode VARCHAR(100) DEFAULT '';
