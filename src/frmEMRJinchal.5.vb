@@ -14,7 +14,6 @@ Partial Public Class frmEMRJinchal
     Inherits DevComponents.DotNetBar.OfficeForm
     Implements ComPublic.IPublicMainJin, ComPublic.IPublicMain, ComPublic.IPublicNewJinchal
 
-    Public Property frmsprSunap As ComPublic.frmsprSunap
 
     ' <summary>
     ' 복약안내문 약정보를 만든다.

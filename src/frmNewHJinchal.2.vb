@@ -11,7 +11,6 @@ Partial Public Class frmNewHJinchal
     Public WithEvents txt_tdbTime As DevExpress.XtraEditors.TextEdit
 
     Public Property frmPTresult As ComPublic.frmPTresult
-    Public Property frmsprSunap As ComPublic.frmsprSunap
     Public Property frmJinryoImage As ComPublic.frmJinryoImage
     Public Property frmChamgo As ComPublic.frmConsultation
 
@@ -218,7 +217,7 @@ Partial Public Class frmNewHJinchal
 #Region "사용자 컨트롤 클리어"
 
     ''' <summary>
-    ''' frmsprSunap and frmChamgo are public properties. They must be assigned before this runs, or
+    ''' frmChamgo is a public property. It must be assigned before this runs, or
     ''' the mCancel call fails on Nothing.
     ''' </summary>
     Private Sub Clear_Sub_UC()
