@@ -1,6 +1,7 @@
 ' Stands in for the in-house ComPublic.frmsprSunap, the payment pane of the consultation screens, and its fee
 ' calculation (a whole engine of its own): JinryoGaesan adds up the visit's order lines (amount = price × dose ×
-' times × days, the prices of ys/hys/mc) and shows the count and the total; it applies no insurance rules.
+' times × days, the prices of ys/hys/mc), puts the total in the visit (Chong) and shows the count and the total;
+' it applies no insurance rules.
 Imports pelnodexCalculateStructure.clsCalculateStructure
 
 Namespace ComPublic
@@ -16,13 +17,11 @@ Namespace ComPublic
             mCancel()
         End Sub
 
-        ' The bill of the visit: the lines given (jy, index 0 unused), or when they hold none the host's order grid.
+        ' The bill of the visit: the lines of the host's order grid (the live ones), else the lines given (jy, index 0 unused).
         Public Sub JinryoGaesan(ByRef jr As jrRecord, jy As jyRecord(), js As jsRecord(), careR As careSupplyRecord, it As ittRecord, wjt As wjtRecord,
                                 Optional SdCheck As Boolean = False, Optional preCheckStart As Boolean = False, Optional ByRef preCheckMessage As String = "")
-            If jy Is Nothing OrElse UBound(jy) < 1 Then
-                Dim f = FindPrescription(Public_Main)
-                If f IsNot Nothing Then jy = f.GridRecords()
-            End If
+            Dim f = FindPrescription(Public_Main)
+            If f IsNot Nothing Then jy = f.GridRecords()
             Dim total As Double, n As Integer
             If jy IsNot Nothing Then
                 For i = 1 To UBound(jy)
