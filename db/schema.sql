@@ -365,3 +365,14 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sG
+-- The ingredient code of an order line (medDuplicateCheck compares characters 1-4 and 7).
+ALTER TABLE cstemplate.jy ADD COLUMN IF NOT EXISTS jy_sungbun VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjy ADD COLUMN IF NOT EXISTS jy_sungbun VARCHAR(100) DEFAULT '';
+USE cs2002;
+-- What the claim pre-check stand-in (modCommon.BeforeCheck) was asked.
+CREATE TABLE IF NOT EXISTS precheck (
+  pc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, pc_time VARCHAR(100) DEFAULT '', pc_user VARCHAR(100) DEFAULT '', pc_saup VARCHAR(100) DEFAULT '',
+  pc_weibgu VARCHAR(100) DEFAULT '', pc_chart VARCHAR(100) DEFAULT '', pc_yuhyung VARCHAR(100) DEFAULT '', pc_jinchal VARCHAR(100) DEFAULT '',
+  pc_ymd VARCHAR(100) DEFAULT '', pc_ibymd VARCHAR(100) DEFAULT '', pc_aftersign VARCHAR(100) DEFAULT '', pc_msg TEXT
+);
