@@ -223,7 +223,7 @@ Partial Public Class frmEMRJinchal
                     If Trim(.inDate) = "" Then SQL = SQL & " or_indate = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
                     SQL = SQL & " or_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
                     SQL = SQL & " or_upsign = '" & EscSql(EMRSignAuto) & "', "
-                    SQL = SQL & " or_upuser = '" & EscSql(modCommon.USERNAME) & "' "
+                    SQL = SQL & " or_upuser = '" & EscSql(pelnodexModCommon.modCommon.USERNAME) & "' "
                     SQL = SQL & " WHERE or_auto = " & .Auto & " "
                     Call My_EXECUTE(myCon, SQL, WSREC.DBDir)
                 Else
@@ -250,7 +250,7 @@ Partial Public Class frmEMRJinchal
             SQL = SQL & " ad_dcuser, ad_etc1, ad_etc2, ad_etc3, ad_etc4, ad_etc5 ) "
             SQL = SQL & " VALUES ( "
             SQL = SQL & " NULL, '10', '" & EscSql(JrRecord.Chart) & "', '" & EscSql(Ymd) & "', '" & EscSql(ItRecord.Bscode) & "', '" & EscSql(JrRecord.Jinchal) & "', 'Y', '" & EscSql(JrRecord.Time) & "', '" & EscSql(JrRecord.Suname) & "', "
-            SQL = SQL & " '" & EscSql(modCommon.USERNAME) & "', '" & EscSql(addMsg) & "', '0', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), '', '', '', '', '', '', '' ) "
+            SQL = SQL & " '" & EscSql(pelnodexModCommon.modCommon.USERNAME) & "', '" & EscSql(addMsg) & "', '0', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), '', '', '', '', '', '', '' ) "
             Call My_EXECUTE(myCon, SQL, WSREC.DBDir)
         End If
 
