@@ -41,7 +41,7 @@ Partial Public Class frmEMRJinchal
 
         ' Saup is characters 2-3 and Kwamok characters 4-5 of the returned string; the first
         ' character is not used here.
-        ojrR.Saup = Mid(SaupWeib, 2, 2)
+        ojrR.Saup = Trim(Mid(SaupWeib, 2, 2))
         ojrR.Kwamok = Mid(SaupWeib, 4, 2)
 
         ' Returns False with Jinchal, Jr5, Jr6, Saup and Kwamok already written to ojrR, so the

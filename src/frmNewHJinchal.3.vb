@@ -299,7 +299,7 @@ Partial Public Class frmNewHJinchal
             ' is "BB" (characters 2–3) and Kwamok is "CC" (characters 4–5). They are written to
             ' _mainRecord, not to ojrR.
             Dim tgStr As String = JinchalCheck2(.Jinchal, Ymd, .Jr5, .Jr6, "", "")
-            _mainRecord.Saup = Mid(tgStr, 2, 2)
+            _mainRecord.Saup = Trim(Mid(tgStr, 2, 2))
             _mainRecord.Kwamok = Mid(tgStr, 4, 2)
 
             ' Any blank or Nothing field aborts the save here, but Jinchal, Jr5 and Jr6 have

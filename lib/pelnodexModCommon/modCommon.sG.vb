@@ -12,20 +12,20 @@ Namespace pelnodexModCommon
             Return If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
         End Function
 
-        ' "Y" & site(2) & department(2) of doctor room jinchal on ymd ("N" when the room is unknown); jr5/jr6 get the
-        ' doctor's licence number and name.
+        ' "Y" & site (2 characters, a one-character site code padded with a space) & department(2) of doctor room jinchal
+        ' on ymd ("N" when the room is unknown); jr5/jr6 get the doctor's licence number and name.
         Public Function JinchalCheck2(jinchal As String, ymd As String, ByRef jr5 As String, ByRef jr6 As String, Optional a As String = "", Optional b As String = "") As String
             If Trim(jinchal & "") = "" Then Return "N"
             Dim d As DataRow = DoctorRow(jinchal, ymd)
             If d Is Nothing OrElse Trim(d("doctor_saup") & "") = "" Then Return "N"
             jr5 = d("doctor_meonheo") & "" : jr6 = d("doctor_myung") & ""
-            Return "Y" & Format(Val(d("doctor_saup") & ""), "00") & Strings.Left(Trim(d("doctor_kwamok") & "") & "  ", 2)
+            Return "Y" & Trim(d("doctor_saup") & "").PadRight(2) & Strings.Left(Trim(d("doctor_kwamok") & "") & "  ", 2)
         End Function
 
         ' The same lookup giving the site in saup.
         Public Function JinchalCheck3(jinchal As String, ymd As String, ByRef saup As String, Optional a As String = "", Optional b As String = "") As String
             Dim r As String = JinchalCheck2(jinchal, ymd, "", "")
-            If r <> "N" Then saup = Mid(r, 2, 2)
+            If r <> "N" Then saup = Trim(Mid(r, 2, 2))
             Return r
         End Function
 
@@ -36,8 +36,7 @@ Namespace pelnodexModCommon
 
         ' The site of doctor room jinchal on ymd.
         Public Function DoctorSaupSeek3(jinchal As String, ymd As String) As String
-            Dim s As String = DoctorData.GetSaup(jinchal, ymd)
-            Return If(Trim(s) = "", "", Format(Val(s), "00"))
+            Return Trim(DoctorData.GetSaup(jinchal, ymd) & "")
         End Function
 
         ' "Y" & site when doctor room jinchal works on ymd, else "N" & the message to show.
