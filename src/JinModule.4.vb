@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports pelnodexModCommon
 Imports pelnodexModCommon.modCommon
@@ -26,33 +25,6 @@ Partial Public Class JinModule
         Tablet = New TabletLib(publicMain)
     End Sub
 
-    ' The screen's own fields are private and named alike in the three screens; they are read and written by name.
-    Private Shared Function MainMember(main As Object, name As String) As MemberInfo
-        Const flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
-        Dim t As Type = main.GetType()
-        While t IsNot Nothing
-            Dim f As FieldInfo = t.GetField(name, flags Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return f
-            Dim p As PropertyInfo = t.GetProperty(name, flags Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return p
-            t = t.BaseType
-        End While
-        Return Nothing
-    End Function
-
-    Friend Shared Function GetMain(main As Object, name As String) As Object
-        Dim m As MemberInfo = MainMember(main, name)
-        If TypeOf m Is FieldInfo Then Return DirectCast(m, FieldInfo).GetValue(main)
-        If TypeOf m Is PropertyInfo Then Return DirectCast(m, PropertyInfo).GetValue(main)
-        Return Nothing
-    End Function
-
-    Friend Shared Sub SetMain(main As Object, name As String, value As Object)
-        Dim m As MemberInfo = MainMember(main, name)
-        If TypeOf m Is FieldInfo Then DirectCast(m, FieldInfo).SetValue(main, value)
-        If TypeOf m Is PropertyInfo AndAlso DirectCast(m, PropertyInfo).CanWrite Then DirectCast(m, PropertyInfo).SetValue(main, value)
-    End Sub
-
     ' Whether the screen is a consultation room (진료실, 한방진료실 …) rather than a reception or order-entry one.
     Public ReadOnly Property IsJinryo As Boolean
         Get
@@ -77,20 +49,20 @@ Partial Public Class JinModule
     ' The visit tables the screen reads and writes: the c-prefixed copies for a screen opened from reception when
     ' Setup4 is Y, else jr/jy/js/jn/jc/kb, in the visit database (oriental medicine: MisDir).
     Public Sub SetTableName(hanbang As Boolean)
-        Dim c As String = If(CBool(If(GetMain(publicMain, "FromEntry"), False)) AndAlso UCase(WSREC.Setup4) = "Y", "c", "")
-        SetMain(publicMain, "JITEM", If(c = "c", "chung", "jinryo"))
+        Dim c As String = If(CBool(If(GetValue("FromEntry"), False)) AndAlso UCase(WSREC.Setup4) = "Y", "c", "")
+        SetValue(If(c = "c", "chung", "jinryo"), "JITEM")
         For Each n In {"jr", "jy", "jn", "jc", "kb"}
-            SetMain(publicMain, UCase(n) & "TABLE", c & n)
+            SetValue(c & n, UCase(n) & "TABLE")
         Next
-        SetMain(publicMain, "JSTABLE", If(c = "c" AndAlso UCase(WSREC.JungmyungPrt) = "Y", "cjs", "js"))
+        SetValue(If(c = "c" AndAlso UCase(WSREC.JungmyungPrt) = "Y", "cjs", "js"), "JSTABLE")
         For Each n In {"ji", "sy", "ch", "la", "sn", "sk"}
-            SetMain(publicMain, UCase(n) & "TABLE", n)
+            SetValue(n, UCase(n) & "TABLE")
         Next
-        SetMain(publicMain, "DbName", If(hanbang, WSREC.MisDir, WSREC.JinryoDir))
+        SetValue(If(hanbang, WSREC.MisDir, WSREC.JinryoDir), "DbName")
     End Sub
 
     Public Sub SetSchedule(d As Date)
-        SetMain(publicMain, "Schedule", d)
+        SetValue(d, "Schedule")
     End Sub
 
     ' In/outpatient of the screen: "1" selects the calendar's inpatient option, any other value the outpatient one;
@@ -101,14 +73,14 @@ Partial Public Class JinModule
         Else
             weibgu = If(FrmCalendar.opt_Ib.Checked, "1", "2")
         End If
-        SetMain(publicMain, "Weibgu", weibgu)
+        SetValue(weibgu, "Weibgu")
     End Sub
 
     ' Makes sure the month of ymd has the visit tables at doctor room jinchal's site.
     Public Sub TableCheck(jinchal As String, ymd As String, chart As String)
         Dim saup As String = DoctorSaupSeek3(jinchal & "", ymd)
         If saup = "" Then Exit Sub
-        jinryoTableCheck(CBool(If(GetMain(publicMain, "FromEntry"), False)), saup, ymd, HanBang, chart)
+        jinryoTableCheck(CBool(If(GetValue("FromEntry"), False)), saup, ymd, HanBang, chart)
     End Sub
 
     ' The name of the inpatient's department: the admission's (table ich) or else the doctor's.
@@ -123,11 +95,10 @@ Partial Public Class JinModule
         Return If(nm = "", kw, nm)
     End Function
 
-    Private disposed As Boolean
+    ' JinModule holds nothing of its own to release; the tablet link is disposed by the screen that uses it
+    ' (jMod.Tablet.Dispose), so the lazily made tablet is not created here only to be disposed.
     Public Sub Dispose() Implements IDisposable.Dispose
-        If disposed Then Exit Sub
-        disposed = True
-        Tablet.Dispose()
+        GC.SuppressFinalize(Me)
     End Sub
 
     Public Class ComEventsLib
@@ -211,7 +182,7 @@ Partial Public Class JinModule
 
         ' The visit's reference notes (참고사항), a separate window beside the screen.
         Public Sub Show_참고사항(loc As Point)
-            Dim f As ComPublic.frmConsultation = TryCast(JinModule.GetMain(publicMain, "frmChamgo"), ComPublic.frmConsultation)
+            Dim f As ComPublic.frmConsultation = TryCast(GetValue("frmChamgo"), ComPublic.frmConsultation)
             If f Is Nothing Then Exit Sub
             f.StartPosition = FormStartPosition.Manual
             f.Location = New Point(loc.X + 100, loc.Y + 100)
