@@ -7,8 +7,9 @@ Imports pelnodexCalculateStructure.clsCalculateStructure
 Namespace pelnodexModCommon
     Partial Public Module modCommon
         Private Function DoctorRow(jinchal As String, ymd As String) As DataRow
-            Dim dt As DataTable = My_SELECT(myCon, "SELECT doctor_saup, doctor_kwamok, doctor_myung, doctor_meonheo FROM doctor WHERE 1=1 " &
-                                            DoctorData.GetWhereSql_InDoctor(ymd, Trim(jinchal & "")) & " ORDER BY doctor_ymd DESC LIMIT 1", WSREC.DBDir)
+            Dim dt As DataTable = My_SELECT(myCon, "SELECT doctor_saup, doctor_kwamok, doctor_myung, doctor_meonheo FROM doctor WHERE doctor_code = @j" &
+                                            " AND doctor_ymd <= @y AND (doctor_jungji = '' OR doctor_jungji >= @y) ORDER BY doctor_ymd DESC LIMIT 1", WSREC.DBDir,
+                                            New MySqlParameter("@j", Trim(jinchal & "")), New MySqlParameter("@y", ymd & ""))
             Return If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
         End Function
 
@@ -145,17 +146,22 @@ Namespace pelnodexModCommon
             Return If(hanbang, "hhistory", "history") & Strings.Left(Format(Val(chart), "00000000"), 4)
         End Function
 
-        ' Whether site n (1-3) is an oriental-medicine site (wksrec kSetup28 "Y").
+        ' Whether site n is an oriental-medicine site: it has doctors and all of them work in the oriental departments
+        ' (kwamok 80 and up).
         Public Function GetHanbangBySaup(n As Integer) As Boolean
-            Return n >= 0 AndAlso n <= UBound(WKSREC) AndAlso UCase(Trim(WKSREC(n).kSetup28 & "")) = "Y"
+            Dim r As DataRow = My_SELECT(myCon, "SELECT COUNT(*), IFNULL(SUM(doctor_kwamok < '80'), 0) FROM doctor WHERE doctor_saup = @s", WSREC.DBDir,
+                                         New MySqlParameter("@s", CStr(n))).Rows(0)
+            Return Val(r(0) & "") > 0 AndAlso Val(r(1) & "") = 0
         End Function
 
-        ' The name of a visit's in/out kind (jr Jr1) as the combo shows it.
+        ' The name of a visit's in/out kind (jr Jr1) as the combo shows it (C-H are the health-insurance kinds added since
+        ' 2022, I the car-insurance one).
         Public Function GetInOutGubun(key As String) As String
             Dim names As New Dictionary(Of String, String) From {
                 {"0", "없음"}, {"1", "외래통합관리"}, {"2", "식대부식재료비 있음"}, {"3", "식대부식재료비 없음"}, {"4", "간병소견서"},
                 {"5", "방문검진"}, {"6", "결핵접촉자"}, {"7", "소견서"}, {"8", "질병유"}, {"9", "질병무"}, {"A", "EMR전자의료전달체계의뢰서"},
-                {"B", "회송의뢰서"}, {"C", "건강보험"}, {"D", "대면진료"}, {"E", "E"}, {"F", "F"}, {"G", "G"}, {"H", "H"}, {"I", "자동차보험"}}
+                {"B", "회송의뢰서"}, {"C", "건강보험"}, {"D", "건강보험"}, {"E", "건강보험"}, {"F", "건강보험"}, {"G", "건강보험"}, {"H", "건강보험"},
+                {"I", "자동차보험"}}
             Return key & " " & If(names.ContainsKey(key), names(key), "")
         End Function
 
@@ -168,14 +174,15 @@ Namespace pelnodexModCommon
             End Try
         End Sub
 
-        ' Moves the patient's reception row (jd) of the day to status: "0" called, "3" in the consultation; with a chart
-        ' only that patient's row, else the room's rows being called.
+        ' Sets the reception status (jd_check) of the day at doctor room jinchal: with a chart that patient's row (e.g. "3"
+        ' in the consultation), without one the row still marked in the consultation (e.g. back to "0" when the screen
+        ' is cleared or the next patient is called); finished rows ("4" and up) are left alone.
         Public Sub jinryoIngUpdate(jinchal As String, ymd As String, status As String, chart As String, yuhyung As String, clsGoodoc As Object, called As Boolean)
             Dim sql As String = "UPDATE jd SET jd_check = @s WHERE jd_ymd = @y AND jd_jinchal = @j AND jd_check < '4'"
             If Trim(chart & "") <> "" Then
                 sql &= " AND jd_chart = @c" & If(Trim(yuhyung & "") = "", "", " AND jd_yuhyung = @h")
             Else
-                sql &= " AND jd_check = '1'"
+                sql &= " AND jd_check = '3'"
             End If
             Execute(myCon, sql, WSREC.DBDir, New MySqlParameter("@s", status), New MySqlParameter("@y", ymd), New MySqlParameter("@j", jinchal & ""),
                     New MySqlParameter("@c", chart & ""), New MySqlParameter("@h", yuhyung & ""))
