@@ -135,9 +135,11 @@ Partial Public Class JinModule
         End Sub
 
         ' The common forms (공통서식): the sub-menu shows when the site uses them; each item opens its form.
-        Public Sub SetEventButtonsCommonForm(commonForm As DevExpress.XtraBars.BarItem, mmse As DevExpress.XtraBars.BarItem, gds As DevExpress.XtraBars.BarItem,
-                                             cdr As DevExpress.XtraBars.BarItem, item5 As DevExpress.XtraBars.BarItem, pain As DevExpress.XtraBars.BarItem,
-                                             item7 As DevExpress.XtraBars.BarItem, item8 As DevExpress.XtraBars.BarItem, severity As DevExpress.XtraBars.BarItem)
+        Public Sub SetEventButtonsCommonForm(commonForm As DevExpress.XtraBars.BarItem, Optional mmse As DevExpress.XtraBars.BarItem = Nothing,
+                                             Optional gds As DevExpress.XtraBars.BarItem = Nothing, Optional cdr As DevExpress.XtraBars.BarItem = Nothing,
+                                             Optional item5 As DevExpress.XtraBars.BarItem = Nothing, Optional pain As DevExpress.XtraBars.BarItem = Nothing,
+                                             Optional item7 As DevExpress.XtraBars.BarItem = Nothing, Optional item8 As DevExpress.XtraBars.BarItem = Nothing,
+                                             Optional severity As DevExpress.XtraBars.BarItem = Nothing)
             If commonForm IsNot Nothing Then commonForm.Visibility = If(WSREC.UseCommonForm, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
             For Each bi In {mmse, gds, cdr, item5, pain, item7, item8, severity}
                 If bi Is Nothing Then Continue For
