@@ -156,18 +156,18 @@ Partial Public Class JinModule
             Next
         End Sub
 
-        ' Whether the patient has the insurance type yuhyung on ymd (table bh; 06 일반 needs none); kameraYn gets the row's
-        ' flag (bh_etc2).
-        Public Function CheckYuhyungList(chart As String, ymd As String, yuhyung As String, ByRef kameraYn As String) As Boolean
-            If Trim(yuhyung) = "" OrElse Trim(yuhyung) = "06" Then Return True
-            Dim dt As DataTable = My_SELECT(myCon, "SELECT bh_etc2 FROM bh WHERE bh_chart = @c AND bh_yuhyung = @h AND bh_chymd <= @y ORDER BY bh_chymd DESC LIMIT 1",
-                                            WSREC.DBDir, New MySql.Data.MySqlClient.MySqlParameter("@c", chart), New MySql.Data.MySqlClient.MySqlParameter("@h", yuhyung),
-                                            New MySql.Data.MySqlClient.MySqlParameter("@y", ymd))
-            If dt.Rows.Count = 0 Then
+        ' Whether the insurance type yuhyung is among the patient's registered types up to ymd (table bh; a patient with
+        ' none registered, and 06 일반, pass); chymd gets the date that type was registered.
+        Public Function CheckYuhyungList(chart As String, ymd As String, yuhyung As String, ByRef chymd As String) As Boolean
+            Dim dt As DataTable = My_SELECT(myCon, "SELECT bh_yuhyung, bh_chymd FROM bh WHERE bh_chart = @c AND bh_chymd <= @y ORDER BY bh_chymd DESC", WSREC.DBDir,
+                                            New MySql.Data.MySqlClient.MySqlParameter("@c", chart), New MySql.Data.MySqlClient.MySqlParameter("@y", ymd))
+            If dt.Rows.Count = 0 OrElse Trim(yuhyung) = "" OrElse Trim(yuhyung) = "06" Then Return True
+            Dim r As DataRow = dt.Rows.Cast(Of DataRow).FirstOrDefault(Function(x) Trim(x("bh_yuhyung") & "") = Trim(yuhyung))
+            If r Is Nothing Then
                 Msg("차트번호 " & chart & "번 환자의 보험유형(" & yuhyung & ")이 등록되어 있지 않습니다.!!", MessageBoxButtons.OK, 1, "")
                 Return False
             End If
-            kameraYn = Trim(dt.Rows(0)(0) & "")
+            chymd = Trim(r("bh_chymd") & "")
             Return True
         End Function
 
