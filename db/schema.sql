@@ -433,3 +433,14 @@ ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAUL
 ALTER TABLE cstemplate.cjs ADD COLUMN IF NOT EXISTS js_skcode VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_spcode VARCHAR(100) DEFAULT '';
 ALTER TABLE cstemplate.jc ADD COLUMN IF NOT EXISTS jc_yscode VARCHAR(100) DEFAULT '';
 ALTER TABLE cstemplate.cjc ADD COLUMN IF NOT EXISTS jc_yscode VARCHAR(100) DEFAULT '';
+-- sG
+-- The ingredient code of an order line (medDuplicateCheck compares characters 1-4 and 7).
+ALTER TABLE cstemplate.jy ADD COLUMN IF NOT EXISTS jy_sungbun VARCHAR(100) DEFAULT '';
+ALTER TABLE cstemplate.cjy ADD COLUMN IF NOT EXISTS jy_sungbun VARCHAR(100) DEFAULT '';
+USE cs2002;
+-- What the claim pre-check stand-in (modCommon.BeforeCheck) was asked.
+CREATE TABLE IF NOT EXISTS precheck (
+  pc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, pc_time VARCHAR(100) DEFAULT '', pc_user VARCHAR(100) DEFAULT '', pc_saup VARCHAR(100) DEFAULT '',
+  pc_weibgu VARCHAR(100) DEFAULT '', pc_chart VARCHAR(100) DEFAULT '', pc_yuhyung VARCHAR(100) DEFAULT '', pc_jinchal VARCHAR(100) DEFAULT '',
+  pc_ymd VARCHAR(100) DEFAULT '', pc_ibymd VARCHAR(100) DEFAULT '', pc_aftersign VARCHAR(100) DEFAULT '', pc_msg TEXT
+);
