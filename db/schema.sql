@@ -365,3 +365,18 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sF
+USE cs2002;
+-- The tablet PCs' calls (CsTablet): 'P' a chart this PC (tc_pc) sent to the tablets, 'T' a chart a tablet asks it to open.
+CREATE TABLE IF NOT EXISTS tabletcall (
+  tc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, tc_pc VARCHAR(100) DEFAULT '', tc_gubun VARCHAR(10) DEFAULT '', tc_chart VARCHAR(100) DEFAULT '',
+  tc_ymd VARCHAR(100) DEFAULT '', tc_yuhyung VARCHAR(100) DEFAULT '', tc_jinchal VARCHAR(100) DEFAULT '', tc_time VARCHAR(100) DEFAULT '', tc_read VARCHAR(10) DEFAULT '0'
+);
+-- The charts the patient-call link hands a PC (ZalriLixNetworks, KindOfWrite.Database).
+CREATE TABLE IF NOT EXISTS smnet (
+  sm_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, sm_pc VARCHAR(100) DEFAULT '', sm_chart VARCHAR(100) DEFAULT '', sm_time VARCHAR(100) DEFAULT '', sm_read VARCHAR(10) DEFAULT '0'
+);
+-- The users' e-signature certificates (clsCert): serial, valid to uc_expire (yyyyMMdd).
+CREATE TABLE IF NOT EXISTS usercert (uc_id VARCHAR(100) NOT NULL PRIMARY KEY, uc_serial VARCHAR(100) DEFAULT '', uc_expire VARCHAR(100) DEFAULT '');
+-- A visit's e-signature ('' while unsigned).
+ALTER TABLE cstemplate.jr ADD COLUMN IF NOT EXISTS jr_incert VARCHAR(100) DEFAULT '';

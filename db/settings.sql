@@ -14,3 +14,6 @@ REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung, doctor_name, doctor_
 VALUES ('01', '20000101', '김의사', '김의사', '01', '1', '12345', '', ''), ('80', '20000101', '김의사', '김의사', '80', '1', '12345', '', '');
 REPLACE INTO member (user_id, user_name, user_sign, user_bu, user_pass, user_aSelect, user_aInsert, user_aUpdate, user_aDelete, user_aPrint, user_ReadingAuth)
 VALUES ('doctor1', '김의사', '', '10', '', '1', '1', '1', '1', '1', '9');
+-- sF
+-- doctor1's e-signature certificate (Setup30 Y: clsCert.Permission).
+REPLACE INTO cs2002.usercert (uc_id, uc_serial, uc_expire) VALUES ('doctor1', 'CERT-0001', '20991231');

@@ -16,7 +16,7 @@ Partial Public Class frmNewHJinchal
     Public Property frmChamgo As ComPublic.frmConsultation
 
 
-    Private WithEvents tabMoving As cspModCommon.TabMoving
+    Private WithEvents tabMoving As pelnodexModCommon.TabMoving
 
 #Region "[진찰]"
     ''' <summary>
