@@ -11,7 +11,7 @@ Namespace pelnodexModCommon
         ' A window titled what, listing the arguments the stand-in got (a user as his ID).
         Public Sub ShowAsked(what As String, ParamArray args As Object())
             Dim f As New Form With {.Text = what, .Size = New Size(460, 240), .StartPosition = FormStartPosition.CenterScreen}
-            f.Controls.Add(New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .ReadOnly = True,
+            f.Controls.Add(New Label With {.Dock = DockStyle.Fill, .Padding = New Padding(8),
                 .Text = what & vbCrLf & String.Join(vbCrLf, args.Select(Function(a) If(TypeOf a Is clsVarSetup.userRecord, CType(a, clsVarSetup.userRecord).ID, CStr(If(a, "")))))})
             f.Show()
         End Sub
@@ -128,7 +128,7 @@ Namespace pelnodexModCommon
             If _kind = KindOfWrite.Read Then
                 Dim f As String = Path.Combine(BasePath, "smnet.txt")
                 If Not File.Exists(f) Then Return
-                chart = Trim(File.ReadAllText(f))
+                chart = File.ReadAllText(f).Trim()
                 File.Delete(f)
             Else
                 Dim dt As DataTable = My_SELECT(myCon, "SELECT sm_auto, sm_chart FROM smnet WHERE sm_pc = @pc AND sm_read = '0' ORDER BY sm_auto LIMIT 1",
