@@ -93,11 +93,17 @@ Namespace pelnodexModCommon
             _timer.Start()
         End Sub
 
+        ' (The shared connection may be busy with a reader of the screen's: the next tick asks again.)
         Private Sub Poll(sender As Object, e As EventArgs) Handles _timer.Tick
-            Dim tc As TabletChart = DpQuery(Of TabletChart)(myCon, "SELECT tc_auto, tc_chart, tc_ymd, tc_yuhyung, tc_jinchal FROM tabletcall " &
-                "WHERE tc_pc = @pc AND tc_gubun = 'T' AND tc_read = '0' ORDER BY tc_auto LIMIT 1", New With {.pc = Environment.MachineName}, WSREC.DBDir).FirstOrDefault()
-            If tc Is Nothing Then Return
-            DpExecute(myCon, "UPDATE tabletcall SET tc_read = '1' WHERE tc_auto = @Auto", tc, WSREC.DBDir)
+            Dim tc As TabletChart
+            Try
+                tc = DpQuery(Of TabletChart)(myCon, "SELECT tc_auto, tc_chart, tc_ymd, tc_yuhyung, tc_jinchal FROM tabletcall " &
+                    "WHERE tc_pc = @pc AND tc_gubun = 'T' AND tc_read = '0' ORDER BY tc_auto LIMIT 1", New With {.pc = Environment.MachineName}, WSREC.DBDir).FirstOrDefault()
+                If tc Is Nothing Then Return
+                DpExecute(myCon, "UPDATE tabletcall SET tc_read = '1' WHERE tc_auto = @Auto", tc, WSREC.DBDir)
+            Catch ex As MySqlException
+                Return
+            End Try
             _called(tc)
         End Sub
 
@@ -131,11 +137,15 @@ Namespace pelnodexModCommon
                 chart = File.ReadAllText(f).Trim()
                 File.Delete(f)
             Else
-                Dim dt As DataTable = My_SELECT(myCon, "SELECT sm_auto, sm_chart FROM smnet WHERE sm_pc = @pc AND sm_read = '0' ORDER BY sm_auto LIMIT 1",
-                                                WSREC.DBDir, New MySqlParameter("@pc", Environment.MachineName))
-                If dt.Rows.Count = 0 Then Return
-                DpExecute(myCon, "UPDATE smnet SET sm_read = '1' WHERE sm_auto = @a", New With {.a = dt.Rows(0)!sm_auto}, WSREC.DBDir)
-                chart = Trim(dt.Rows(0)!sm_chart & "")
+                Try ' (as CsTablet's poll)
+                    Dim dt As DataTable = My_SELECT(myCon, "SELECT sm_auto, sm_chart FROM smnet WHERE sm_pc = @pc AND sm_read = '0' ORDER BY sm_auto LIMIT 1",
+                                                    WSREC.DBDir, New MySqlParameter("@pc", Environment.MachineName))
+                    If dt.Rows.Count = 0 Then Return
+                    DpExecute(myCon, "UPDATE smnet SET sm_read = '1' WHERE sm_auto = @a", New With {.a = dt.Rows(0)!sm_auto}, WSREC.DBDir)
+                    chart = Trim(dt.Rows(0)!sm_chart & "")
+                Catch ex As MySqlException
+                    Return
+                End Try
             End If
             If chart <> "" Then _load(chart)
         End Sub
