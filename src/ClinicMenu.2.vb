@@ -1,6 +1,6 @@
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
-Imports cspControls
+Imports pelnodexControls
 Imports cspModels
 Imports pelnodexModCommon
 Imports cspRefInterface
