@@ -15,9 +15,9 @@ Partial Public Class ClinicMenu
         Clear_Data = Sub() Me.main.Clear_Data()
         AddHandler tsmiTnote.Click, AddressOf TsmiTnote_Click
         AddHandler tsmi기타_진료의뢰회송시범사업_송신리스트.Click, AddressOf tsmi기타_진료의뢰회송시범사업_송신리스트_Click
-        For Each top In Items.OfType(Of ToolStripMenuItem)()
-            AddHandler top.MouseEnter, AddressOf ToolStripMenuItem1_MouseEnter
-            If top IsNot tsmi제증명 Then AddHandler top.DropDownOpened, Sub() _certificateControlManager.StopTickAndHide()
+        For Each topItem In Items.OfType(Of ToolStripMenuItem)()
+            AddHandler topItem.MouseEnter, AddressOf ToolStripMenuItem1_MouseEnter
+            If topItem IsNot tsmi제증명 Then AddHandler topItem.DropDownOpened, Sub() _certificateControlManager.StopTickAndHide()
         Next
         AddHandler MenuDeactivate, Sub() _certificateControlManager.StartTick()
     End Sub

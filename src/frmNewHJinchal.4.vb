@@ -16,7 +16,7 @@ Partial Public Class frmNewHJinchal
     Public Sub Main_Display(Optional JdIbLoad As Boolean = True) Implements IPublicMain.Main_Display
         ' Weibgu is recalculated first because the visibility rules below, such as btnHerbs,
         ' read it.
-        SetWeibgu(Nothing) '외래,입원 설정값을 새로계산..
+        jMod.SetWeibgu(Nothing) '외래,입원 설정값을 새로계산..
 
         Dim t2 As String = IniFile_Read(BasePath & "\suclient.ini", "0002", "110")
 
@@ -195,7 +195,7 @@ Partial Public Class frmNewHJinchal
     ''' 진료실 초재진
     ''' </summary>
     Public Sub ChojaeSetting() Implements IPublicMainJin.ChojaeSetting
-        Combo.SetChojae(com_Chojae)
+        jMod.Combo.SetChojae(com_Chojae)
     End Sub
     ''' <summary>
     ''' 진료실 진료계산

@@ -31,19 +31,13 @@ Partial Public Class frmNewJinchal
             _isToosuk = value
         End Set
     End Property
-    Property JR As New jrRecord
-    Property JN As New jnRecord
     Public It As New ittRecord
     Public WJ As New wjtRecord
     Public KBYS As New kibonRecord
     Public careR As New careSupplyRecord
     Public mUsrR As New clsVarSetup.userRecord
-    Property Gan As New Methods.GanhoRec
-    Property PGNAME As String = ""
     Public FromEntry As Boolean = False
-    Property JINSU As Boolean = False
 
-    Property HANBANG As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -269,7 +263,6 @@ Partial Public Class frmNewJinchal
         End Select
     End Sub
 
-    Property Saving As Boolean = False
 
     Public Sub Environment_Setting()
         ' Each control ends up parented only by pnl, because the second Add moves it out of the

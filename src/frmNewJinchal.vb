@@ -131,8 +131,8 @@ Partial Public Class frmNewJinchal
     Public JC() As pelnodexCalculateStructure.clsCalculateStructure.jcRecord
     Public JN As pelnodexCalculateStructure.clsCalculateStructure.jnRecord
 
-    Public Gan As Methods.GanhoRec
-    Public PGNAME As String
+    Public Gan As New Methods.GanhoRec
+    Public PGNAME As String = ""
     Public JINSU As Boolean
     Public HANBANG As Boolean
     Public Saving As Boolean
