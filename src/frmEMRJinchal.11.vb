@@ -1,4 +1,6 @@
 Imports ComPublic
+Imports ComPublic.Prescription
+Imports ComPublic.Prescription.Models
 Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports pelnodexModCommon
 Imports pelnodexModCommon.modCommon
@@ -404,6 +406,33 @@ JrReadFalse:
         Clear_Sub()
     End Sub
 
+    ' The patient search of the chart and name boxes (Keys.V, 4): wj patients by chart or name; one match opens, several are listed.
+    Private Sub hotkey(key As Keys, kind As Integer, field As String, text As String)
+        Dim col As String = If(field = "차트", "wj_chart", "wj_suname")
+        Dim dt As DataTable = My_SELECT(myCon, "SELECT wj_chart, wj_suname FROM wj WHERE " & col & " LIKE @t ORDER BY wj_chart LIMIT 500",
+                                        WSREC.DBDir, New MySql.Data.MySqlClient.MySqlParameter("@t", text & "%"))
+        If dt.Rows.Count = 0 Then
+            txt_Chart.Focus()
+            Exit Sub
+        End If
+        Dim chart As String = dt.Rows(0)("wj_chart")
+        If dt.Rows.Count > 1 Then
+            Using f As New Form With {.Text = "환자 조회", .StartPosition = FormStartPosition.CenterParent, .Size = New Size(300, 400)}
+                Dim lst As New ListBox With {.Dock = DockStyle.Fill}
+                For Each r As DataRow In dt.Rows
+                    lst.Items.Add(r("wj_chart") & "  " & r("wj_suname"))
+                Next
+                lst.SelectedIndex = 0
+                f.Controls.Add(lst)
+                AddHandler lst.DoubleClick, Sub() f.DialogResult = DialogResult.OK
+                AddHandler lst.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then f.DialogResult = DialogResult.OK
+                If f.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                chart = dt.Rows(lst.SelectedIndex)("wj_chart")
+            End Using
+        End If
+        ChartCheck(chart)
+    End Sub
+
     ' FirstSetting's passed orders are saved through the screen's save.
     Private Function saveClicked(EMRCertTrue As Boolean) As Boolean
         Return SaveRtn(1, EMRCertTrue)
@@ -445,4 +474,102 @@ JrReadFalse:
     Private Sub ShowModule(screenName As String)
         DllReflection("cspModules.dll", "clsModules").Show(screenName, UserRecord, JrRecord.Chart)
     End Sub
+
+    ' The visit save (port of frmNewHJinchal.SaveRtn): rights, header checks, diagnoses, status, e-sign, then the orders through frmPrescription.JrSave.
+    Public Function SaveRtn(ByVal SaveGubun As Integer, Optional ByVal EMRCertTrue As Boolean = False) As Boolean Implements IPublicMain.SaveRtn
+        Dim WereToIbwon As Boolean
+        Dim dbHisTable As String = Format(Schedule, "yyyyMMdd")
+        Dim ibGubun As String = IIf(frmCalendar.opt_Ib.Checked, "1", "2")
+        If Not Saving Then Saving = True Else Return False
+
+        If Trim(UserRecord.aInsert) <> "1" Then
+            Msg(UserRecord.Name & "님은 `입력`권한이 없습니다.!!" + vbCrLf + vbCrLf + "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            GoTo ErrorExit
+        End If
+        If Trim(ibGubun) = "1" And SaveGubun = 3 Then
+            Msg("입원인경우 '입원으로저장'을 사용할수없습니다.!!!", MessageBoxButtons.OK, 1, "")
+            GoTo ErrorExit
+        End If
+        If Trim(txt_Chart.Text) = "" Then
+            Msg("차트번호를 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            txt_Chart.Focus()
+            GoTo ErrorExit
+        End If
+        If Trim(com_Yuhyung.Text) = "" Then
+            Msg("보험유형을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            com_Yuhyung.Focus()
+            GoTo ErrorExit
+        End If
+        If Trim(com_Jinchal.Text) = "" Then
+            Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            com_Jinchal.Focus()
+            GoTo ErrorExit
+        End If
+        JrRecord.Chojae = com_Chojae.SelectedValue
+        If Trim(JrRecord.Chojae) = "" OrElse Not ((Trim(JrRecord.Chojae) >= "1" And Trim(JrRecord.Chojae) <= "9") Or "ABCDE".Contains(Trim(JrRecord.Chojae))) Then
+            Msg("초재진을 확인하세요.!!" + vbCrLf + "저장되지 않았습니다.!", MessageBoxButtons.OK, 1, "")
+            com_Chojae.Focus()
+            GoTo ErrorExit
+        End If
+
+        Dim WjChamgoIndex = clsWj.CheckChamgoChanged(JrRecord.Chart, Val(txt_Special.Tag), txt_Special.Text)
+        If Not (WjChamgoIndex = 1 Or WjChamgoIndex = 2) Then GoTo ErrorExit
+
+        If Trim(SaveGubun) = "3" Then
+            JrRecord.Chojae = "1"
+            WereToIbwon = True
+            If Not BaseListR.진료실.이전입원으로저장 Then SaveGubun = 1
+        End If
+
+        Dim Jinchal As String = com_Jinchal.SelectedValue
+        Dim daegiYn As Boolean = IIf(ibGubun = "2" And Trim(CType(JdIbForm.Tab_Main.SelectedTab.Tag, String)) = "완료", False, True)
+        ' The header's flags, time, room and subject go into the record (jrRecordSetting).
+        Dim gigan As Integer
+        If Not jrRecordSetting(JrRecord, dbHisTable, Jinchal, gigan, SaveGubun, daegiYn) Then GoTo ErrorExit
+        If Not frmSkcodes.SkExists(dbHisTable, JrRecord.Yuhyung, ibGubun, JsRecords) OrElse clsSk.주상병사용불가([get](JsRecords, 1).skCode) Then GoTo ErrorExit
+
+        Dim chkMsg As String = PStatusData.GetCheckMsg(UserRecord, JrRecord.Saup, JrRecord.Chart, ibGubun, dbHisTable, ItRecord.Ibymd)
+        If chkMsg <> "" Then Msg(Mid(chkMsg, 3), MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+        Call jMod.SaveRtn.SetJr1(com_InOut, JrRecord)
+        JrRecord.Jr2 = com_Consult.SelectedValue
+
+        JrRecord.signFile = ""
+        Select Case EMRSIGN
+            Case 1
+                If EMRSignRequest(UserRecord, JrRecord.signFile, PGNAME, JrRecord.Ymd, PJINCHAL, EMRSignAuto, EMRDocSignAuto) = False Then Msg("사인을 하셔야 저장 할 수 있습니다.!!", MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+            Case 2
+                JrRecord.signFile = EMRSignFile
+                If Val(EMRSignAuto) = 0 Then Msg("사인을 하셔야 저장 할 수 있습니다.!!", MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+        End Select
+        If Strings.Right(PGNAME, 3) = "진료실" Then If Not clsCert.Permission(UserRecord) Then GoTo ErrorExit
+
+        Call jMod.SaveRtn.SetJr2(dbHisTable, Jinchal, JrRecord)
+        If jMod.CheckJinryoRequest AndAlso chk_Request.Checked Then Call jMod.SetJr13()
+        Call jMod.Forms.Show_WDrg()
+        Call jMod.Forms.ShowNonConfront()
+        frmPrescription.LastFocus(Nothing, False)
+        ' Inpatient PRN orders (sheet "PRN") go to odr.
+        If ibGubun = "1" Then
+            Dim prnR() As prnRecord = Nothing
+            If prnSpreadToType(prnR, "PRN", JrRecord.Saup, JrRecord.Chart, ItRecord.Ibymd, dbHisTable) Then prnSave(dbHisTable, prnR)
+        End If
+        If JinryoSave(New JrSaveDto With {.Js = JsRecords, .Ymd = dbHisTable, .Jinchal = Jinchal, .SaveGubun = SaveGubun,
+                      .DaegiYn = daegiYn, .WjChamgoIndex = WjChamgoIndex, .WereToIbwon = WereToIbwon}) Then
+            Saving = False
+            jMod.Forms.Show_Sunap(JrRecord, dbHisTable, daegiYn, SaveGubun)
+            Return True
+        End If
+ErrorExit:
+        Saving = False
+        Return False
+    End Function
+
+    Public Function JinryoSave(ByVal dto As JrSaveDto) As Boolean
+        JinryoSave = frmPrescription.JrSave(Nothing, Nothing, Nothing, JrRecord, dto)
+        Call New JinModule.SaveLib(Me).Jujung(Trim(txt_FirstCC.Text), txt_FirstCC.Rtf)
+        If Strings.Right(PGNAME, 3) = "진료실" OrElse Strings.Right(PGNAME, 4) = "수납등록" Then
+            UserPatientBunryu1.Save(JrRecord.Chart)
+        End If
+        frmPrescription.AllHistorySave()
+    End Function
 End Class

@@ -1,4 +1,6 @@
 Imports ComPublic
+Imports ComPublic.Prescription
+Imports ComPublic.Prescription.Models
 Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports pelnodexModCommon
 Imports pelnodexModCommon.modCommon
@@ -118,6 +120,15 @@ Partial Public Class frmNewJinchal
         jMod.Tablet.LoadChartFromTablet(Sub(result) JrSet(result.chart, result.yuhyung, result.jinchal, Format(Schedule, "yyyyMMdd"), result.chojae))
     End Sub
 
+    ' A chart sent from the touch pad (SungMinNetworks): its waiting-list type, else the last insurance type, as in frmEMRJinchal.
+    Private Sub SungMinNetWorksLoad(chart As String)
+        Dim ymd As String = Schedule.ToString("yyyyMMdd")
+        Dim jds As List(Of JdModel) = JdData.GetList("jd_yuhyung", Nothing, chart, ymd, Nothing, Nothing, "AND jd_check < '4' ")
+        Dim Yuhyung As String = If(Weibgu = "2" AndAlso jds.Count > 0, jds(0).Yuhyung, "")
+        If Yuhyung = "" Then Yuhyung = BhData.GetModel_LastYmd(chart, ymd, "bh_yuhyung").Yuhyung
+        JrSet(chart, Yuhyung, "", ymd)
+    End Sub
+
     ' Opens a visit: access right, room/business check, JinryoRead, then the header and the sub-forms.
     Public Sub JrSet(Chart As String, Yuhyung As String, Jinchal As String, Ymd As String, Optional Chojae As String = "",
                      Optional Gongsang As String = "", Optional Ibymd As String = "", Optional jTime As String = "", Optional Yewe As String = "",
@@ -202,4 +213,94 @@ JrReadFalse:
     Private Sub ShowModule(screenName As String)
         DllReflection("cspModules.dll", "clsModules").Show(screenName, mUsrR, JR.Chart)
     End Sub
+
+    ' The visit save (port of frmNewHJinchal.SaveRtn): rights, header checks, diagnoses, status, e-sign, then the orders through frmPrescription.JrSave.
+    Public Function SaveRtn(ByVal SaveGubun As Integer, Optional ByVal EMRCertTrue As Boolean = False) As Boolean Implements IPublicMain.SaveRtn
+        Dim WereToIbwon As Boolean
+        Dim dbHisTable As String = Format(Schedule, "yyyyMMdd")
+        Dim ibGubun As String = IIf(frmCalendar.opt_Ib.Checked, "1", "2")
+        If Not Saving Then Saving = True Else Return False
+
+        If Trim(mUsrR.aInsert) <> "1" Then
+            Msg(mUsrR.Name & "님은 `입력`권한이 없습니다.!!" + vbCrLf + vbCrLf + "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            GoTo ErrorExit
+        End If
+        If Trim(ibGubun) = "1" And SaveGubun = 3 Then
+            Msg("입원인경우 '입원으로저장'을 사용할수없습니다.!!!", MessageBoxButtons.OK, 1, "")
+            GoTo ErrorExit
+        End If
+        If Trim(txt_Chart.Text) = "" Then
+            Msg("차트번호를 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            txt_Chart.Focus()
+            GoTo ErrorExit
+        End If
+        If Trim(com_Yuhyung.Text) = "" Then
+            Msg("보험유형을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            com_Yuhyung.Focus()
+            GoTo ErrorExit
+        End If
+        If Trim(com_Jinchal.Text) = "" Then
+            Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+            com_Jinchal.Focus()
+            GoTo ErrorExit
+        End If
+        JR.Chojae = com_Chojae.SelectedValue
+        If Trim(JR.Chojae) = "" OrElse Not ((Trim(JR.Chojae) >= "1" And Trim(JR.Chojae) <= "9") Or "ABCDE".Contains(Trim(JR.Chojae))) Then
+            Msg("초재진을 확인하세요.!!" + vbCrLf + "저장되지 않았습니다.!", MessageBoxButtons.OK, 1, "")
+            com_Chojae.Focus()
+            GoTo ErrorExit
+        End If
+
+        Dim WjChamgoIndex = clsWj.CheckChamgoChanged(JR.Chart, Val(txt_Special.Tag), txt_Special.Text)
+        If Not (WjChamgoIndex = 1 Or WjChamgoIndex = 2) Then GoTo ErrorExit
+
+        If Trim(SaveGubun) = "3" Then
+            JR.Chojae = "1"
+            WereToIbwon = True
+            If Not BaseListR.진료실.이전입원으로저장 Then SaveGubun = 1
+        End If
+
+        Dim Jinchal As String = com_Jinchal.SelectedValue
+        Dim daegiYn As Boolean = IIf(ibGubun = "2" And Trim(CType(frmJd_ib.Tab_Main.SelectedTab.Tag, String)) = "완료", False, True)
+        If Not frmSkcodes.SkExists(dbHisTable, JR.Yuhyung, ibGubun, Js) OrElse clsSk.주상병사용불가([get](Js, 1).skCode) Then GoTo ErrorExit
+
+        Dim chkMsg As String = PStatusData.GetCheckMsg(mUsrR, JR.Saup, JR.Chart, ibGubun, dbHisTable, It.Ibymd)
+        If chkMsg <> "" Then Msg(Mid(chkMsg, 3), MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+        Call jMod.SaveRtn.SetJr1(com_InOut, JR)
+        JR.Jr2 = com_Consult.SelectedValue
+
+        JR.signFile = ""
+        Select Case EMRSIGN
+            Case 1
+                If EMRSignRequest(mUsrR, JR.signFile, PGNAME, JR.Ymd, PJINCHAL, EMRSignAuto, EMRDocSignAuto) = False Then Msg("사인을 하셔야 저장 할 수 있습니다.!!", MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+            Case 2
+                JR.signFile = EMRSignFile
+                If Val(EMRSignAuto) = 0 Then Msg("사인을 하셔야 저장 할 수 있습니다.!!", MessageBoxButtons.OK, 1, "") : GoTo ErrorExit
+        End Select
+        If Strings.Right(PGNAME, 3) = "진료실" Then If Not clsCert.Permission(mUsrR) Then GoTo ErrorExit
+
+        Call jMod.SaveRtn.SetJr2(dbHisTable, Jinchal, JR)
+        If jMod.CheckJinryoRequest AndAlso chk_Request.Checked Then Call jMod.SetJr13()
+        Call jMod.Forms.Show_WDrg()
+        Call jMod.Forms.ShowNonConfront()
+        frmPrescription.LastFocus(Nothing, False)
+        If JinryoSave(New JrSaveDto With {.Js = Js, .Ymd = dbHisTable, .Jinchal = Jinchal, .SaveGubun = SaveGubun,
+                      .DaegiYn = daegiYn, .WjChamgoIndex = WjChamgoIndex, .WereToIbwon = WereToIbwon}) Then
+            Saving = False
+            jMod.Forms.Show_Sunap(JR, dbHisTable, daegiYn, SaveGubun)
+            Return True
+        End If
+ErrorExit:
+        Saving = False
+        Return False
+    End Function
+
+    Public Function JinryoSave(ByVal dto As JrSaveDto) As Boolean
+        JinryoSave = frmPrescription.JrSave(Nothing, Nothing, Nothing, JR, dto)
+        Call New JinModule.SaveLib(Me).Jujung(Trim(txt_FirstCC.Text), txt_FirstCC.Rtf)
+        If Strings.Right(PGNAME, 3) = "진료실" OrElse Strings.Right(PGNAME, 4) = "수납등록" Then
+            UserPatientBunryu1.Save(JR.Chart)
+        End If
+        frmPrescription.AllHistorySave()
+    End Function
 End Class
