@@ -13,6 +13,7 @@ Partial Public Class ClinicMenu
         Clear_IB = Sub() Me.main.Clear_IB()
         Clear_Sub = Sub() Me.main.Clear_Sub()
         Clear_Data = Sub() Me.main.Clear_Data()
+        If main.GetType().GetMethod("PatientMedicineGuide") IsNot Nothing Then patientMedicineGuide = Sub() Me.main.PatientMedicineGuide()
         AddHandler tsmiTnote.Click, AddressOf TsmiTnote_Click
         AddHandler tsmi기타_진료의뢰회송시범사업_송신리스트.Click, AddressOf tsmi기타_진료의뢰회송시범사업_송신리스트_Click
         For Each topItem In Items.OfType(Of ToolStripMenuItem)()
@@ -91,6 +92,11 @@ Partial Public Class ClinicMenu
 
     Private Sub tsmi정신과_격리강박리스트_Click(sender As Object, e As EventArgs) Handles tsmi정신과_격리강박리스트.Click
         DllReflection("pelnodexPsyTheraphy.dll", "clsPsyTheraphy").AllConfClick(0)
+    End Sub
+
+    ' The inpatient medication guide of the host screen (frmEMRJinchal), else the product's module of that name.
+    Private Sub tsmi기타_입원환자복약지도정보_Click(sender As Object, e As EventArgs) Handles tsmi기타_입원환자복약지도정보.Click
+        If patientMedicineGuide IsNot Nothing Then patientMedicineGuide.Invoke() Else tsmiModule_Click(sender, e)
     End Sub
 
     ' The other items open screens of the product's other modules.
@@ -197,7 +203,6 @@ Partial Public Class ClinicMenu
             tsmi기타_DRG분류별상병수술조회.Click,
             tsmi기타_Transfer요청리스트.Click,
             tsmi기타_일자별환자기록지.Click,
-            tsmi기타_입원환자복약지도정보.Click,
             tsmi기타_외출외박리스트.Click,
             tsmi기타_치매검사결과리스트.Click,
             tsmi기타_특정질병환자정보조회DUR.Click,

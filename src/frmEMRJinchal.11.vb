@@ -433,6 +433,13 @@ JrReadFalse:
         ChartCheck(chart)
     End Sub
 
+    ' 입원환자 복약지도 정보 (ClinicMenu's patientMedicineGuide): the guide's query for the patient's drugs, opened through the product's modules.
+    Public Sub PatientMedicineGuide()
+        Dim medCount As Integer, tmedCount As Integer, tmedInfo As String = ""
+        Dim medInfo As String = patientMedicineSeek(medCount, tmedInfo, tmedCount)
+        ShowModule("입원환자 복약지도 정보", patientInfoSeek(medCount, medInfo))
+    End Sub
+
     ' FirstSetting's passed orders are saved through the screen's save.
     Private Function saveClicked(EMRCertTrue As Boolean) As Boolean
         Return SaveRtn(1, EMRCertTrue)
@@ -471,8 +478,8 @@ JrReadFalse:
     Private Sub bBtn청구사전점검_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn청구사전점검.ItemClick
         jMod.SaveRtn.RunPrecheck(1, False, True, txt_SmartCheck, AddressOf Read_JinryoGaesan)
     End Sub
-    Private Sub ShowModule(screenName As String)
-        DllReflection("cspModules.dll", "clsModules").Show(screenName, UserRecord, JrRecord.Chart)
+    Private Sub ShowModule(screenName As String, Optional patient As Object = Nothing)
+        DllReflection("cspModules.dll", "clsModules").Show(screenName, UserRecord, If(patient, JrRecord.Chart))
     End Sub
 
     ' The visit save (port of frmNewHJinchal.SaveRtn): rights, header checks, diagnoses, status, e-sign, then the orders through frmPrescription.JrSave.

@@ -15,6 +15,7 @@ Imports DevExpress.XtraBars
 Imports FarPoint.Win.Spread.CellType
 Imports ComPublic
 Imports ComPublic.Public1
+Imports pelnodexModCommon
 
 Partial Public Class frmEMRJinchal
     Inherits DevComponents.DotNetBar.OfficeForm
