@@ -212,17 +212,6 @@ Namespace pelnodexModCommon
                     New MySqlParameter("@m", message & ""))
             Return False
         End Function
-
-        ' Restores the sizes kept in a screen's settings: each entry "control name,width,height" (the form by its own name).
-        Public Sub ControlsSize_Load(frm As Control, list As Specialized.StringCollection)
-            If list Is Nothing Then Exit Sub
-            For Each entry As String In list
-                Dim p() As String = Split(entry & "", ",")
-                If p.Length < 3 OrElse Not IsNumeric(p(1)) OrElse Not IsNumeric(p(2)) Then Continue For
-                Dim c As Control = If(p(0) = frm.Name, frm, frm.Controls.Find(p(0), True).FirstOrDefault())
-                If c IsNot Nothing Then c.Size = New Size(CInt(p(1)), CInt(p(2)))
-            Next
-        End Sub
     End Module
 
     ' The right-click menu of the screens' text boxes: cut, copy, paste and select all (…2: copy and select all).
