@@ -452,12 +452,6 @@ JrReadFalse:
     Private Sub EMRFormChartShow()
         Call New JinModule.FormsLib.EMRForm(Me).Show_FormList()
     End Sub
-    Private Sub EMRFormTabletShow(emrGubun As String, emrSetup As String)
-        jMod.Tablet.CallChart()
-    End Sub
-    Private Sub EMRChartTabletShow(ctAuto As Double, emrGubun As String, emrSetup As String)
-        jMod.Tablet.ShowViewer()
-    End Sub
 
     ' Alt+B/D/H/L/T/W and their bar items: screens of the product's other modules, except the claim pre-check.
     Private Sub bBtn입원환자약정수납_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn입원환자약정수납.ItemClick

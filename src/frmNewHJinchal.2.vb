@@ -10,8 +10,6 @@ Partial Public Class frmNewHJinchal
 
     Public WithEvents txt_tdbTime As DevExpress.XtraEditors.TextEdit
 
-    Public Property frmJinryoImage As ComPublic.frmJinryoImage
-    Public Property frmChamgo As ComPublic.frmConsultation
 
 
     Private WithEvents tabMoving As pelnodexModCommon.TabMoving
@@ -216,8 +214,7 @@ Partial Public Class frmNewHJinchal
 #Region "사용자 컨트롤 클리어"
 
     ''' <summary>
-    ''' frmChamgo is a public property. It must be assigned before this runs, or
-    ''' the mCancel call fails on Nothing.
+    ''' frmChamgo is created with the screen, so the mCancel call always has its sub-form.
     ''' </summary>
     Private Sub Clear_Sub_UC()
         frmCalendar.calClear()

@@ -22,7 +22,6 @@ Partial Public Class frmNewHJinchal
 
 #End Region
 
-    Public Property frmChamgo As frmConsultation
 
     Public Function JinryoRead(ByVal Saup As String, ByVal Weibgu As String, ByVal Chart As String, ByVal Ibymd As String, ByVal Yuhyung As String, ByVal Jinchal As String, ByVal Ymd As String,
                                Optional ByVal Chojae As String = "", Optional ByVal Gongsang As String = "", Optional ByVal jTime As String = "", Optional ByVal Yewe As String = "", Optional ByVal Chymd As String = "",

@@ -81,10 +81,6 @@ Partial Public Class frmNewJinchal
         UserPatientBunryu1.Clear()
     End Sub
 
-    Private Sub SettingLoad_TabMoving()
-        tabMoving.Load(mySet.NewJinchal_TabMainSetting)
-    End Sub
-
     Private Sub ControlsLoad()
         If mySet.NewJinchal_ControlsSize?.Count > 0 Then
             ControlsSize_Load(Me, mySet.NewJinchal_ControlsSize)
@@ -114,19 +110,6 @@ Partial Public Class frmNewJinchal
         ElseIf BaseListR.투석실.투석오더사용여부 Then
             inputController.ShowToosuk(mUsrR, JR.Auto, left, pnlBody.Top, width, pnlBody.Height, True)
         End If
-    End Sub
-
-    Private Sub LoadChartFromTablet()
-        jMod.Tablet.LoadChartFromTablet(Sub(result) JrSet(result.chart, result.yuhyung, result.jinchal, Format(Schedule, "yyyyMMdd"), result.chojae))
-    End Sub
-
-    ' A chart sent from the touch pad (SungMinNetworks): its waiting-list type, else the last insurance type, as in frmEMRJinchal.
-    Private Sub SungMinNetWorksLoad(chart As String)
-        Dim ymd As String = Schedule.ToString("yyyyMMdd")
-        Dim jds As List(Of JdModel) = JdData.GetList("jd_yuhyung", Nothing, chart, ymd, Nothing, Nothing, "AND jd_check < '4' ")
-        Dim Yuhyung As String = If(Weibgu = "2" AndAlso jds.Count > 0, jds(0).Yuhyung, "")
-        If Yuhyung = "" Then Yuhyung = BhData.GetModel_LastYmd(chart, ymd, "bh_yuhyung").Yuhyung
-        JrSet(chart, Yuhyung, "", ymd)
     End Sub
 
     ' Opens a visit: access right, room/business check, JinryoRead, then the header and the sub-forms.
