@@ -58,7 +58,7 @@ Partial Public Class frmEMRJinchal
         myInput = Replace(Replace(txt_tdbTime.Text, ":", ""), " ", "")
         ' Only exactly four digits forming a valid HH:MM are kept, e.g. "09:30" gives "0930".
         ' "9:30" (three digits) or "25:00" (invalid hour) fall back to the current time.
-        ojrR.Time = If(Len(myInput) = 4 AndAlso IsNumeric(myInput) AndAlso IsDate(Left(myInput, 2) & ":" & Mid(myInput, 3, 2)), myInput, Format(Now, "HHmm"))
+        ojrR.Time = If(Len(myInput) = 4 AndAlso IsNumeric(myInput) AndAlso IsDate(Strings.Left(myInput, 2) & ":" & Mid(myInput, 3, 2)), myInput, Format(Now, "HHmm"))
 
         ojrR.Yewe = Trim(txt_Yewe.Text)
 
@@ -386,7 +386,7 @@ Partial Public Class frmEMRJinchal
         Dim DbName1 As String, JyTblNm As String
 
         DbName1 = DbName & Saup
-        JyTblNm = JYTABLE & Left(Ymd, 6)
+        JyTblNm = JYTABLE & Strings.Left(Ymd, 6)
 
         ' Deletion uses the form's JrRecord and its Weibgu with the given Ymd and bohunGubun; the
         ' result is IlDelete's.

@@ -15,6 +15,7 @@ Imports DevComponents.AdvTree
 Imports ComPublic
 Imports System.Windows.Forms.VisualStyles
 Imports System.ComponentModel
+Imports DevExpressLib.BarButtonItemL.Extensions
 
 Partial Public Class frmNewJinchal
     Inherits DevComponents.DotNetBar.OfficeForm
