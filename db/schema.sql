@@ -365,3 +365,20 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sE
+USE cs2002;
+-- The kind and text of a progress note (prog_gubun 'A' 경과기록, 'B' 의사지시기록, 'F' 검안실경과; userProgressNoteOnlyHistory).
+ALTER TABLE progressnote ADD COLUMN IF NOT EXISTS prog_gubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS prog_memo TEXT;
+-- The eye examination of a visit, one row per item (pelnodexControls.안과검사.User안과검사).
+CREATE TABLE IF NOT EXISTS eyeexam (
+  ee_chart VARCHAR(100) NOT NULL DEFAULT '', ee_ymd VARCHAR(100) NOT NULL DEFAULT '', ee_item VARCHAR(100) NOT NULL DEFAULT '', ee_od VARCHAR(100) DEFAULT '', ee_os VARCHAR(100) DEFAULT '',
+  ee_jinchal VARCHAR(100) DEFAULT '', ee_user VARCHAR(100) DEFAULT '', ee_uptime VARCHAR(100) DEFAULT '', PRIMARY KEY (ee_chart, ee_ymd, ee_item)
+);
+-- The EMR forms the 서식 menu lists (pelnodexControls.EMRFormContextMenuStrip).
+CREATE TABLE IF NOT EXISTS emrform (ef_code VARCHAR(10) NOT NULL PRIMARY KEY, ef_myung VARCHAR(100) DEFAULT '', ef_seq INT DEFAULT 0);
+-- The consent forms the 동의서 menu sends to the tablet PC, and the sends the tablet reads (pelnodexControls.ContextMenuTabletPcCall).
+CREATE TABLE IF NOT EXISTS tabletconsent (tc_code VARCHAR(10) NOT NULL PRIMARY KEY, tc_name VARCHAR(100) DEFAULT '');
+CREATE TABLE IF NOT EXISTS tabletconsentcall (
+  tcc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, tcc_id VARCHAR(100) DEFAULT '', tcc_chart VARCHAR(100) DEFAULT '', tcc_code VARCHAR(10) DEFAULT '',
+  tcc_name VARCHAR(100) DEFAULT '', tcc_time VARCHAR(100) DEFAULT ''
+);

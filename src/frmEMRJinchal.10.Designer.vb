@@ -28,10 +28,10 @@ Partial Class frmEMRJinchal
     Friend WithEvents bBtn서식메인 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TabPl_opHistory As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents stabi_opHistory As DevComponents.DotNetBar.TabItem
-    Friend WithEvents uOpHistory As cspControls.userProgressNoteOnlyHistory
+    Friend WithEvents uOpHistory As pelnodexControls.userProgressNoteOnlyHistory
     Friend WithEvents TabControlPanel12 As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents stabi_opHistory1 As DevComponents.DotNetBar.TabItem
-    Friend WithEvents uOpHistory1 As cspControls.userProgressNoteOnlyHistory
+    Friend WithEvents uOpHistory1 As pelnodexControls.userProgressNoteOnlyHistory
     Friend WithEvents chkPatientIndex As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents bbtn환자안전사고보고 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents btnCommonForm_Main As DevComponents.DotNetBar.ButtonItem

@@ -641,7 +641,7 @@ Partial Class frmEMRJinchal
         'uOpHistory
         Me.uOpHistory.Column1Width = 155
         Me.uOpHistory.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.uOpHistory.Kind_ProgressNote = cspControls.userProgressNote.Kind.검안실
+        Me.uOpHistory.Kind_ProgressNote = pelnodexControls.userProgressNote.Kind.검안실경과
         Me.uOpHistory.Location = New System.Drawing.Point(1, 1)
         Me.uOpHistory.Name = "uOpHistory"
         Me.uOpHistory.Size = New System.Drawing.Size(499, 376)

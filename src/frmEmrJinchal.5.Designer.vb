@@ -559,7 +559,7 @@ Partial Class frmEMRJinchal
         Me.tsmi3모니터링.Size = New System.Drawing.Size(175, 22)
         Me.tsmi3모니터링.Tag = "BZ00000050"
         Me.tsmi3모니터링.Text = "모니터링"
-        Me.tClickCaller.Kind = cspControls.TClickCaller.TClickKind.Form
+        Me.tClickCaller.Kind = pelnodexControls.TClickCaller.TClickKind.Form
         Me.tClickCaller.ParentForm = Me
         Me.txt_Jungsang.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txt_Jungsang.Dock = System.Windows.Forms.DockStyle.Fill
