@@ -82,11 +82,15 @@ Namespace pelnodexControls.안과검사
             Msg("저장되었습니다.")
         End Sub
 
-        ' Enter on the last cell: back to the first value (처음으로_돌리기) or stay.
+        ' Enter at a row's end: the next row's first value; on the last row back to the first (처음으로_돌리기) or stay.
         Private Sub spr_DialogKey(sender As Object, e As FarPoint.Win.Spread.DialogKeyEventArgs)
             Dim s = spr.ActiveSheet
-            If e.KeyCode <> Keys.Enter OrElse s.ActiveRowIndex < s.RowCount - 1 OrElse s.ActiveColumnIndex < s.ColumnCount - 1 Then Return
-            If EeLocation = Controller.안과검사.EeLocation.처음으로_돌리기 Then s.SetActiveCell(0, 1)
+            If e.KeyCode <> Keys.Enter OrElse s.ActiveColumnIndex < s.ColumnCount - 1 Then Return
+            If s.ActiveRowIndex < s.RowCount - 1 Then
+                s.SetActiveCell(s.ActiveRowIndex + 1, 1)
+            ElseIf EeLocation = Controller.안과검사.EeLocation.처음으로_돌리기 Then
+                s.SetActiveCell(0, 1)
+            End If
             e.Handled = True
         End Sub
     End Class
