@@ -461,8 +461,6 @@ CREATE TABLE IF NOT EXISTS usercert (uc_id VARCHAR(100) NOT NULL PRIMARY KEY, uc
 ALTER TABLE cstemplate.jr ADD COLUMN IF NOT EXISTS jr_incert VARCHAR(100) DEFAULT '';
 -- sE
 USE cs2002;
--- The kind and text of a progress note (prog_gubun 'A' 경과기록, 'B' 의사지시기록, 'F' 검안실경과; userProgressNoteOnlyHistory).
-ALTER TABLE progressnote ADD COLUMN IF NOT EXISTS prog_gubun VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS prog_memo TEXT;
 -- The eye examination of a visit, one row per item (pelnodexControls.안과검사.User안과검사).
 CREATE TABLE IF NOT EXISTS eyeexam (
   ee_chart VARCHAR(100) NOT NULL DEFAULT '', ee_ymd VARCHAR(100) NOT NULL DEFAULT '', ee_item VARCHAR(100) NOT NULL DEFAULT '', ee_od VARCHAR(100) DEFAULT '', ee_os VARCHAR(100) DEFAULT '',
