@@ -365,3 +365,11 @@ CREATE TABLE IF NOT EXISTS hchoep (
 -- A button's diagnoses and orders are numbered apart (hotl_seq 1..n each), so the kind belongs to the key; the number sorts as a number.
 ALTER TABLE cstemplate.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
 ALTER TABLE cs2002.hotkeylist MODIFY hotl_seq INT DEFAULT 0, DROP PRIMARY KEY, ADD PRIMARY KEY (hotl_id, hotl_tab, hotl_button, hotl_hanbang, hotl_gubun, hotl_seq);
+-- sB
+-- The reception row's fields the patient list (ComPublic.frmJdIb) hands to the screens: insurance kind, tax, exam
+-- index, ER, non-face-to-face kind and the reception's extra fields.
+ALTER TABLE cs2002.jd ADD COLUMN IF NOT EXISTS jd_gongsang VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_kwase VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jd_gumjin VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_er VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_nonftf VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jd_etc15 VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_etc16 VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_etc23 VARCHAR(100) DEFAULT '';
+-- A visit diagnosis's department and special code (ComPublic.frmSkCodes; jsRecord.Kwamok/SpecialCode).
+ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_spcode VARCHAR(100) DEFAULT '';
