@@ -67,7 +67,7 @@ Namespace ComPublic
             For Each k In {("js", "상병"), ("jy", "처방")}
                 Dim table As String = Pick("", Public_Main, k.Item1.ToUpper() & "TABLE", k.Item1) & ym
                 If Not TableExist(myCon, "", db, table) Then Continue For
-                Dim f As String = If(k.Item1 = "js", "js_skcode, '', 0, 0, 0", "jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto")
+                Dim f As String = If(k.Item1 = "js", "js_skcode, (SELECT sk_kormyung FROM " & WSREC.DBDir & ".sk WHERE sk_code = js_skcode ORDER BY sk_ymd DESC LIMIT 1), 0, 0, 0", "jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto")
                 Dim dt = My_SELECT(myCon, "SELECT " & f & " FROM " & table & " WHERE " & k.Item1 & "_saup = @s AND " & k.Item1 & "_weibgu = @w AND " & k.Item1 & "_chart = @c AND " &
                                    k.Item1 & "_yuhyung = @u AND " & k.Item1 & "_jinchal = @j AND " & k.Item1 & "_ymd = @y AND IFNULL(" & k.Item1 & "_dc, '') <> '1' ORDER BY " & k.Item1 & "_dup", db, p())
                 For Each d As DataRow In dt.Rows
