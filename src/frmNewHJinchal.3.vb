@@ -190,7 +190,7 @@ Partial Public Class frmNewHJinchal
         Dim SetPublicMainAction As New Action(Of UserControl, Control, Boolean)(
         Sub(uCtrl As UserControl, pnl As Control, LinkPublicMain As Boolean)
             If LinkPublicMain Then
-                uCtrl.Public_Main = Me
+                CObj(uCtrl).Public_Main = Me
             End If
             uCtrl.Dock = DockStyle.Fill
             Controls.Add(uCtrl)
@@ -200,7 +200,7 @@ Partial Public Class frmNewHJinchal
         Dim SetFormAction As New Action(Of Form, Control, Boolean)(
         Sub(form As Form, pnl As Control, LinkPublicMain As Boolean)
             If LinkPublicMain Then
-                form.Public_Main = Me
+                CObj(form).Public_Main = Me
             End If
 
             ' A top-level form cannot be added to a panel, so TopLevel must be False before the
