@@ -474,3 +474,11 @@ CREATE TABLE IF NOT EXISTS tabletconsentcall (
   tcc_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, tcc_id VARCHAR(100) DEFAULT '', tcc_chart VARCHAR(100) DEFAULT '', tcc_code VARCHAR(10) DEFAULT '',
   tcc_name VARCHAR(100) DEFAULT '', tcc_time VARCHAR(100) DEFAULT ''
 );
+-- sB
+-- The reception row's fields the patient list (ComPublic.frmJdIb) hands to the screens: insurance kind, tax, exam
+-- index, ER, non-face-to-face kind and the reception's extra fields.
+ALTER TABLE cs2002.jd ADD COLUMN IF NOT EXISTS jd_gongsang VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_kwase VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jd_gumjin VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_er VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_nonftf VARCHAR(100) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS jd_etc15 VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_etc16 VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS jd_etc23 VARCHAR(100) DEFAULT '';
+-- A visit diagnosis's department and special code (ComPublic.frmSkCodes; jsRecord.Kwamok/SpecialCode).
+ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_kwamok VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS js_spcode VARCHAR(100) DEFAULT '';
