@@ -1,4 +1,5 @@
 Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports ComPublic
 Imports pelnodexModCommon
 Imports pelnodexModCommon.modCommon
 
