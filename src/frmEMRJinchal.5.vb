@@ -261,7 +261,7 @@ Partial Public Class frmEMRJinchal
         psR = Nothing
     End Sub
 
-    Public Sub Read_IB(ByVal jdR As JdIbRecord)
+    Public Sub Read_IB(ByVal jdR As JdIbRecord) Implements IPublicMainJin.Read_IB
         Dim cwork As String
 
         Dim mJaeJin As String = ""

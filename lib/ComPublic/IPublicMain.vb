@@ -17,6 +17,7 @@ Namespace ComPublic
 
     Public Interface IPublicMainJin
         Inherits IPublicMain
+        Sub Read_IB(jdR As JdIbRecord)
         Sub Read_CalDB()
         Function DoctorRecord_WrittingCheck(Optional Gubun As String = "") As Boolean
         Sub RollPrintObject(Roll() As RollJy)
