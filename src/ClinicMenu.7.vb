@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports pelnodexVarSetup.clsVarSetup
 Imports pelnodexModCommon.modCommon
@@ -26,19 +25,12 @@ Partial Public Class ClinicMenu
     ' The host names these differently: JR/mUsrR/Js (frmNewJinchal), JrRecord/UserRecord/JsRecords (frmEMRJinchal),
     ' _mainRecord/_currentUser/_symptomRecords (frmNewHJinchal, where HANBANG and EMRSignAuto are private).
     Private Function HostValue(ParamArray names() As String) As Object
-        Const flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        For Each n In names
-            Dim f = main.GetType().GetField(n, flags)
-            If f IsNot Nothing Then Return f.GetValue(main)
-            Dim p = main.GetType().GetProperty(n, flags)
-            If p IsNot Nothing Then Return p.GetValue(main)
-        Next
-        Return Nothing
+        Return pelnodexModCommon.modCommon.HostValue(main, names)
     End Function
 
     Private ReadOnly Property PatientRecord As jrRecord
         Get
-            Return HostValue("JR", "JrRecord", "_mainRecord")
+            Return HostValue(HostJrNames)
         End Get
     End Property
     Private ReadOnly Property CurrentUser As userRecord

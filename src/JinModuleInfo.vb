@@ -1,4 +1,4 @@
-Imports System.Reflection
+Imports pelnodexModCommon.modCommon
 Imports pelnodexCalculateStructure.clsCalculateStructure
 
 ' The base of every JinModule library: the screen it works for (publicMain) and that screen's visit state, read
@@ -11,33 +11,12 @@ Public Class JinModuleInfo
         Me.publicMain = publicMain
     End Sub
 
-    Private Function Member(names As String()) As MemberInfo
-        If publicMain Is Nothing Then Return Nothing
-        Const flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
-        For Each n As String In names
-            Dim t As Type = publicMain.GetType()
-            Do While t IsNot Nothing
-                Dim f As FieldInfo = t.GetField(n, flags Or BindingFlags.DeclaredOnly)
-                If f IsNot Nothing Then Return f
-                Dim p As PropertyInfo = t.GetProperty(n, flags Or BindingFlags.DeclaredOnly)
-                If p IsNot Nothing AndAlso p.GetIndexParameters().Length = 0 Then Return p
-                t = t.BaseType
-            Loop
-        Next
-        Return Nothing
-    End Function
-
     Protected Function GetValue(ParamArray names As String()) As Object
-        Dim m As MemberInfo = Member(names)
-        If TypeOf m Is FieldInfo Then Return DirectCast(m, FieldInfo).GetValue(publicMain)
-        If TypeOf m Is PropertyInfo Then Return DirectCast(m, PropertyInfo).GetValue(publicMain, Nothing)
-        Return Nothing
+        Return HostValue(publicMain, names)
     End Function
 
     Protected Sub SetValue(value As Object, ParamArray names As String())
-        Dim m As MemberInfo = Member(names)
-        If TypeOf m Is FieldInfo Then DirectCast(m, FieldInfo).SetValue(publicMain, value)
-        If TypeOf m Is PropertyInfo Then DirectCast(m, PropertyInfo).SetValue(publicMain, value, Nothing)
+        HostSet(publicMain, value, names)
     End Sub
 
     Private Function GetOr(Of T)(ParamArray names As String()) As T
@@ -48,10 +27,10 @@ Public Class JinModuleInfo
 
     Public Property JR As jrRecord
         Get
-            Return GetOr(Of jrRecord)("JR", "JrRecord", "_mainRecord")
+            Return GetOr(Of jrRecord)(HostJrNames)
         End Get
         Set(value As jrRecord)
-            SetValue(value, "JR", "JrRecord", "_mainRecord")
+            SetValue(value, HostJrNames)
         End Set
     End Property
     Public ReadOnly Property JN As jnRecord

@@ -7,12 +7,8 @@ Imports pelnodexModCommon.modCommon
 Namespace ComPublic
     Friend Module MainLink
         Function MainJr(main As Object) As jrRecord
-            If main IsNot Nothing Then
-                For Each n In {"JR", "JrRecord", "_mainRecord"}
-                    Dim f = main.GetType().GetField(n)
-                    If f IsNot Nothing AndAlso f.FieldType Is GetType(jrRecord) Then Return CType(f.GetValue(main), jrRecord)
-                Next
-            End If
+            Dim o = pelnodexModCommon.modCommon.HostValue(main, HostJrNames)
+            If TypeOf o Is jrRecord Then Return CType(o, jrRecord)
             Dim jr As New jrRecord
             jr.Saup = "" : jr.Chart = "" : jr.Weibgu = "" : jr.Yuhyung = "" : jr.Jinchal = "" : jr.Ymd = ""
             Return jr
@@ -31,9 +27,7 @@ Namespace ComPublic
 
         ' A field of the screen, public or not (the oriental screen keeps HANBANG, DbName and its table names private).
         Function MainField(main As Object, name As String) As Object
-            If main Is Nothing Then Return Nothing
-            Dim f = main.GetType().GetField(name, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Return f?.GetValue(main)
+            Return pelnodexModCommon.modCommon.HostValue(main, name)
         End Function
 
         ' A table or database name: the sub-form's own when the screen set it, else the screen's, else the default.

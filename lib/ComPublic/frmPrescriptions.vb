@@ -2,7 +2,6 @@
 ' sprCb holds the visit's order lines (sheet 진료내역, and PRN / 인슐린처방 for inpatients), loaded from and saved to the
 ' month's visit tables (jr/jy/js/jc<yyyyMM> in the screen's visit database & site); codes come from ys/hys (else the
 ' fee codes mc/hmc). The saves leave their changes in jinryohis.
-Imports System.Reflection
 Imports MySql.Data.MySqlClient
 Imports FarPoint.Win.Spread
 Imports pelnodexModCommon
@@ -14,19 +13,12 @@ Namespace ComPublic
     ' What the sub-forms read of the screen that hosts them (their Public_Main): its fields, public or not.
     Friend Module SubFormHost
         Function HostValue(host As Object, name As String, def As Object) As Object
-            If host Is Nothing Then Return def
-            Dim fl = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
-            Dim f = host.GetType().GetField(name, fl)
-            If f IsNot Nothing Then Return If(f.GetValue(host), def)
-            Dim p = host.GetType().GetProperty(name, fl)
-            If p IsNot Nothing AndAlso p.GetIndexParameters().Length = 0 Then Return If(p.GetValue(host, Nothing), def)
-            Return def
+            Return If(pelnodexModCommon.modCommon.HostValue(host, name), def)
         End Function
 
-        ' The visit the screen is on (JrRecord, or _mainRecord on the oriental screen).
+        ' The visit the screen is on.
         Function HostJr(host As Object) As jrRecord
-            Dim o = HostValue(host, "JrRecord", Nothing)
-            If o Is Nothing Then o = HostValue(host, "_mainRecord", Nothing)
+            Dim o = pelnodexModCommon.modCommon.HostValue(host, HostJrNames)
             If o IsNot Nothing Then Return CType(o, jrRecord)
             Dim jr As New jrRecord
             jr.Initialize()
