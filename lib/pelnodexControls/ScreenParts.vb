@@ -1,6 +1,5 @@
 ' Stands in for the in-house pelnodexControls parts the consultation screens place (the files also name them
-' cspControls): TClickCaller, RichTextBoxFontControler, UserFlyOutPanel, and the members containers the files import
-' (uComControls, clsOracleConnect, ControlExtensions) of which they call nothing.
+' cspControls): TClickCaller, RichTextBoxFontControler, UserFlyOutPanel.
 Imports System.ComponentModel
 
 Namespace pelnodexControls
@@ -92,16 +91,4 @@ Namespace pelnodexControls
             If Visible Then BringToFront()
         End Sub
     End Class
-
-    ' Imported by frmNewHJinchal.5.vb; nothing of it is called.
-    Public Module uComControls
-    End Module
-
-    ' Imported by frmNewJinchal.5.vb; nothing of it is called.
-    Public Class clsOracleConnect
-    End Class
-
-    ' Imported by frmEMRJinchal.vb; nothing of it is called.
-    Public Module ControlExtensions
-    End Module
 End Namespace
