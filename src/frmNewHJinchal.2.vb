@@ -80,10 +80,6 @@ Partial Public Class frmNewHJinchal
         careR.Initialize()
         _ganhoData = New Methods.GanhoRec
 
-        ' Runs after the reset, so the first chart load fills the fresh _mainRecord rather than
-        ' the previous patient's.
-        Methods.FirstChartLoad(Me, _currentUser, _mainRecord, PGNAME, EMRSignAuto)
-
     End Sub
     ''' <summary>
     ''' Resets the patient header, check boxes, counters and window title, and reloads the visit

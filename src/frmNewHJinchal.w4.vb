@@ -7,6 +7,14 @@ Imports pelnodexModCommon.modCommon
 Partial Public Class frmNewHJinchal
     Private ReadOnly WaitControl As New WaitControlLib(Me)
 
+    ' What the start gives the screen before FirstSetting: its name (한방수납등록 is the one that is no consultation
+    ' room: JINSU False) and the user.
+    Friend Sub SetEntry(pgName As String, user As pelnodexVarSetup.clsVarSetup.userRecord)
+        PGNAME = pgName
+        JINSU = pgName <> "한방수납등록"
+        _currentUser = user
+    End Sub
+
     <Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="LockWindowUpdate")>
     Private Shared Function NativeLockWindowUpdate(hWnd As IntPtr) As Boolean
     End Function

@@ -1,0 +1,130 @@
+Imports ComPublic
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+
+' The screen's buttons, menu entries and form events.
+Partial Public Class frmNewHJinchal
+    Private Sub btnTop저장_Click(sender As Object, e As EventArgs) Handles btnTop저장.Click
+        SaveAndClear(1)
+    End Sub
+
+    Private Sub bBtn입원으로저장_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn입원으로저장.ItemClick
+        SaveAndClear(3)
+    End Sub
+
+    Private Sub SaveAndClear(saveGubun As Integer)
+        If Not SaveRtn(saveGubun) Then Exit Sub
+        Clear_All()
+        _formJdIb.mSearch()
+        txt_Chart.Focus()
+    End Sub
+
+    Private Sub btnTop삭제_Click(sender As Object, e As EventArgs) Handles btnTop삭제.Click
+        Call New JinModule.DeleteLib(Me, WaitControl).Delete(JinModule.DeleteLib.Kind.OneDay, Sub(c, y, j, d) JrSet(c, y, j, d))
+    End Sub
+
+    Private Sub bBtn월삭제_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn월삭제.ItemClick
+        Call New JinModule.DeleteLib(Me, WaitControl).Delete(JinModule.DeleteLib.Kind.AllDay, Sub(c, y, j, d) JrSet(c, y, j, d))
+    End Sub
+
+    Private Sub btnTop취소_Click(sender As Object, e As EventArgs) Handles btnTop취소.Click
+        DoctorRecord_WrittingCheck()
+        Clear_All()
+        txt_Chart.Focus()
+    End Sub
+
+    Private Sub btnTop조회_Click(sender As Object, e As EventArgs) Handles btnTop조회.Click
+        _formJdIb.mSearch()
+    End Sub
+
+    Private Sub btnTop종료_Click(sender As Object, e As EventArgs) Handles btnTop종료.Click
+        Close()
+    End Sub
+
+    Private Sub btnTopPrint_Click(sender As Object, e As EventArgs) Handles btnTopPrint.Click
+        Call New JinModule.PrintLib(Me).DoctorOrderSheet(DoctorOrderPrintType.전체)
+    End Sub
+
+    Private Sub bBtn청구사전점검_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn청구사전점검.ItemClick
+        jMod.SaveRtn.RunPrecheck(1, False, True, txt_SmartCheck, AddressOf Read_JinryoGaesan)
+    End Sub
+
+    Private Sub bBtn일괄전자서명_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn일괄전자서명.ItemClick
+        batchCertList(True)
+    End Sub
+
+    Private Sub btnTop단축키_Click(sender As Object, e As EventArgs) Handles btnTop단축키.Click
+        Dim fr As New frmHotKey(HANBANG) With {.CurrentUser = _currentUser}
+        fr.ShowDialog()
+        HotKey1.DataLoad(Me)
+    End Sub
+
+    ' A hotkey button: its orders go into the order grid, its diagnoses into the diagnosis list.
+    Private Sub HotKey1_ButtonClicked(Ys() As clsHotKey.HotkeyListRecord, Sk() As clsHotKey.HotkeyListRecord) Handles HotKey1.ButtonClicked
+        For Each item In If(Ys, {})
+            frmPrescription.OrderInsert_Ys(item.Code, item.weCode, item.Gu, item.ilto, item.Haesu, 1, item.Yongbup, item.Chamgo, item.Gubun, False, "", "", "", "", "", "", "")
+        Next
+        For Each item In If(Sk, {})
+            frmSkcodes.SkInsert(item.Code, item.Myung)
+        Next
+    End Sub
+
+    Private Sub bBtn진료수정이력조회_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn진료수정이력조회.ItemClick
+        With _mainRecord
+            Call New frm진료수정이력조회(_currentUser, .Saup, .Weibgu, .Chart, .Yuhyung, .Jinchal, .Ymd, HANBANG).Show()
+        End With
+    End Sub
+
+    ' The patient's identity card.
+    Private Sub lblTop2_차트_Click(sender As Object, e As EventArgs) Handles lblTop2_차트.Click
+        If _mainRecord.Chart = "" Then Exit Sub
+        Dim wjr As New wjForm.WJR_Record With {.Chart = _mainRecord.Chart, .Jumin = _workRecord.Jumin, .Suname = _mainRecord.Suname, .MobilePhone = _workRecord.hpTel,
+            .PiboName = _workRecord.Piboname, .SaupKiho = _workRecord.SaupKiho, .SaupName = _workRecord.Saupmyung, .SagoYmd = _workRecord.Sagoymd,
+            .ReferenceDate = Schedule, .Juso = _workRecord.juso, .JungNo = _mainRecord.Jungno, .CaseType = _mainRecord.Yuhyung, .Gender = _mainRecord.Sex}
+        Call New wjForm With {.CurrentUser = _currentUser, .LogAuto = LogAuto, .CurrentRecord = wjr}.ShowDialog()
+    End Sub
+
+    Private Sub btnTop_초진차트_Click(sender As Object, e As EventArgs) Handles btnTop_초진차트.Click
+        Methods.FirstChartLoad(Me, _currentUser, _mainRecord, PGNAME, EMRSignAuto)
+    End Sub
+
+    Private Sub btnTop_EMR뷰어_Click(sender As Object, e As EventArgs) Handles btnTop_EMR뷰어.Click
+        jMod.Forms.Show_EMRViewerLoad(Me, False, Weibgu)
+    End Sub
+
+    Private Sub btnTop_서식관리_Click(sender As Object, e As EventArgs) Handles btnTop_서식관리.Click
+        Call New JinModule.FormsLib.EMRForm(Me).Show_FormList()
+    End Sub
+
+    Private Sub btnTop_Consult_Click(sender As Object, e As EventArgs) Handles btnTop_Consult.Click
+        frmChamgo.Tab_Display(0)
+        frmChamgo.Visible = True
+    End Sub
+
+    Private Sub btnTop_Pacs_Click(sender As Object, e As EventArgs) Handles btnTop_Pacs.Click
+        clsPacs.ViewerCallFromChart(_mainRecord.Chart, _mainRecord.Ymd, _mainRecord.Sex, _mainRecord.Suname, _currentUser.ID)
+    End Sub
+
+    ' The product's other modules this screen opens for the patient (receipts, ledgers, results, certificates …).
+    Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop영수증.Click, btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_차트.Click, btnTop_열람관리.Click
+        DllReflection("cspModules.dll", "clsModules").Show(Replace(sender.Text, "&", ""), _currentUser, _mainRecord.Chart)
+    End Sub
+
+    Private Sub OtherModule_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn처방.ItemClick, bBtn전자서명내역조회.ItemClick, bBtn미비기록관리.ItemClick,
+            bBtn유형변환.ItemClick, bBtn처방코드변환.ItemClick, bBtn입원환자약정수납.ItemClick, bBtn수납대장.ItemClick, bBtn발행번호.ItemClick, bBtn의무기록출력.ItemClick,
+            bBtn진료비내역서출력.ItemClick, bBtn진료비납입확인서.ItemClick, bBtn산재후유증상등록.ItemClick, bBtn자보산재환자리스트.ItemClick, bBtn서식메인.ItemClick
+        DllReflection("cspModules.dll", "clsModules").Show(e.Item.Caption, _currentUser, _mainRecord.Chart)
+    End Sub
+
+    Private Sub frmNewHJinchal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        DoctorRecord_WrittingCheck()
+    End Sub
+
+    Private Sub frmNewHJinchal_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        frmChamgo.Close()
+        frmChamgo.Dispose()
+        LoginLogInsert_Out(CInt(LogAuto), _currentUser, PGNAME)
+        If EMRSIGN = 2 AndAlso Trim(EMRSignFile) <> "" AndAlso Dir(EMRSignFile, FileAttribute.Normal) <> "" Then Kill(EMRSignFile)
+        jMod.Dispose()
+    End Sub
+End Class
