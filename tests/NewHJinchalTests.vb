@@ -1,0 +1,275 @@
+Imports System.Reflection
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports melriLin
+
+' The Korean-medicine consultation screen (한방진료실) as the start builds it, driven through its own buttons.
+Public Class NewHJinchalTests
+    Implements IDisposable
+
+    Const Chart As String = "W4NH0001"
+    ReadOnly Ymd As String = Format(Now, "yyyyMMdd")
+    ReadOnly Ym As String = Format(Now, "yyyyMM")
+
+    Sub New()
+        Session()
+        Sql("cs2002", "REPLACE INTO wj (wj_chart, wj_suname, wj_jumin, wj_hptel) VALUES (@p0, '한방환자', '8001011234567', '010-1111-2222')", Chart)
+        Sql("cs2002", "REPLACE INTO bh (bh_chart, bh_yuhyung, bh_chymd) VALUES (@p0, '06', '20000101')", Chart)
+        Sql("cs2002", "REPLACE INTO hsk (sk_code, sk_kormyung, sk_ymd) VALUES ('U2000', '한방상병', '20000101')")
+        Sql("cs2002", "REPLACE INTO hys (ys_code, ys_kormyung, ys_gu) VALUES ('W4NHYS1', '한방침술', '40')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sql("cs2002", "DELETE FROM wj WHERE wj_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM hys WHERE ys_code = 'W4NHYS1'")
+        Sql("cs2002", "DELETE FROM hsk WHERE sk_code = 'U2000'")
+        Sql("cs2002", "DELETE FROM hsjc WHERE sjc_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jinryohis WHERE jh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM baselist WHERE bl_gubun = '진료실' AND bl_code = '바이탈사인분리'")
+        For Each t In {"jr", "jy", "js", "jn", "jc"}
+            If Scalar("information_schema", "SELECT COUNT(*) FROM tables WHERE table_schema = 'csmis1' AND table_name = @p0", t & Ym) > 0 Then
+                Sql("csmis1", "DELETE FROM " & t & Ym & " WHERE " & t & "_chart = @p0", Chart)
+            End If
+        Next
+    End Sub
+
+    ' A menu entry of the screen chosen (its ItemClick handler, as the menu raises it).
+    Private Shared Sub ItemClick(f As Object, name As String)
+        Dim item = Ctl(f, name)
+        f.GetType().GetMethod(name & "_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {item, New DevExpress.XtraBars.ItemClickEventArgs(item)})
+    End Sub
+
+    Private before As List(Of Form)
+
+    ' The screen as the start makes it, shown; no message box may come up on the way.
+    Private Function Open() As frmNewHJinchal
+        before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim f As frmNewHJinchal = Nothing
+        Assert.Empty(Answering(DialogResult.OK, Sub() f = CType(Program.Screens("한방진료실")(), frmNewHJinchal)))
+        f.Show()
+        Return f
+    End Function
+
+    ' Closes the screen and every window opened since Open.
+    Private Sub Done(f As frmNewHJinchal)
+        Answering(DialogResult.No, Sub() f.Close())
+        f.Dispose()
+        For Each w In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+            w.Close() : w.Dispose()
+        Next
+    End Sub
+
+    Private Shared Function Opened(title As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Text = title)
+    End Function
+
+    ' Runs action while the first modal window that opens (other than a message box) is handed to look, then closed.
+    Private Shared Sub Modal(look As Action(Of Form), action As Action)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim w = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm")
+                                   If w Is Nothing Then Return
+                                   timer.Stop()
+                                   look(w)
+                                   w.Close()
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop() : timer.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Field(f As Object, name As String) As Object
+        Return f.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    ' A control of the screen's designer (WithEvents: a property).
+    Private Shared Function Ctl(f As Object, name As String) As Object
+        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Private Shared Sub Click(f As Object, name As String)
+        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+    End Sub
+
+    Private Sub Load(f As frmNewHJinchal)
+        f.mSearch(Chart, "06", "80", Ymd, "1")
+    End Sub
+
+    ' A patient picked loads his visit; with 진료실_바이탈사인분리 on, the vital-signs window opens on him.
+    <Fact>
+    Public Sub LoadsTheVisitAndTheSeparateVitalSigns()
+        Sql("cs2002", "INSERT INTO baselist (bl_gubun, bl_code) VALUES ('진료실', '바이탈사인분리')")
+        Dim f = Open()
+        Try
+            Assert.Empty(Answering(DialogResult.OK, Sub() Load(f)))
+            Assert.Equal(Chart, f.txt_Chart.Text)
+            Assert.Equal("한방환자", f._mainRecord.Suname)
+            Dim vital = TryCast(Application.OpenForms("frmSeperateVital"), frmSeperateVital)
+            Assert.NotNull(vital)
+            Assert.Equal(Chart, Field(Field(vital, "Gan"), "Chart"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 저장 writes the visit, its order and its diagnosis into the oriental side's monthly tables and clears the screen.
+    <Fact>
+    Public Sub SaveWritesTheVisitAndClears()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim presc As ComPublic.frmPrescriptions = Field(f, "frmPrescription")
+            Dim sk As ComPublic.frmSkCodes = Field(f, "frmSkcodes")
+            presc.OrderInsert_Ys("W4NHYS1", "", "", 1, 1, 1, "", "", "", False, "", "", "", "", "", "", "")
+            sk.SkInsert("U2000", "한방상병")
+            Dim shown = Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop저장").PerformClick())
+            Assert.Equal(1L, CLng(Scalar("csmis1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0 AND jr_ymd = @p1", Chart, Ymd)))
+            Assert.Equal("W4NHYS1", Scalar("csmis1", "SELECT jy_yscode FROM jy" & Ym & " WHERE jy_chart = @p0", Chart))
+            Assert.Equal("U2000", Scalar("csmis1", "SELECT js_skcode FROM js" & Ym & " WHERE js_chart = @p0", Chart))
+            Assert.Equal("", f.txt_Chart.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 삭제 (answered Yes) marks the day's visit and its lines deleted and empties the screen.
+    <Fact>
+    Public Sub DeleteMarksTheDayDeleted()
+        For Each t In {"jr", "jy"}
+            Sql("csmis1", "CREATE TABLE IF NOT EXISTS " & t & Ym & " LIKE cstemplate." & t)
+        Next
+        Sql("csmis1", "INSERT INTO jr" & Ym & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_chojae, jr_suname, jr_dc) VALUES ('1','2',@p0,'06','80',@p1,'1','한방환자','')", Chart, Ymd)
+        Sql("csmis1", "INSERT INTO jy" & Ym & " (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_yscode, jy_myung, jy_dup, jy_dc) VALUES ('1','2',@p0,'06','80',@p1,'W4NHYS1','한방침술',1,'')", Chart, Ymd)
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim asked = Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop삭제").PerformClick())
+            Assert.Contains("한방환자님의", asked.First())
+            Assert.Equal("1", Scalar("csmis1", "SELECT jr_dc FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal("1", Scalar("csmis1", "SELECT jy_dc FROM jy" & Ym & " WHERE jy_chart = @p0", Chart))
+            Assert.Equal("", f.txt_Chart.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 취소 empties the screen and the visit.
+    <Fact>
+    Public Sub CancelClearsTheScreen()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Answering(DialogResult.No, Sub() Ctl(f, "btnTop취소").PerformClick())
+            Assert.Equal("", f.txt_Chart.Text)
+            Assert.Equal("", f._mainRecord.Chart)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' A hotkey button: its orders go into the order grid, its diagnoses into the diagnosis list.
+    <Fact>
+    Public Sub HotkeyButtonPutsOrdersAndDiagnoses()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim ys = {New clsHotKey.HotkeyListRecord With {.Code = "W4NHYS1", .ilto = "1", .Haesu = "2"}}
+            Dim sk = {New clsHotKey.HotkeyListRecord With {.Code = "U2000", .Myung = "한방상병"}}
+            f.GetType().GetMethod("HotKey1_ButtonClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {ys, sk})
+            Dim presc As ComPublic.frmPrescriptions = Field(f, "frmPrescription")
+            Assert.True(presc.IRYsDupChk("W4NHYS1", ""))
+            Dim skGrid = CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).sprCBSk.Sheets(0)
+            Assert.Equal("U2000", skGrid.Cells(0, 0).Value)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 단축키 opens the oriental hotkey editor for the user.
+    <Fact>
+    Public Sub HotkeyEditorOpensForTheUser()
+        Dim f = Open()
+        Try
+            Dim editor As frmHotKey = Nothing
+            Modal(Sub(w) editor = TryCast(w, frmHotKey), Sub() Ctl(f, "btnTop단축키").PerformClick())
+            Assert.NotNull(editor)
+            Assert.Equal("doctor1", CType(Field(editor, "CurrentUser"), pelnodexVarSetup.clsVarSetup.userRecord).ID)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 진료수정이력조회 opens the edit history of the visit.
+    <Fact>
+    Public Sub EditHistoryOpensForTheVisit()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            ItemClick(f, "bBtn진료수정이력조회")
+            Assert.NotNull(Application.OpenForms("frm진료수정이력조회"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' The chart label opens the patient's identity card.
+    <Fact>
+    Public Sub ChartLabelShowsTheIdentityCard()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim name As String = Nothing
+            Modal(Sub(w) name = w.Controls.Find("txtSuname", True)(0).Text, Sub() Click(f, "lblTop2_차트_Click"))
+            Assert.Equal("한방환자", name)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 초진차트 asks for a patient when none is loaded, else opens the patient's first-visit chart.
+    <Fact>
+    Public Sub FirstVisitChartOpensFromItsButton()
+        Dim f = Open()
+        Try
+            Assert.Contains("환자를 선택하세요", Answering(DialogResult.OK, Sub() Click(f, "btnTop_초진차트_Click")).Single())
+            Answering(DialogResult.OK, Sub() Load(f))
+            Opened("초진차트")?.Close()
+            Click(f, "btnTop_초진차트_Click")
+            Assert.NotNull(Opened("초진차트"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' The modules no file here holds open for the patient (영수증 here).
+    <Fact>
+    Public Sub ReceiptOpensTheReceiptModule()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Ctl(f, "btnTop영수증").PerformClick()
+            Assert.NotNull(Opened("영수증"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 종료 closes the screen with its hidden reference-note window.
+    <Fact>
+    Public Sub CloseTakesTheHiddenWindowAlong()
+        Dim f = Open()
+        Dim chamgo As Form = Field(f, "frmChamgo")
+        Try
+            Ctl(f, "btnTop종료").PerformClick()
+            Assert.True(f.IsDisposed OrElse Not f.Visible)
+            Assert.True(chamgo.IsDisposed)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+End Class
