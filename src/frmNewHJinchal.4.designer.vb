@@ -726,6 +726,7 @@ Partial Class frmNewHJinchal
         Me.DoubleBuffered = True
         Me.EnableGlass = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "frmNewHJinchal"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "신한방진료실"

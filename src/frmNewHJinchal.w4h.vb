@@ -19,6 +19,64 @@ Partial Public Class frmNewHJinchal
         txt_Chart.Focus()
     End Sub
 
+    ' 재저장: saves, then (inpatients, prescription entry, or 외래재저장리뷰) goes on to the next day's visit, else clears.
+    Private Sub btnTop재저장_Click(sender As Object, e As EventArgs) Handles btnTop재저장.Click
+        Dim jr = _mainRecord
+        If Not SaveRtn(1) Then Exit Sub
+        Dim reSave As New JinModule.ReSaveLib(Me)
+        If Not reSave.GetReLoading(setting) Then
+            Clear_All()
+            _formJdIb.mSearch()
+            txt_Chart.Focus()
+            Exit Sub
+        End If
+        Dim jinchal As String = jr.Jinchal
+        Dim ymd As String = reSave.GetNextYmd(jr.Ymd, jinchal, btnTop재저장.Text, setting)
+        jMod.SetSchedule(getDate(ymd, Schedule))
+        JrSet(jr.Chart, jr.Yuhyung, jinchal, ymd)
+    End Sub
+
+    ' A chart number typed in (digits, made eight long) opens the patient's visit.
+    Private Sub txt_Chart_KeyDown(sender As Object, e As KeyEventArgs) Handles txt_Chart.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If Trim(txt_Chart.Text) = "" Then Exit Sub
+        If Not IsNumeric(txt_Chart.Text) Then
+            Msg("숫자로만 입력하세요", MessageBoxButtons.OK, 1, "")
+            txt_Chart.Text = ""
+            Exit Sub
+        End If
+        JnSeek(Format(Val(txt_Chart.Text), "00000000"), CStr(com_Jinchal.SelectedValue))
+    End Sub
+
+    ' F4/F6/F7 the results; Alt+letter the buttons and menu entries; Ctrl+Alt+Shift turns 재저장 into Next and back.
+    Private Sub frmNewHJinchal_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F4 : btnTop_검사.PerformClick()
+            Case Keys.F6 : btnTop_방사.PerformClick()
+            Case Keys.F7 : btnTop_판독.PerformClick()
+            Case Else
+                If e.Control And e.Alt And e.Shift Then
+                    btnTop재저장.Text = If(btnTop재저장.Text = "Next", "재저장&R", "Next")
+                    Exit Sub
+                End If
+                If Not e.Alt Then Exit Sub
+                Dim item As DevExpress.XtraBars.BarItem = Nothing
+                Select Case e.KeyCode
+                    Case Keys.C : btnTop취소.PerformClick()
+                    Case Keys.F : btnTop_초진차트.PerformClick()
+                    Case Keys.P : btnTop_Pacs.PerformClick()
+                    Case Keys.V : btnTop_EMR뷰어.PerformClick()
+                    Case Keys.Y : btnTop영수증.PerformClick()
+                    Case Keys.W : bBtn청구사전점검_ItemClick(bBtn청구사전점검, Nothing)
+                    Case Keys.B : item = bBtn입원환자약정수납
+                    Case Keys.D : item = bBtn진료비내역서출력
+                    Case Keys.H : item = bBtn유형변환
+                    Case Keys.L : item = bBtn수납대장
+                End Select
+                If item IsNot Nothing Then OtherModule_ItemClick(item, New DevExpress.XtraBars.ItemClickEventArgs(item))
+        End Select
+    End Sub
+
     Private Sub btnTop삭제_Click(sender As Object, e As EventArgs) Handles btnTop삭제.Click
         Call New JinModule.DeleteLib(Me, WaitControl).Delete(JinModule.DeleteLib.Kind.OneDay, Sub(c, y, j, d) JrSet(c, y, j, d))
     End Sub

@@ -7,7 +7,7 @@ Imports melriLin
 Public Class NewHJinchalTests
     Implements IDisposable
 
-    Const Chart As String = "W4NH0001"
+    Const Chart As String = "48410001"
     ReadOnly Ymd As String = Format(Now, "yyyyMMdd")
     ReadOnly Ym As String = Format(Now, "yyyyMM")
 
@@ -96,8 +96,12 @@ Public Class NewHJinchalTests
         f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
     End Sub
 
-    Private Sub Load(f As frmNewHJinchal)
-        f.mSearch(Chart, "06", "80", Ymd, "1")
+    Private Sub Load(f As frmNewHJinchal, Optional chojae As String = "1")
+        f.mSearch(Chart, "06", "80", Ymd, chojae)
+    End Sub
+
+    Private Shared Sub Key(f As Object, handler As String, keyData As Keys)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, New KeyEventArgs(keyData)})
     End Sub
 
     ' A patient picked loads his visit; with 진료실_바이탈사인분리 on, the vital-signs window opens on him.
@@ -268,6 +272,55 @@ Public Class NewHJinchalTests
             Ctl(f, "btnTop종료").PerformClick()
             Assert.True(f.IsDisposed OrElse Not f.Visible)
             Assert.True(chamgo.IsDisposed)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' A chart number typed in and Enter opens the patient's visit; letters are refused.
+    <Fact>
+    Public Sub ChartNumberTypedOpensTheVisit()
+        Dim f = Open()
+        Try
+            f.txt_Chart.Text = "48A"
+            Assert.Contains("숫자로만", Answering(DialogResult.OK, Sub() Key(f, "txt_Chart_KeyDown", Keys.Enter)).Single())
+            Assert.Equal("", f.txt_Chart.Text)
+            f.txt_Chart.Text = "48410001"
+            Answering(DialogResult.OK, Sub() Key(f, "txt_Chart_KeyDown", Keys.Enter))
+            Assert.Equal(Chart, f._mainRecord.Chart)
+            Assert.Equal("한방환자", f._mainRecord.Suname)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' The screen's keys: F4 the lab results, Alt+C 취소, Ctrl+Alt+Shift turns 재저장 into Next.
+    <Fact>
+    Public Sub KeysReachTheButtons()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Key(f, "frmNewHJinchal_KeyDown", Keys.F4)
+            Assert.NotNull(Opened("검사"))
+            Key(f, "frmNewHJinchal_KeyDown", Keys.Control Or Keys.Alt Or Keys.Shift Or Keys.N)
+            Assert.Equal("Next", Ctl(f, "btnTop재저장").Text)
+            Answering(DialogResult.No, Sub() Key(f, "frmNewHJinchal_KeyDown", Keys.Alt Or Keys.C))
+            Assert.Equal("", f._mainRecord.Chart)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' A visit without 초재진 is not saved.
+    <Fact>
+    Public Sub SaveRefusesAVisitWithoutFirstOrRepeat()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f, ""))
+            Assert.Contains("초재진을 확인하세요", Answering(DialogResult.OK, Sub() Ctl(f, "btnTop저장").PerformClick()).Single())
+            Assert.Equal(Chart, f.txt_Chart.Text)
+            Assert.Equal(0L, CLng(Scalar("information_schema", "SELECT COUNT(*) FROM tables WHERE table_schema = 'csmis1' AND table_name = @p0", "jr" & Ym)) *
+                             CLng(If(Scalar("csmis1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), 0L)))
         Finally
             Done(f)
         End Try
