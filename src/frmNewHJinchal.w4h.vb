@@ -174,6 +174,14 @@ Partial Public Class frmNewHJinchal
         DllReflection("cspModules.dll", "clsModules").Show(e.Item.Caption, _currentUser, _mainRecord.Chart)
     End Sub
 
+    ' The window's place and size (not while minimized, nor on the first resize after it) for the next opening.
+    Private Sub frmNewHJinchal_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        If WindowState = FormWindowState.Minimized Then isMinimized = True : Exit Sub
+        If isMinimized Then isMinimized = False : Exit Sub
+        If OpenFlag OrElse WindowState <> FormWindowState.Normal Then Exit Sub
+        mySet.NewHJinchal_ControlsSize = New Specialized.StringCollection From {String.Join("|", Name, Left, Top, Width, Height)}
+    End Sub
+
     Private Sub frmNewHJinchal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         DoctorRecord_WrittingCheck()
     End Sub
@@ -182,6 +190,7 @@ Partial Public Class frmNewHJinchal
         frmChamgo.Close()
         frmChamgo.Dispose()
         LoginLogInsert_Out(CInt(LogAuto), _currentUser, PGNAME)
+        mySet.Save()
         If EMRSIGN = 2 AndAlso Trim(EMRSignFile) <> "" AndAlso Dir(EMRSignFile, FileAttribute.Normal) <> "" Then Kill(EMRSignFile)
         jMod.Dispose()
     End Sub
