@@ -325,4 +325,53 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' 출력 (answered Yes, the save offered on the way answered No) sends the day's oriental orders to the printer (none here).
+    <Fact>
+    Public Sub PrintAsksAndPrintsTheOrderSheet()
+        Sql("csmis1", "CREATE TABLE IF NOT EXISTS jy" & Ym & " LIKE cstemplate.jy")
+        Sql("csmis1", "INSERT INTO jy" & Ym & " (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_yscode, jy_myung, jy_hcode, jy_dup, jy_dc) VALUES ('1','2',@p0,'06','80',@p1,'W4NHYS1','한방침술','03',1,'')", Chart, Ymd)
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim asked As New List(Of String)
+            Dim timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each w In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           Dim text = CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+                                           asked.Add(text)
+                                           w.DialogResult = If(text.Contains("출력하시겠습니까"), DialogResult.Yes, DialogResult.No)
+                                           w.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            Try
+                Ctl(f, "btnTopPrint").PerformClick()
+            Finally
+                timer.Stop() : timer.Dispose()
+            End Try
+            Assert.Equal(2, asked.Count)
+            Assert.Contains("출력하시겠습니까", asked(0))
+            Assert.Contains("저장하시겠습니까", asked(1))
+            Assert.Equal(Chart, f.txt_Chart.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' The 참고 tab opens the visit's reference notes beside the screen and keeps the tab where it was.
+    <Fact>
+    Public Sub ReferenceTabOpensTheNotes()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim tabs As DevComponents.DotNetBar.TabControl = Ctl(f, "tab_특이")
+            Dim was = tabs.SelectedTab
+            tabs.SelectedTab = Ctl(f, "tabi_Chamgo")
+            Assert.True(CType(Field(f, "frmChamgo"), Form).Visible)
+            Assert.Same(was, tabs.SelectedTab)
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class

@@ -46,7 +46,11 @@ Namespace ComPublic
                         dlg.ShowDialog()
                     End Using
                 Else
-                    doc.Print()
+                    Try
+                        doc.Print()
+                    Catch ex As Exception
+                        Trace.WriteLine("OrderPrintReady: " & ex.Message)
+                    End Try
                 End If
             End Using
         End Sub
