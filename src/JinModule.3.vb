@@ -155,7 +155,7 @@ AND prog_ymd = '{JR.Ymd}' "
         End Function
 
         Public Function IbwonSave_GetInOut() As Boolean
-            If Trim(JR.Jr10) = 1 And UCase(JR.Cherbang) = "Y" Then
+            If Trim(JR.Jr10) = "1" And UCase(JR.Cherbang) = "Y" Then
                 If Msg("원외처방이 존재합니다.!!" & vbCrLf & "원내처방으로 변환하시겠습니까?",
                            MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then
                     Return True

@@ -27,6 +27,8 @@ Public Class NewHJinchalTests
         Sql("cs2002", "DELETE FROM hsjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM jinryohis WHERE jh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM baselist WHERE bl_gubun = '진료실' AND bl_code = '바이탈사인분리'")
         For Each t In {"jr", "jy", "js", "jn", "jc"}
             If Scalar("information_schema", "SELECT COUNT(*) FROM tables WHERE table_schema = 'csmis1' AND table_name = @p0", t & Ym) > 0 Then
@@ -370,6 +372,25 @@ Public Class NewHJinchalTests
             tabs.SelectedTab = Ctl(f, "tabi_Chamgo")
             Assert.True(CType(Field(f, "frmChamgo"), Form).Visible)
             Assert.Same(was, tabs.SelectedTab)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 입원으로저장 of an outpatient visit: the visit is saved as the admission's first visit (초진), the admission takes
+    ' its time and 초재진, and the day's list gets the patient.
+    <Fact>
+    Public Sub SaveAsAdmissionUpdatesTheAdmission()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, @p1, '')", Chart, Ymd)
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f, "2"))
+            CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).SkInsert("U2000", "한방상병")
+            Answering(DialogResult.Yes, Sub() ItemClick(f, "bBtn입원으로저장"))
+            Assert.Equal("1", Scalar("csmis1", "SELECT jr_chojae FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
+            Assert.Equal("한방환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
+            Assert.Equal("", f.txt_Chart.Text)
         Finally
             Done(f)
         End Try
