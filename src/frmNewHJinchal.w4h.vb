@@ -59,6 +59,21 @@ Partial Public Class frmNewHJinchal
             Exit Sub
         End If
         JnSeek(Format(Val(txt_Chart.Text), "00000000"), CStr(com_Jinchal.SelectedValue))
+        Methods.FirstChartAutoLoad(Me, _currentUser, _mainRecord, _treatmentRecord, PGNAME, EMRSignAuto)
+    End Sub
+
+    ' Another doctor's room picked: the day's list and the loaded visit follow it.
+    Private Sub com_Jinchal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Jinchal.SelectedIndexChanged
+        If OpenFlag Or Not com_Jinchal.Focused Then Exit Sub
+        _formJdIb.mSearch()
+        If txt_Chart.Text <> "" Then Read_CalDB()
+    End Sub
+
+    ' Another insurance type picked for the loaded patient: that type's visit is loaded.
+    Private Sub com_Yuhyung_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Yuhyung.SelectedIndexChanged
+        If OpenFlag Or Not com_Yuhyung.Focused Or txt_Chart.Text = "" Then Exit Sub
+        If com_Yuhyung.Text = "" Then Msg("유형을 입력하세요.!!!", MessageBoxButtons.OK, 1, "") : Exit Sub
+        If CStr(com_Yuhyung.SelectedValue) <> _mainRecord.Yuhyung Then Read_CalDB()
     End Sub
 
     ' F4/F6/F7 the results; Alt+letter the buttons and menu entries; Ctrl+Alt+Shift turns 재저장 into Next and back.
@@ -172,18 +187,27 @@ Partial Public Class frmNewHJinchal
         frmChamgo.Visible = True
     End Sub
 
+    ' The manual voice call of the patient.
+    Private Sub btnTop_호출_Click(sender As Object, e As EventArgs) Handles btnTop_호출.Click
+        With _mainRecord
+            tts.CallTTS(.Chart, .Suname, .Ymd, .Yuhyung, .Jinchal, False, clsGoodoc)
+        End With
+    End Sub
+
     Private Sub btnTop_Pacs_Click(sender As Object, e As EventArgs) Handles btnTop_Pacs.Click
         clsPacs.ViewerCallFromChart(_mainRecord.Chart, _mainRecord.Ymd, _mainRecord.Sex, _mainRecord.Suname, _currentUser.ID)
     End Sub
 
     ' The product's other modules this screen opens for the patient (receipts, ledgers, results, certificates …).
-    Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop영수증.Click, btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_차트.Click, btnTop_열람관리.Click
+    Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop영수증.Click, btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_차트.Click, btnTop_열람관리.Click,
+            btnTop환자안전사고보고.Click, btnTop_당직일지.Click, btnTop_당직인계사항입력.Click, bBtn당직일지작성리스트.Click, btnTop_첩약처방.Click
         DllReflection("cspModules.dll", "clsModules").Show(Replace(sender.Text, "&", ""), _currentUser, _mainRecord.Chart)
     End Sub
 
     Private Sub OtherModule_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn처방.ItemClick, bBtn전자서명내역조회.ItemClick, bBtn미비기록관리.ItemClick,
             bBtn유형변환.ItemClick, bBtn처방코드변환.ItemClick, bBtn입원환자약정수납.ItemClick, bBtn수납대장.ItemClick, bBtn발행번호.ItemClick, bBtn의무기록출력.ItemClick,
-            bBtn진료비내역서출력.ItemClick, bBtn진료비납입확인서.ItemClick, bBtn산재후유증상등록.ItemClick, bBtn자보산재환자리스트.ItemClick, bBtn서식메인.ItemClick
+            bBtn진료비내역서출력.ItemClick, bBtn진료비납입확인서.ItemClick, bBtn산재후유증상등록.ItemClick, bBtn자보산재환자리스트.ItemClick, bBtn서식메인.ItemClick,
+            bBtn첩약약재단가등록.ItemClick, bBtn첩약기준처방등록.ItemClick, bBtn첩약조제탕전등록.ItemClick, bBtn첩약약재구입등록.ItemClick, bBtn첩약처방리스트.ItemClick
         DllReflection("cspModules.dll", "clsModules").Show(e.Item.Caption, _currentUser, _mainRecord.Chart)
     End Sub
 

@@ -29,6 +29,7 @@ Public Class NewHJinchalTests
         Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM doctor WHERE doctor_code = '84'")
         Sql("cs2002", "DELETE FROM baselist WHERE bl_gubun = '진료실' AND bl_code = '바이탈사인분리'")
         For Each t In {"jr", "jy", "js", "jn", "jc"}
             If Scalar("information_schema", "SELECT COUNT(*) FROM tables WHERE table_schema = 'csmis1' AND table_name = @p0", t & Ym) > 0 Then
@@ -391,6 +392,41 @@ Public Class NewHJinchalTests
             Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
             Assert.Equal("한방환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
             Assert.Equal("", f.txt_Chart.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' Another insurance type picked in the header loads the patient's visit of that type.
+    <Fact>
+    Public Sub TypePickedReloadsTheVisit()
+        Sql("cs2002", "INSERT INTO bh (bh_chart, bh_yuhyung, bh_chymd) VALUES (@p0, '04', '20000101')", Chart)
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim combo As Control = Ctl(f, "com_Yuhyung")
+            f.Activate() : combo.Focus() : Application.DoEvents()
+            Assert.True(combo.Focused)
+            Answering(DialogResult.OK, Sub() CType(combo, ComboBox).SelectedValue = "04")
+            Assert.Equal("04", f._mainRecord.Yuhyung)
+            Assert.Equal(Chart, f._mainRecord.Chart)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' Another doctor's room picked in the header loads the patient's visit in that room.
+    <Fact>
+    Public Sub RoomPickedReloadsTheVisit()
+        Sql("cs2002", "INSERT INTO doctor (doctor_code, doctor_ymd, doctor_myung, doctor_name, doctor_kwamok, doctor_saup, doctor_meonheo, doctor_jungji, doctor_etc3) VALUES ('84', '20000101', '박한의', '박한의', '84', '1', '54321', '', '')")
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim combo As Control = Ctl(f, "com_Jinchal")
+            f.Activate() : combo.Focus() : Application.DoEvents()
+            Answering(DialogResult.OK, Sub() CType(combo, ComboBox).SelectedValue = "84")
+            Assert.Equal("84", f._mainRecord.Jinchal)
+            Assert.Equal(Chart, f._mainRecord.Chart)
         Finally
             Done(f)
         End Try
