@@ -431,4 +431,43 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' 서식관리 opens the EMR forms list on the patient.
+    <Fact>
+    Public Sub FormsButtonOpensTheFormList()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Ctl(f, "btnTop_서식관리").PerformClick()
+            Assert.Contains(Chart, Opened("EMR 서식 목록").Controls(0).Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' Pacs (shown when the site's ini says so) opens the image viewer on the patient.
+    <Fact>
+    Public Sub PacsButtonOpensTheViewer()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Click(f, "btnTop_Pacs_Click")
+            Assert.Contains(Chart, Opened("PACS").Controls(0).Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' Consult (shown for inpatients) brings up the hidden consultation window.
+    <Fact>
+    Public Sub ConsultButtonShowsTheConsultation()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Click(f, "btnTop_Consult_Click")
+            Assert.True(CType(Field(f, "frmChamgo"), Form).Visible)
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class
