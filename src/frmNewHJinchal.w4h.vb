@@ -20,13 +20,15 @@ Partial Public Class frmNewHJinchal
         save.JsdSave()
         save.SunapSave(ymd)
         save.ProgressReSave()
-        Clear_All()
-        _formJdIb.mSearch()
-        txt_Chart.Focus()
+        ClearForNext()
     End Sub
 
     Private Sub SaveAndClear(saveGubun As Integer)
-        If Not SaveRtn(saveGubun) Then Exit Sub
+        If SaveRtn(saveGubun) Then ClearForNext()
+    End Sub
+
+    ' After a save: an empty screen, the day's list again, the cursor in the chart box.
+    Private Sub ClearForNext()
         Clear_All()
         _formJdIb.mSearch()
         txt_Chart.Focus()
@@ -37,12 +39,7 @@ Partial Public Class frmNewHJinchal
         Dim jr = _mainRecord
         If Not SaveRtn(1) Then Exit Sub
         Dim reSave As New JinModule.ReSaveLib(Me)
-        If Not reSave.GetReLoading(setting) Then
-            Clear_All()
-            _formJdIb.mSearch()
-            txt_Chart.Focus()
-            Exit Sub
-        End If
+        If Not reSave.GetReLoading(setting) Then ClearForNext() : Exit Sub
         Dim jinchal As String = jr.Jinchal
         Dim ymd As String = reSave.GetNextYmd(jr.Ymd, jinchal, btnTop재저장.Text, setting)
         jMod.SetSchedule(getDate(ymd, Schedule))

@@ -470,4 +470,24 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' 재저장 of an inpatient's day, turned into Next, saves and goes on to his next day.
+    <Fact>
+    Public Sub ResaveNextGoesToTheNextDay()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_gubun) VALUES (@p0, @p1, '', '1')", Chart, Ymd)
+        Dim f = Open()
+        Try
+            CType(Field(f, "frmCalendar"), ComPublic.frmCalendar).opt_Ib.Checked = True
+            Answering(DialogResult.OK, Sub() f.Main_Display(True))
+            Answering(DialogResult.OK, Sub() Load(f))
+            CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).SkInsert("U2000", "한방상병")
+            Ctl(f, "btnTop재저장").Text = "Next"
+            Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop재저장").PerformClick())
+            Assert.Equal(1L, CLng(Scalar("csmis1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0 AND jr_ymd = @p1", Chart, Ymd)))
+            Assert.Equal(Format(Now.AddDays(1), "yyyyMMdd"), f._mainRecord.Ymd)
+            Assert.Equal(Chart, f._mainRecord.Chart)
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class
