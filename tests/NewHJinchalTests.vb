@@ -144,7 +144,7 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
-    ' 삭제 (answered Yes) marks the day's visit and its lines deleted and empties the screen.
+    ' 삭제 answered No keeps the visit; answered Yes marks the day's visit and its lines deleted and empties the screen.
     <Fact>
     Public Sub DeleteMarksTheDayDeleted()
         For Each t In {"jr", "jy"}
@@ -155,6 +155,8 @@ Public Class NewHJinchalTests
         Dim f = Open()
         Try
             Answering(DialogResult.OK, Sub() Load(f))
+            Answering(DialogResult.No, Sub() Ctl(f, "btnTop삭제").PerformClick())
+            Assert.Equal("", Scalar("csmis1", "SELECT jr_dc FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
             Dim asked = Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop삭제").PerformClick())
             Assert.Contains("한방환자님의", asked.First())
             Assert.Equal("1", Scalar("csmis1", "SELECT jr_dc FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
