@@ -73,6 +73,14 @@ Partial Public Class frmNewHJinchal
         If CStr(com_Yuhyung.SelectedValue) <> _mainRecord.Yuhyung Then Read_CalDB()
     End Sub
 
+    ' 초재진 picked: the visit takes it, the exam-index list follows it and the fees are worked out again.
+    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged
+        If OpenFlag Or Not com_Chojae.Focused Then Exit Sub
+        _mainRecord.Chojae = CStr(com_Chojae.SelectedValue)
+        jMod.Combo.Exam(com_ExamIndex, _mainRecord.Chojae)
+        Read_JinryoGaesan()
+    End Sub
+
     ' F4/F6/F7 the results; Alt+letter the buttons and menu entries; Ctrl+Alt+Shift turns 재저장 into Next and back.
     Private Sub frmNewHJinchal_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode

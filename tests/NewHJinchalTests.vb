@@ -492,4 +492,21 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' 초재진 picked in the header goes into the visit and fills the exam-index list.
+    <Fact>
+    Public Sub FirstOrRepeatPickedGoesIntoTheVisit()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim combo As ComboBox = Ctl(f, "com_Chojae")
+            f.Activate() : combo.Focus() : Application.DoEvents()
+            Answering(DialogResult.OK, Sub() combo.SelectedIndex = 1)
+            Assert.Equal(CStr(combo.SelectedValue), f._mainRecord.Chojae)
+            Assert.NotEqual("1", f._mainRecord.Chojae)
+            Assert.True(CType(Ctl(f, "com_ExamIndex"), ComboBox).Items.Count > 0)
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class
