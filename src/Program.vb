@@ -6,7 +6,12 @@ Imports pelnodexModCommon.modCommon
 Public Module Program
     ' The screens the start can open, by the name given on the command line.
     Public ReadOnly Screens As New Dictionary(Of String, Func(Of Form)) From {
-        {"퇴원심사", Function() New frmEMRReview()}
+        {"퇴원심사", Function() New frmEMRReview()},
+        {"진료실", Function()
+                     Dim f As New frmNewJinchal With {.PGNAME = "진료실", .JINSU = True, .HANBANG = False, .Weibgu = "2", .mUsrR = mUsrR}
+                     f.FirstSetting(True, "", "", "", "2")
+                     Return f
+                 End Function}
     }
 
     <STAThread>
