@@ -26,7 +26,7 @@ Partial Public Class frmNewJinchal
         Return frmSkcodes
     End Function
 
-    ' Fresh visit records; the first-visit chart opens for the new patient as in the sibling screens.
+    ' Fresh visit records.
     Public Sub Clear_Data()
         JR = New jrRecord
         JR.Initialize()
@@ -39,7 +39,6 @@ Partial Public Class frmNewJinchal
         WJ.Initialize()
         careR.Initialize()
         Gan = New Methods.GanhoRec
-        FirstChartLoad()
     End Sub
 
     ' Empties the patient header and reloads the doctor list for the schedule date.
