@@ -76,7 +76,7 @@ Partial Public Class frmNewJinchal
         If Trim(Weibgu) = "2" And JINSU = True And Trim(UCase(WSREC.Setup86)) = "Y" Then
             jinryoIngUpdate(com_Jinchal.SelectedValue, myymd, "0", "", "", clsGoodoc, False)
         End If
-        jMod.Combo.SetJinchal(com_Jinchal, PJINCHAL, myymd)
+        Methods.ComboSet_Jinchal(com_Jinchal, PJINCHAL, myymd, mUsrR)
         UserPatientBunryu1.Clear()
     End Sub
 
@@ -125,6 +125,7 @@ Partial Public Class frmNewJinchal
         End If
         If Ymd = "" Then Ymd = Format(Schedule, "yyyyMMdd")
         If Not cls열람.CanReading(mUsrR, Chart, Weibgu, Ymd) Then GoTo JrReadFalse
+        If Not Methods.WjRead(WJ, Chart, Yuhyung, Ymd) Then GoTo JrReadFalse
 
         Dim saup As String = ""
         If Trim(Jinchal) <> "" Then

@@ -1,0 +1,198 @@
+Imports System.Reflection
+Imports pelnodexModCommon.modCommon
+Imports melriLin
+
+' The Western consultation screen 진료실 (frmNewJinchal), made as the start makes it, driven through its handlers.
+Public Class NewJinchalTests
+    Implements IDisposable
+
+    Const Chart = "90004141"
+    ReadOnly Ym As String = Format(Date.Now, "yyyyMM"), Ymd As String = Format(Date.Now, "yyyyMMdd")
+    ReadOnly f As frmNewJinchal
+
+    Public Sub New()
+        Session()
+        Cleanup()
+        Sql("cs2002", "INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_jumin, wj_hptel) VALUES (@p0, '진료환자', 'M', '8001011234567', '010-1111-2222')", Chart)
+        Sql("cs2002", "INSERT INTO bh (bh_chart, bh_chymd, bh_yuhyung) VALUES (@p0, '20200101', '04')", Chart)
+        Sql("cs2002", "REPLACE INTO ys (ys_code, ys_kormyung, ys_gu, ys_ilto, ys_haesu, ys_chongto) VALUES ('NJ4ORD1', '진료약', '1', 1, 3, 3)")
+        Sql("cs2002", "REPLACE INTO sk (sk_code, sk_ymd, sk_kormyung) VALUES ('J069', '20000101', '급성 상기도감염')")
+        f = CType(Program.Screens("진료실")(), frmNewJinchal)
+        f.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Cleanup()
+        Sql("cs2002", "DELETE FROM wj WHERE wj_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'NJ4ORD1'")
+        For Each t In {"jr", "jy", "js", "jn", "jc"}
+            If Scalar("csjinryo1", "SELECT COUNT(*) FROM information_schema.tables WHERE table_schema = 'csjinryo1' AND table_name = @p0", t & Ym) > 0 Then
+                Sql("csjinryo1", $"DELETE FROM {t}{Ym} WHERE {t}_chart = @p0", Chart)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+        f.Dispose()
+        Cleanup()
+    End Sub
+
+    Private Function Ctl(Of T)(name As String) As T
+        Const flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p = GetType(frmNewJinchal).GetProperty(name, flags)
+        Return CType(If(p IsNot Nothing, p.GetValue(f), GetType(frmNewJinchal).GetField(name, flags).GetValue(f)), T)
+    End Function
+
+    Private Shared Function Field(o As Object, name As String) As Object
+        Const flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
+        Dim p = o.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
+
+    Private Function Run(name As String, ParamArray args As Object()) As Object
+        Return GetType(frmNewJinchal).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, args)
+    End Function
+
+    ' The chart typed into the chart box and Enter.
+    Private Function OpenChart(typed As String) As List(Of String)
+        Return Answering(DialogResult.OK, Sub()
+                                              Ctl(Of Control)("txt_Chart").Text = typed
+                                              Run("txt_Chart_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+                                          End Sub)
+    End Function
+
+    <Fact>
+    Public Sub ChartEnterOpensThePatientsVisit()
+        Dim shown = OpenChart(Chart)
+        Assert.Empty(shown)
+        Assert.Equal(Chart, f.JR.Chart)
+        Assert.Equal("진료환자", Ctl(Of Control)("txt_Suname").Text)
+        Assert.Equal("04", f.JR.Yuhyung)
+    End Sub
+
+    ' An order and a diagnosis on the open visit, as the order grid and the diagnosis list take them.
+    Private Sub AddOrderAndDiagnosis()
+        f.frmPrescription.OrderInsert_Ys("NJ4ORD1", "", "1", 1, 3, 1, "", "", "", False, "", "", "", "", "", "", "")
+        f.frmSkcodes.AddSkCode("J069", "급성 상기도감염")
+    End Sub
+
+    Private Function Rows(table As String) As Long
+        Return CLng(Scalar("csjinryo1", $"SELECT COUNT(*) FROM {table}{Ym} WHERE {table}_chart = @p0 AND IFNULL({table}_dc, '') <> '1'", Chart))
+    End Function
+
+    <Fact>
+    Public Sub SaveWritesTheVisitItsOrdersAndDiagnoses()
+        OpenChart(Chart)
+        Ctl(Of ComboBox)("com_Chojae").SelectedValue = "1"
+        AddOrderAndDiagnosis()
+        Dim shown = Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
+        Assert.True(Rows("jr") = 1, String.Join(" | ", shown))
+        Assert.Equal(1L, Rows("jy"))
+        Assert.Equal(1L, Rows("js"))
+        Assert.Equal("NJ4ORD1", Scalar("csjinryo1", $"SELECT jy_yscode FROM jy{Ym} WHERE jy_chart = @p0", Chart))
+        Assert.Equal("J069", Scalar("csjinryo1", $"SELECT js_skcode FROM js{Ym} WHERE js_chart = @p0", Chart))
+        Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
+    End Sub
+
+    ' Without a diagnosis the visit is not saved.
+    <Fact>
+    Public Sub SaveWithoutDiagnosisIsRefused()
+        OpenChart(Chart)
+        f.frmPrescription.OrderInsert_Ys("NJ4ORD1", "", "1", 1, 3, 1, "", "", "", False, "", "", "", "", "", "", "")
+        Dim shown = Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
+        Assert.NotEmpty(shown)
+        Assert.Equal(0L, Rows("jr"))
+        Assert.Equal(Chart, Ctl(Of Control)("txt_Chart").Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheDaysVisit()
+        OpenChart(Chart)
+        Ctl(Of ComboBox)("com_Chojae").SelectedValue = "1"
+        AddOrderAndDiagnosis()
+        Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
+        Assert.Equal(1L, Rows("jr"))
+        OpenChart(Chart)
+        Assert.Equal(1, f.frmPrescription.sprCb.Sheets(0).RowCount)
+        Dim shown = Answering(DialogResult.Yes, Sub() Ctl(Of Object)("btnTop삭제").PerformClick())
+        Assert.True(shown.Any(Function(m) m.Contains("삭제하시겠습니까")), String.Join(" | ", shown))
+        Assert.Equal(0L, Rows("jr"))
+        Assert.Equal(0L, Rows("jy"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelEmptiesTheScreen()
+        OpenChart(Chart)
+        AddOrderAndDiagnosis()
+        Ctl(Of Object)("btnTop취소").PerformClick()
+        Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
+        Assert.Equal("", Ctl(Of Control)("txt_Suname").Text)
+        Assert.True(String.IsNullOrEmpty(f.JR.Chart))
+        Assert.Equal(0, f.frmPrescription.sprCb.Sheets(0).RowCount)
+        Assert.Equal(0, f.frmSkcodes.sprCBSk.Sheets(0).RowCount)
+    End Sub
+
+    ' A hotkey button: its orders into the order grid, its diagnoses into the diagnosis list.
+    <Fact>
+    Public Sub HotkeyButtonPutsOrdersAndDiagnosesOnTheVisit()
+        OpenChart(Chart)
+        Dim ys = {New clsHotKey.HotkeyListRecord With {.Code = "NJ4ORD1", .Gu = "1", .ilto = "1", .Haesu = "3"}}
+        Dim sk = {New clsHotKey.HotkeyListRecord With {.Code = "J069", .Myung = "급성 상기도감염"}}
+        Run("HotKey1_ButtonClicked", ys, sk)
+        Assert.Equal("NJ4ORD1", f.frmPrescription.sprCb.Sheets(0).Cells(0, f.frmPrescription.sprCb.Sheets(0).Columns("코드").Index).Value & "")
+        Assert.Equal("J069", f.frmSkcodes.sprCBSk.Sheets(0).Cells(0, 0).Value)
+    End Sub
+
+    ' The windows the screen opens for the patient: admission record, edit history.
+    <Fact>
+    Public Sub BarItemsOpenThePatientsWindows()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_jinchal) VALUES (@p0, @p1, '', '01')", Chart, Ymd)
+        Sql("cs2002", "INSERT INTO bsh (bsh_itauto, bsh_chart, bsh_ibymd, bsh_bscode) VALUES (LAST_INSERT_ID(), @p0, @p1, '301020301')", Chart, Ymd)
+        OpenChart(Chart)
+        Answering(DialogResult.OK, Sub()
+                                       Run("bBtn입퇴원기록지_ItemClick", Nothing, Nothing)
+                                       Run("bBtn진료수정이력조회_ItemClick", Nothing, Nothing)
+                                   End Sub)
+        Dim forms = Application.OpenForms.Cast(Of Form)().ToList()
+        Try
+            Assert.Equal(Chart, forms.OfType(Of PatientHistoryForm)().Single()._SSAADModel.pChart)
+            Assert.Equal(Chart, Field(forms.OfType(Of frm진료수정이력조회)().Single(), "chart"))
+        Finally
+            For Each x In forms.Where(Function(o) TypeOf o Is PatientHistoryForm OrElse TypeOf o Is frmChildGrowthGraph OrElse TypeOf o Is frm진료수정이력조회)
+                x.Close() : x.Dispose()
+            Next
+        End Try
+    End Sub
+
+    ' The chart label opens the identity card of the patient (modal).
+    <Fact>
+    Public Sub ChartLabelShowsTheIdentityCard()
+        OpenChart(Chart)
+        Dim seen As wjForm = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   seen = Application.OpenForms.OfType(Of wjForm)().FirstOrDefault()
+                                   If seen IsNot Nothing Then timer.Stop() : seen.Close()
+                               End Sub
+        timer.Start()
+        Run("lblTop2_차트_Click", Nothing, EventArgs.Empty)
+        timer.Dispose()
+        Assert.Equal(Chart, seen.CurrentRecord.Chart)
+        Assert.Equal("8001011234567", seen.CurrentRecord.Jumin)
+    End Sub
+
+    ' The 참고 tab shows the reference notes beside the screen and keeps the tab where it was.
+    <Fact>
+    Public Sub ReferenceTabShowsTheNotes()
+        OpenChart(Chart)
+        Dim tab = Ctl(Of DevComponents.DotNetBar.TabControl)("tab_특이")
+        Dim before = tab.SelectedTab
+        tab.SelectedTab = Ctl(Of DevComponents.DotNetBar.TabItem)("tabi_Chamgo")
+        Assert.True(f.frmChamgo.Visible)
+        Assert.Same(before, tab.SelectedTab)
+    End Sub
+End Class
