@@ -274,11 +274,25 @@ Partial Public Class frmNewJinchal
         Call New wjForm With {.CurrentUser = mUsrR, .LogAuto = LogAuto, .CurrentRecord = wjr}.ShowDialog()
     End Sub
 
+    ' 참고 opens the reference notes beside the screen instead of the tab; 식이 readies the diet panel.
     Private Sub tab_특이_SelectedTabChanging(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangingEventArgs) Handles tab_특이.SelectedTabChanging
-        If e.NewTab Is tabi_Chamgo Then
-            jMod.Forms.Show_참고사항(Me.PointToScreen(tab_특이.Location))
+        If OpenFlag Then Exit Sub
+        If Trim(JR.Chart) = "" Then
+            OpenFlag = True
+            tab_특이.SelectedTabIndex = 0
             e.Cancel = True
+            OpenFlag = False
+            Exit Sub
         End If
+        Select Case e.NewTab.Text
+            Case "참고"
+                If StackPanel1.Enabled Then
+                    jMod.Forms.Show_참고사항(Me.Location)
+                    e.Cancel = True
+                End If
+            Case "식이"
+                frmFood.Environment_Setting()
+        End Select
     End Sub
 
     Private Sub inputController_HistoryToText(text As String) Handles inputController.HistoryToText

@@ -195,4 +195,48 @@ Public Class NewJinchalTests
         Assert.True(f.frmChamgo.Visible)
         Assert.Same(before, tab.SelectedTab)
     End Sub
+
+    ' A name typed into the name box and Enter: the only patient of that name opens.
+    <Fact>
+    Public Sub NameEnterOpensTheOnlyMatchingPatient()
+        Answering(DialogResult.OK, Sub()
+                                       Ctl(Of Control)("txt_Suname").Text = "진료환자"
+                                       Run("txt_Suname_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+                                   End Sub)
+        Assert.Equal(Chart, f.JR.Chart)
+        Assert.Equal(Chart, Ctl(Of Control)("txt_Chart").Text)
+    End Sub
+
+    ' 재저장 on an outpatient: the visit is saved and the screen emptied for the next patient.
+    <Fact>
+    Public Sub ReSaveSavesTheVisit()
+        OpenChart(Chart)
+        Ctl(Of ComboBox)("com_Chojae").SelectedValue = "1"
+        AddOrderAndDiagnosis()
+        Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop재저장").PerformClick())
+        Assert.Equal(1L, Rows("jr"))
+        Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
+    End Sub
+
+    ' F4 (검사): the lab module of the product, for the user and the patient on the screen.
+    <Fact>
+    Public Sub F4OpensTheLabModuleForThePatient()
+        OpenChart(Chart)
+        Run("frmEMRJinchal_KeyDown", Nothing, New KeyEventArgs(Keys.F4))
+        Dim w = Application.OpenForms.Cast(Of Form)().Single(Function(o) o.Text = "검사")
+        Try
+            Assert.Contains(Chart, w.Controls(0).Text)
+            Assert.Contains("doctor1", w.Controls(0).Text)
+        Finally
+            w.Close() : w.Dispose()
+        End Try
+    End Sub
+
+    ' The 검안 input's text (Ctrl+Alt panel) goes into the note box.
+    <Fact>
+    Public Sub InputHistoryTextGoesIntoTheNoteBox()
+        OpenChart(Chart)
+        Run("inputController_HistoryToText", "VA 1.0/0.8")
+        Assert.Contains("VA 1.0/0.8", Ctl(Of Control)("txt_Jungsang").Text)
+    End Sub
 End Class
