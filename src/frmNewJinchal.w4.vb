@@ -218,17 +218,24 @@ Partial Public Class frmNewJinchal
     End Sub
 
     ' ---- patient lookup ----
+    ' A chart number and Enter (as frmEMRJinchal's ChartCheck): padded to eight digits, the header emptied, the visit opened.
     Private Sub txt_Chart_KeyDown(sender As Object, e As KeyEventArgs) Handles txt_Chart.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
-        Dim chart As String = Trim(txt_Chart.Text)
-        If chart = "" Then Exit Sub
-        If Not IsNumeric(chart) Then
-            Msg("차트번호는 숫자만 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+        If Trim(txt_Chart.Text) = "" Then txt_Chart.Focus() : Exit Sub
+        If Not IsNumeric(txt_Chart.Text) Then
+            Msg("숫자로만 입력하세요", MessageBoxButtons.OK, 1, "")
+            txt_Chart.Text = ""
             Exit Sub
         End If
-        chart = Format(Val(chart), "00000000")
-        Dim yuhyung As String = BhData.GetModel_LastYmd(chart, Format(Schedule, "yyyyMMdd"), "bh_yuhyung").yuhyung
-        JrSet(chart, yuhyung, CStr(com_Jinchal.SelectedValue), Format(Schedule, "yyyyMMdd"))
+        Dim chart As String = Format(Val(txt_Chart.Text), "00000000")
+        If Trim(mUsrR.aSelect) <> "1" Then
+            Msg(mUsrR.Name & "님은 `조회`권한이 없습니다.!!" & vbCrLf & vbCrLf & "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, MessageBoxIcon.Stop, "")
+            Exit Sub
+        End If
+        Clear_IB()
+        Clear_Sub()
+        txt_Chart.Text = chart
+        JrSet(chart, "", If(Trim(PJINCHAL) <> "", PJINCHAL, ""), Format(Schedule, "yyyyMMdd"))
     End Sub
 
     ' ---- peripheral windows ----

@@ -6,7 +6,7 @@ Imports melriLin
 Public Class NewJinchalTests
     Implements IDisposable
 
-    Const Chart = "90004141"
+    Const Chart = "00904141"
     ReadOnly Ym As String = Format(Date.Now, "yyyyMM"), Ymd As String = Format(Date.Now, "yyyyMMdd")
     ReadOnly f As frmNewJinchal
 
@@ -67,7 +67,7 @@ Public Class NewJinchalTests
 
     <Fact>
     Public Sub ChartEnterOpensThePatientsVisit()
-        Dim shown = OpenChart(Chart)
+        Dim shown = OpenChart("904141")
         Assert.Empty(shown)
         Assert.Equal(Chart, f.JR.Chart)
         Assert.Equal("진료환자", Ctl(Of Control)("txt_Suname").Text)
@@ -238,5 +238,15 @@ Public Class NewJinchalTests
         OpenChart(Chart)
         Run("inputController_HistoryToText", "VA 1.0/0.8")
         Assert.Contains("VA 1.0/0.8", Ctl(Of Control)("txt_Jungsang").Text)
+    End Sub
+
+    ' The chart box takes numbers only, and only from a user with the 조회 right.
+    <Fact>
+    Public Sub ChartEnterRefusesTextAndUsersWithoutReadRight()
+        Assert.Contains("숫자로만 입력하세요", OpenChart("9OO4141").Single())
+        Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
+        f.mUsrR.aSelect = "0"
+        Assert.Contains("`조회`권한이 없습니다", OpenChart(Chart).Single())
+        Assert.True(String.IsNullOrEmpty(f.JR.Chart))
     End Sub
 End Class
