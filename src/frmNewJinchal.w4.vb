@@ -57,7 +57,7 @@ Partial Public Class frmNewJinchal
         If Not (Gubun = "A" Or Gubun = "B") Then Return False
         Dim jrForm As frmDoctorRecords = If(Gubun = "A", frmElapsedRecord, frmDoctorRecord)
         Dim recordTitle As String = If(Gubun = "A", "경과기록지", "의사지시기록지")
-        If Not jrForm.IsTextChanged Then Return False
+        If Strings.Right(PGNAME, 4) = "수납등록" OrElse Not jrForm.IsTextChanged Then Return False
         If SettingsBool.진료실_경과기록자동저장 = False AndAlso Msg("작성중인 " & recordTitle & "가 존재 합니다." & vbCrLf & vbCrLf & "저장하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
             jrForm.mCancel()
             Return False
@@ -119,7 +119,7 @@ Partial Public Class frmNewJinchal
             If .Time?.Length < 4 Then .Time = Format(DateTime.Now, "HHmm")
             .Yewe = Trim(txt_Yewe.Text)
             .Stat = IIf(chk_Stat.Checked, "1", "0")
-            Gigan = Val(txt_Gigan.Text)
+            Gigan = 0
             .Gongsang = com_Gongsang.SelectedValue
             Select Case UCase(.Gongsang)
                 Case "1", "7", "8", "9", "C", "E", "F", "G"
@@ -247,7 +247,6 @@ Partial Public Class frmNewJinchal
 
     ' A hotkey button: its orders into the order grid, its diagnoses into the diagnosis list.
     Private Sub HotKey1_ButtonClicked(Ys() As clsHotKey.HotkeyListRecord, Sk() As clsHotKey.HotkeyListRecord) Handles HotKey1.ButtonClicked
-        If Trim(JR.Chart) = "" Then Exit Sub
         For Each y In If(Ys, {})
             frmPrescription.OrderInsert_Ys(y.Code, y.weCode, y.Gu, y.ilto, y.Haesu, 1, y.Yongbup, y.Chamgo, y.Gubun, False, "", "", "", "", "", "", "")
         Next

@@ -27,6 +27,8 @@ Public Class NewJinchalTests
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'NJ4ORD1'")
         For Each t In {"jr", "jy", "js", "jn", "jc"}
             If Scalar("csjinryo1", "SELECT COUNT(*) FROM information_schema.tables WHERE table_schema = 'csjinryo1' AND table_name = @p0", t & Ym) > 0 Then
@@ -248,5 +250,17 @@ Public Class NewJinchalTests
         f.mUsrR.aSelect = "0"
         Assert.Contains("`조회`권한이 없습니다", OpenChart(Chart).Single())
         Assert.True(String.IsNullOrEmpty(f.JR.Chart))
+    End Sub
+
+    ' Leaving the 경과기록 tab with a note being written: asked, and saved on Yes.
+    <Fact>
+    Public Sub LeavingAProgressNoteBeingWrittenSavesIt()
+        OpenChart(Chart)
+        Dim tabs = Ctl(Of DevComponents.DotNetBar.TabControl)("sTab_DoctorRecords")
+        tabs.SelectedTab = Ctl(Of DevComponents.DotNetBar.TabItem)("stabi_ProgressA")
+        CType(Field(f.frmElapsedRecord, "txtNote"), RichTextBox).Text = "기침 호전"
+        Dim shown = Answering(DialogResult.Yes, Sub() tabs.SelectedTab = Ctl(Of DevComponents.DotNetBar.TabItem)("stabi_ProgressB"))
+        Assert.Contains("작성중인 경과기록지", shown.Single())
+        Assert.Equal("기침 호전", Scalar("cs2002", "SELECT prog_memo FROM progressnote WHERE prog_chart = @p0 AND prog_gubun = 'A'", Chart))
     End Sub
 End Class
