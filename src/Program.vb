@@ -12,7 +12,12 @@ Public Module Program
                       f.SetEntry("한방진료실", mUsrR)
                       f.FirstSetting()
                       Return f
-                  End Function}
+                  End Function},
+        {"진료실", Function()
+                     Dim f As New frmNewJinchal With {.PGNAME = "진료실", .JINSU = True, .HANBANG = False, .Weibgu = "2", .mUsrR = mUsrR}
+                     f.FirstSetting(True, "", "", "", "2")
+                     Return f
+                 End Function}
     }
 
     <STAThread>

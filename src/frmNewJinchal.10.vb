@@ -26,7 +26,7 @@ Partial Public Class frmNewJinchal
         Return frmSkcodes
     End Function
 
-    ' Fresh visit records; the first-visit chart opens for the new patient as in the sibling screens.
+    ' Fresh visit records.
     Public Sub Clear_Data()
         JR = New jrRecord
         JR.Initialize()
@@ -39,7 +39,6 @@ Partial Public Class frmNewJinchal
         WJ.Initialize()
         careR.Initialize()
         Gan = New Methods.GanhoRec
-        FirstChartLoad()
     End Sub
 
     ' Empties the patient header and reloads the doctor list for the schedule date.
@@ -77,7 +76,7 @@ Partial Public Class frmNewJinchal
         If Trim(Weibgu) = "2" And JINSU = True And Trim(UCase(WSREC.Setup86)) = "Y" Then
             jinryoIngUpdate(com_Jinchal.SelectedValue, myymd, "0", "", "", clsGoodoc, False)
         End If
-        jMod.Combo.SetJinchal(com_Jinchal, PJINCHAL, myymd)
+        Methods.ComboSet_Jinchal(com_Jinchal, PJINCHAL, myymd, mUsrR)
         UserPatientBunryu1.Clear()
     End Sub
 
@@ -126,6 +125,7 @@ Partial Public Class frmNewJinchal
         End If
         If Ymd = "" Then Ymd = Format(Schedule, "yyyyMMdd")
         If Not cls열람.CanReading(mUsrR, Chart, Weibgu, Ymd) Then GoTo JrReadFalse
+        If Not Methods.WjRead(WJ, Chart, Yuhyung, Ymd) Then GoTo JrReadFalse
 
         Dim saup As String = ""
         If Trim(Jinchal) <> "" Then
