@@ -251,7 +251,7 @@ Partial Public Class frmNewJinchal
             frmPrescription.OrderInsert_Ys(y.Code, y.weCode, y.Gu, y.ilto, y.Haesu, 1, y.Yongbup, y.Chamgo, y.Gubun, False, "", "", "", "", "", "", "")
         Next
         For Each s In If(Sk, {})
-            frmSkcodes.AddSkCode(s.Code, s.Myung)
+            frmSkcodes.SkInsert(s.Code, s.Myung)
         Next
         frmSkcodes.KcRead()
     End Sub
