@@ -79,7 +79,7 @@ Public Class NewJinchalTests
     ' An order and a diagnosis on the open visit, as the order grid and the diagnosis list take them.
     Private Sub AddOrderAndDiagnosis()
         f.frmPrescription.OrderInsert_Ys("NJ4ORD1", "", "1", 1, 3, 1, "", "", "", False, "", "", "", "", "", "", "")
-        f.frmSkcodes.AddSkCode("J069", "급성 상기도감염")
+        f.frmSkcodes.SkInsert("J069", "급성 상기도감염")
     End Sub
 
     Private Function Rows(table As String) As Long
