@@ -73,7 +73,7 @@ Public Module Methods
     ' The doctor of the visit: the one already on the patient's visit that day, else the patient's own, else the combo's.
     Public Function GetJinchal(jrTable As String, ByRef it As ittRecord, wjJinchal As String, jinchal As String, comboJinchal As String, chart As String, weibgu As String, yuhyung As String, ymd As String, db As String, hanbang As Boolean) As String
         If modCommon.TableExist(myCon, "jr", db, jrTable) Then
-            Dim dt As DataTable = MRows(db, "SELECT jr_jinchal FROM `" & jrTable & "` WHERE jr_chart = @c AND jr_ymd = @y AND jr_weibgu = @w AND jr_dc <> 'Y' ORDER BY jr_auto DESC LIMIT 1",
+            Dim dt As DataTable = MRows(db, "SELECT jr_jinchal FROM `" & jrTable & "` WHERE jr_chart = @c AND jr_ymd = @y AND jr_weibgu = @w AND jr_dc <> '1' ORDER BY jr_auto DESC LIMIT 1",
                                        MP("@c", chart), MP("@y", ymd), MP("@w", weibgu))
             If dt.Rows.Count > 0 AndAlso Trim(dt.Rows(0)(0) & "") <> "" Then Return dt.Rows(0)(0) & ""
         End If
@@ -120,7 +120,7 @@ Public Module Methods
         jr.Initialize()
         jn.Initialize()
         modCommon.TableExist(myCon, "jr", db, table, True)
-        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jr_saup = @s AND jr_weibgu = @w AND jr_chart = @c AND jr_yuhyung = @u AND jr_jinchal = @j AND jr_ymd = @y AND jr_dc <> 'Y' ORDER BY jr_auto DESC LIMIT 1",
+        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jr_saup = @s AND jr_weibgu = @w AND jr_chart = @c AND jr_yuhyung = @u AND jr_jinchal = @j AND jr_ymd = @y AND jr_dc <> '1' ORDER BY jr_auto DESC LIMIT 1",
                                    MP("@s", saup), MP("@w", weibgu), MP("@c", chart), MP("@u", yuhyung), MP("@j", jinchal), MP("@y", ymd))
         Dim found As Boolean = dt.Rows.Count > 0
         If found Then
@@ -147,7 +147,7 @@ Public Module Methods
         Dim db As String = dbName & jr.Saup
         cmbGyobu.Items.Clear()
         If modCommon.TableExist(myCon, "kb", db, table) Then
-            For Each r As DataRow In MRows(db, "SELECT kb_gyobu FROM `" & table & "` WHERE kb_saup = @s AND kb_chart = @c AND kb_ymd = @y AND kb_jinchal = @j AND kb_dc <> 'Y' ORDER BY kb_auto",
+            For Each r As DataRow In MRows(db, "SELECT kb_gyobu FROM `" & table & "` WHERE kb_saup = @s AND kb_chart = @c AND kb_ymd = @y AND kb_jinchal = @j AND kb_dc <> '1' ORDER BY kb_auto",
                                           MP("@s", jr.Saup), MP("@c", jr.Chart), MP("@y", jr.Ymd), MP("@j", jr.Jinchal)).Rows
                 cmbGyobu.Items.Add(r(0) & "")
             Next
@@ -166,7 +166,7 @@ Public Module Methods
         jn.Saup = jr.Saup : jn.Weibgu = jr.Weibgu : jn.Chart = jr.Chart : jn.Yuhyung = jr.Yuhyung : jn.Jinchal = jr.Jinchal
         jn.Suname = jr.Suname : jn.Jumin = wj.Jumin : jn.Piboname = wj.Piboname
         If Not modCommon.TableExist(myCon, "jn", db, table) Then Return
-        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jn_saup = @s AND jn_chart = @c AND jn_ymd = @y AND jn_jinchal = @j AND jn_dc <> 'Y' LIMIT 1",
+        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jn_saup = @s AND jn_chart = @c AND jn_ymd = @y AND jn_jinchal = @j AND jn_dc <> '1' LIMIT 1",
                                    MP("@s", jr.Saup), MP("@c", jr.Chart), MP("@y", jr.Ymd), MP("@j", jr.Jinchal))
         If dt.Rows.Count > 0 Then jn.Gongsang = jr.Gongsang : jn.Jongbl = jr.Jongbl
     End Sub
@@ -180,7 +180,7 @@ Public Module Methods
         If txtJungsang IsNot Nothing Then txtJungsang.Text = ""
         If frmChamgo IsNot Nothing Then frmChamgo.sprCham1.Sheets(0).RowCount = 0
         If Not modCommon.TableExist(myCon, "jc", db, table) Then Return
-        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jc_saup = @s AND jc_weibgu = @w AND jc_chart = @c AND jc_yuhyung = @u AND jc_ymd = @y AND jc_jinchal = @j AND jc_dc <> 'Y' ORDER BY jc_dup",
+        Dim dt As DataTable = MRows(db, "SELECT * FROM `" & table & "` WHERE jc_saup = @s AND jc_weibgu = @w AND jc_chart = @c AND jc_yuhyung = @u AND jc_ymd = @y AND jc_jinchal = @j AND jc_dc <> '1' ORDER BY jc_dup",
                                    MP("@s", jr.Saup), MP("@w", jr.Weibgu), MP("@c", jr.Chart), MP("@u", jr.Yuhyung), MP("@y", jr.Ymd), MP("@j", jr.Jinchal))
         ReDim jc(dt.Rows.Count)
         For i As Integer = 1 To dt.Rows.Count
@@ -229,7 +229,7 @@ Public Module Methods
         If jr.Auto > 0 Or Trim(jr.Chart) = "" Then Return False
         Dim db As String = WSREC.JinryoDir & jr.Saup, table As String = "jr" & Mid(jr.Ymd, 1, 6)
         If Not modCommon.TableExist(myCon, "jr", db, table) Then Return False
-        Dim had As Boolean = MRows(db, "SELECT 1 FROM `" & table & "` WHERE jr_chart = @c AND jr_ymd < @y AND jr_dc <> 'Y' LIMIT 1", MP("@c", jr.Chart), MP("@y", jr.Ymd)).Rows.Count > 0
+        Dim had As Boolean = MRows(db, "SELECT 1 FROM `" & table & "` WHERE jr_chart = @c AND jr_ymd < @y AND jr_dc <> '1' LIMIT 1", MP("@c", jr.Chart), MP("@y", jr.Ymd)).Rows.Count > 0
         If had And showMsg Then Msg("이전 진료내역을 가져옵니다.")
         Return had
     End Function
