@@ -6,7 +6,12 @@ Imports pelnodexModCommon.modCommon
 Public Module Program
     ' The screens the start can open, by the name given on the command line.
     Public ReadOnly Screens As New Dictionary(Of String, Func(Of Form)) From {
-        {"퇴원심사", Function() New frmEMRReview()}
+        {"퇴원심사", Function() New frmEMRReview()},
+        {"EMR진료실", Function()
+                         Dim f As New frmEMRJinchal With {.PGNAME = "EMR진료실", .JINSU = True, .Weibgu = "2", .UserRecord = mUsrR}
+                         f.FirstSetting()
+                         Return f
+                     End Function}
     }
 
     <STAThread>
