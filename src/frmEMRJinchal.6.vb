@@ -94,7 +94,7 @@ Partial Public Class frmEMRJinchal
         End If
     End Sub
 
-    Private Sub LegacyFontContextCc_OnSave(textBoxType As LegacyFontTextBoxType)
+    Private Sub LegacyFontContextCc_OnSave(textBoxType As LegacyFontTextBoxType) Handles LegacyFontContextCc.OnSave, LegacyFontContextSpecial.OnSave
         Dim SqlStmt As String
         Dim DT As New DataTable
         Dim StrCC As String = "", SqlCC As String = ""
