@@ -327,6 +327,7 @@ Partial Public Class frmEMRJinchal
         End If
         If Ymd = "" Then Ymd = Format(Schedule, "yyyyMMdd")
         If Not cls열람.CanReading(UserRecord, Chart, Weibgu, Ymd) Then GoTo JrReadFalse
+        If Not Methods.WjRead(WjtRecord, Chart, Yuhyung, Ymd) Then GoTo JrReadFalse
         If jTime = "" Then jTime = Format(DateTime.Now, "HHmm")
 
         Dim saup As String = ""
