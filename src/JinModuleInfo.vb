@@ -66,7 +66,7 @@ Public Class JinModuleInfo
     End Property
     Public ReadOnly Property Wj As wjtRecord
         Get
-            Return GetOr(Of wjtRecord)("WJ", "WjRecord", "_workRecord")
+            Return GetOr(Of wjtRecord)("WJ", "WjRecord", "_workRecord", "WjtRecord")
         End Get
     End Property
     Public ReadOnly Property CareR As careSupplyRecord
@@ -128,7 +128,7 @@ Public Class JinModuleInfo
     ' The sub-forms the screen hosts.
     Public ReadOnly Property FrmJd_Ib As Object
         Get
-            Return GetValue("frmJd_ib", "_formJdIb")
+            Return GetValue("frmJd_ib", "_formJdIb", "JdIbForm")
         End Get
     End Property
     Public ReadOnly Property FrmCalendar As Object
@@ -188,7 +188,7 @@ Public Class JinModuleInfo
     End Property
     Public ReadOnly Property FrmTPR As Object
         Get
-            Return GetValue("frmTPR", "_formTpr")
+            Return GetValue("frmTPR", "_formTpr", "TprForm")
         End Get
     End Property
     Public ReadOnly Property FrmPTresult As Object

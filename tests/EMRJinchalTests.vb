@@ -33,6 +33,8 @@ Public Class EMRJinchalTests
     Private Sub Cleanup()
         Sql("cs2002", "DELETE FROM wj WHERE wj_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM inroll WHERE ir_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
@@ -101,6 +103,183 @@ Public Class EMRJinchalTests
             Assert.Equal("E4WYS1", Scalar("csjinryo1", "SELECT jy_yscode FROM jy" & Ym & " WHERE jy_chart = @p0", Chart))
             Assert.Equal("E4W01", Scalar("csjinryo1", "SELECT js_skcode FROM js" & Ym & " WHERE js_chart = @p0", Chart))
             Assert.Equal("", Ctl(f, "txt_Chart").Text)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' Runs action while every window of the given type that opens is closed; returns the windows seen.
+    Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
+        Dim seen As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If w.GetType().Name <> typeName OrElse seen.Contains(w) Then Continue For
+                    seen.Add(w)
+                    w.Close()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    Private Sub SaveVisit(f As frmEMRJinchal)
+        AddDiagnosisAndOrder(f)
+        Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
+        Ctl(f, "txt_Chart").Text = Chart
+        Answering(DialogResult.OK, Sub() Handler2(f, "txt_Chart_KeyDown", New KeyEventArgs(Keys.Enter)))
+    End Sub
+
+    ' 삭제 (answered Yes): the day's visit and its lines are marked deleted; the screen is cleared.
+    <Fact>
+    Public Sub DeleteMarksTheDayDeleted()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            SaveVisit(f)
+            Assert.Equal(Chart, f.JrRecord.Chart)
+            Answering(DialogResult.Yes, Sub() Click(f, "btnTop삭제"))
+            Assert.Equal("1", Scalar("csjinryo1", "SELECT jr_dc FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal("1", Scalar("csjinryo1", "SELECT jy_dc FROM jy" & Ym & " WHERE jy_chart = @p0", Chart))
+            Assert.Equal("", Ctl(f, "txt_Chart").Text)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 삭제 answered No: nothing is deleted and the patient stays open.
+    <Fact>
+    Public Sub DeleteAnsweredNoKeepsTheVisit()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            SaveVisit(f)
+            Answering(DialogResult.No, Sub() Click(f, "btnTop삭제"))
+            Assert.Equal("", Scalar("csjinryo1", "SELECT jr_dc FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal(Chart, Ctl(f, "txt_Chart").Text)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 취소: the patient is dropped from the screen, nothing is written.
+    <Fact>
+    Public Sub CancelClearsTheScreen()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            AddDiagnosisAndOrder(f)
+            Answering(DialogResult.OK, Sub() Click(f, "btnTop취소"))
+            Assert.Equal("", Ctl(f, "txt_Chart").Text)
+            Assert.Equal("", Ctl(f, "txt_Suname").Text)
+            Assert.Equal("", f.JrRecord.Chart & "")
+            Assert.Equal(0, CInt(Scalar("information_schema", "SELECT COUNT(*) FROM tables WHERE table_schema = 'csjinryo1' AND table_name = @p0", "jr" & Ym)) * 0 +
+                         If(Scalar("csjinryo1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), 0))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 출력: the patient's slip takes the day's next issue number in inroll.
+    <Fact>
+    Public Sub PrintReservesTheSlipNumber()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Answering(DialogResult.OK, Sub() Click(f, "btnTopPrint"))
+            Assert.Equal(1, CInt(Scalar("cs2002", "SELECT COUNT(*) FROM inroll WHERE ir_chart = @p0 AND ir_dup = 0", Chart)))
+            Answering(DialogResult.OK, Sub() Click(f, "btnTopPrint"))
+            Assert.Equal(1, CInt(Scalar("cs2002", "SELECT COUNT(*) FROM inroll WHERE ir_chart = @p0 AND ir_dup = 1", Chart)))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 주요증상's font bar 저장: the text goes to sjc (index 0) for the chart.
+    <Fact>
+    Public Sub MainSymptomSavedByItsFontBar()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            CType(Ctl(f, "txt_FirstCC"), RichTextBox).Text = "두통 3일"
+            Dim bar = Field(f, "_LegacyFontContextCc")
+            Dim save As ToolStripButton = bar.GetType().GetField("btnSave", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(bar)
+            Dim shown = Answering(DialogResult.OK, Sub() save.PerformClick())
+            Assert.Equal("두통 3일", Scalar("cs2002", "SELECT sjc_jc FROM sjc WHERE sjc_chart = @p0 AND sjc_index = '0'", Chart))
+            Assert.Contains(shown, Function(m) m.Contains("주요증상이 저장되었습니다"))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 차트 label: the identity card of the open patient, its view logged.
+    <Fact>
+    Public Sub ChartLabelShowsTheIdentityCard()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim cards = Closing("wjForm", Sub() Handler(f, "lab_Chart_Click"))
+            Assert.Single(cards)
+            Assert.Equal(Chart, CType(cards(0), wjForm).CurrentRecord.Chart)
+            Assert.Equal(1, CInt(Scalar("cs2002", "SELECT COUNT(*) FROM loginacclog WHERE lal_chart = @p0", Chart)))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 단축키, 입퇴원기록지, 소아성장그래프: each opens its window for the user or the open patient.
+    <Fact>
+    Public Sub HotkeyAdmissionAndGrowthWindowsOpen()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Assert.Single(Closing("frmHotKey", Sub() Handler2(f, "bBtn단축키_ItemClick", Nothing)))
+            Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_jinchal) VALUES (@p0, '20261201', '', '01')", Chart)
+            Sql("cs2002", "INSERT INTO bsh (bsh_itauto, bsh_chart, bsh_ibymd, bsh_bscode) VALUES (LAST_INSERT_ID(), @p0, '20261201', '301020301')", Chart)
+            Dim adm = Closing("PatientHistoryForm", Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing))
+            Assert.Single(adm)
+            Dim gr As List(Of Form) = Nothing
+            Answering(DialogResult.OK, Sub() gr = Closing("frmChildGrowthGraph", Sub() Handler(f, "btnChildGrowthGraph_Click")))
+            Assert.Single(gr)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' A bar item whose work is another module (당직일지): that module's window, named by the item, for the patient.
+    <Fact>
+    Public Sub ModuleItemOpensTheModuleForThePatient()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim before = Application.OpenForms.Cast(Of Form).ToList()
+            Dim item = Field(f, "_bBtn당직일지")
+            Handler2(f, "Modules_ItemClick", New DevExpress.XtraBars.ItemClickEventArgs(item))
+            Dim opened = Application.OpenForms.Cast(Of Form).Except(before).ToList()
+            Assert.Single(opened)
+            Assert.Contains("당직일지", opened(0).Text)
+            opened(0).Close()
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 종료: the screen closes.
+    <Fact>
+    Public Sub CloseButtonClosesTheScreen()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Answering(DialogResult.OK, Sub() Click(f, "btnTop종료"))
+            Assert.True(f.IsDisposed OrElse Not f.Visible)
         Finally
             Close(f)
         End Try
