@@ -186,4 +186,13 @@ Partial Public Class frmEMRJinchal
         Dim kind As JinModule.UserControlLib.Kind
         If [Enum].TryParse(sTab_List.SelectedTab.Text, kind) Then jMod.uCtrl.DataLoad(kind)
     End Sub
+
+    ' 초재진 picked from the list (ChojaeRe, set on DropDown): the visit takes it, the exam list follows it, the fee is recalculated.
+    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged
+        If OpenFlag OrElse Not ChojaeRe Then Exit Sub
+        ChojaeRe = False
+        JrRecord.Chojae = com_Chojae.SelectedValue
+        jMod.Combo.Exam(com_ExamIndex, CStr(com_Chojae.SelectedValue))
+        frmPrescription.LeaveRow(JrRecord, False, False)
+    End Sub
 End Class

@@ -284,4 +284,22 @@ Public Class EMRJinchalTests
             Close(f)
         End Try
     End Sub
+
+    ' 초재진 picked from the dropped-down list: the visit takes it, and 검진-비청구 (7) offers 의사본인진료 (A) in the exam list.
+    <Fact>
+    Public Sub ChojaePickedSetsTheVisitAndTheExamList()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim cho As ComboBox = Ctl(f, "com_Chojae"), exam As ComboBox = Ctl(f, "com_ExamIndex")
+            Handler(f, "com_Chojae_DropDown")
+            cho.SelectedValue = "7"
+            Assert.Equal("7", f.JrRecord.Chojae)
+            Assert.Contains(CType(exam.DataSource, BindingSource).Cast(Of KeyValuePair(Of String, String)), Function(kv) kv.Key = "A")
+            cho.SelectedValue = "2"
+            Assert.Equal("7", f.JrRecord.Chojae)
+        Finally
+            Close(f)
+        End Try
+    End Sub
 End Class
