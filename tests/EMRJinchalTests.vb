@@ -34,6 +34,8 @@ Public Class EMRJinchalTests
         Sql("cs2002", "DELETE FROM wj WHERE wj_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM inroll WHERE ir_chart = @p0", Chart)
@@ -298,6 +300,48 @@ Public Class EMRJinchalTests
             Assert.Contains(CType(exam.DataSource, BindingSource).Cast(Of KeyValuePair(Of String, String)), Function(kv) kv.Key = "A")
             cho.SelectedValue = "2"
             Assert.Equal("7", f.JrRecord.Chojae)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    Private Shared Function Inner(target As Object, name As String) As Object
+        Dim t = target.GetType()
+        Do Until t Is Nothing
+            Dim fi = t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If fi IsNot Nothing Then Return fi.GetValue(target)
+            t = t.BaseType
+        Loop
+        Return Nothing
+    End Function
+
+    ' 경과기록 tab picked: the patient's progress notes are listed.
+    <Fact>
+    Public Sub ProgressTabListsThePatientsNotes()
+        Seed()
+        Sql("cs2002", "INSERT INTO progressnote (prog_saup, prog_chart, prog_ymd, prog_gubun, prog_memo, prog_dc) VALUES ('1', @p0, '20261101', 'A', 'EMR경과', '0')", Chart)
+        Dim f = OpenWithPatient()
+        Try
+            Dim tabs = Field(f, "_stab_Main")
+            tabs.SelectedTab = Field(f, "_sTabi_Elapsed_Record")
+            Dim spr As FarPoint.Win.Spread.FpSpread = Inner(Field(f, "frmElapsedRecord"), "spr")
+            Assert.Equal(1, spr.Sheets(0).RowCount)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' Leaving the 경과 기록 tab with a note being written (answered Yes): the note is saved for the visit.
+    <Fact>
+    Public Sub LeavingAWrittenProgressNoteSavesIt()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim rec = Field(f, "frmElapsedRecord")
+            CType(Inner(rec, "txtNote"), RichTextBox).Text = "호전됨"
+            Dim tabs = Field(f, "_sTab_DoctorRecords")
+            Answering(DialogResult.Yes, Sub() tabs.SelectedTab = Field(f, "_TabItem11"))
+            Assert.Equal("호전됨", Scalar("cs2002", "SELECT prog_memo FROM progressnote WHERE prog_chart = @p0 AND prog_gubun = 'A'", Chart))
         Finally
             Close(f)
         End Try
