@@ -346,4 +346,21 @@ Public Class EMRJinchalTests
             Close(f)
         End Try
     End Sub
+
+    ' 월삭제 (answered Yes): every day of the month the patient has in this room is marked deleted.
+    <Fact>
+    Public Sub MonthDeleteMarksEveryDayDeleted()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            SaveVisit(f)
+            Dim day1 As String = Ym & If(Format(Now, "dd") = "01", "02", "01")
+            Sql("csjinryo1", "INSERT INTO jr" & Ym & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_dc) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, '')",
+                f.JrRecord.Saup, f.JrRecord.Weibgu, Chart, f.JrRecord.Yuhyung, f.JrRecord.Jinchal, day1)
+            Answering(DialogResult.Yes, Sub() Handler2(f, "bBtn월삭제_ItemClick", Nothing))
+            Assert.Equal(2, CInt(Scalar("csjinryo1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0 AND jr_dc = '1'", Chart)))
+        Finally
+            Close(f)
+        End Try
+    End Sub
 End Class
