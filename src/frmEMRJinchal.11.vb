@@ -378,7 +378,7 @@ Partial Public Class frmEMRJinchal
         txt_Suname.Text = JrRecord.Suname
         lab_SexAge.Text = JrRecord.Sex & "/" & JrRecord.Age
         com_Yuhyung.SelectedValue = Trim(JrRecord.Yuhyung)
-        com_Chojae.SelectedValue = JrRecord.Chojae
+        com_Chojae.SelectedValue = JrRecord.Chojae & ""
         com_Jinchal.SelectedValue = JrRecord.Jinchal
         lbl_Juso.Text = WjtRecord.juso
         lbl_Jumin.Text = sFormat(Mid(WjtRecord.Jumin, 1, 7), "000000-0") & "******"

@@ -34,6 +34,7 @@ Public Class EMRJinchalTests
         Sql("cs2002", "DELETE FROM wj WHERE wj_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jd WHERE jd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
@@ -359,6 +360,24 @@ Public Class EMRJinchalTests
                 f.JrRecord.Saup, f.JrRecord.Weibgu, Chart, f.JrRecord.Yuhyung, f.JrRecord.Jinchal, day1)
             Answering(DialogResult.Yes, Sub() Handler2(f, "bBtn월삭제_ItemClick", Nothing))
             Assert.Equal(2, CInt(Scalar("csjinryo1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0 AND jr_dc = '1'", Chart)))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 조회: the waiting list is read again, showing a patient received since the screen opened.
+    <Fact>
+    Public Sub LookupRereadsTheWaitingList()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim jinchal As String = CType(Ctl(f, "com_Jinchal"), ComboBox).SelectedValue & ""
+            Sql("cs2002", "INSERT INTO jd (jd_saup, jd_chart, jd_ymd, jd_time, jd_yuhyung, jd_jinchal, jd_check) VALUES ('1', @p0, @p1, '0900', '04', @p2, '0')", Chart, Format(Now, "yyyyMMdd"), jinchal)
+            Answering(DialogResult.OK, Sub() Handler(f, "btnTop조회_Click"))
+            Dim jd As ComPublic.frmJdIb = Field(f, "JdIbForm")
+            Dim spr As FarPoint.Win.Spread.FpSpread = jd.sprJd
+            Assert.Contains(Enumerable.Range(0, spr.Sheets(0).RowCount), Function(r) spr.Sheets(0).Cells(r, 1).Value & "" = Chart)
+            Assert.Equal(Chart, f.JrRecord.Chart)
         Finally
             Close(f)
         End Try
