@@ -195,4 +195,22 @@ Partial Public Class frmEMRJinchal
         jMod.Combo.Exam(com_ExamIndex, CStr(com_Chojae.SelectedValue))
         frmPrescription.LeaveRow(JrRecord, False, False)
     End Sub
+
+    ' 참고 opens the visit's reference notes beside the screen instead of the tab; 식이 loads the diet list. No patient: the tab stays.
+    Private Sub sTab_sp_SelectedTabChanging(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangingEventArgs) Handles sTab_sp.SelectedTabChanging
+        If OpenFlag Then Exit Sub
+        If Trim(JrRecord.Chart) = "" Then e.Cancel = True : Exit Sub
+        Select Case e.NewTab.Text
+            Case "참고"
+                jMod.Forms.Show_참고사항(Me.Location)
+                e.Cancel = True
+            Case "식이"
+                frmFood.Environment_Setting()
+        End Select
+    End Sub
+
+    ' 진단: the patient's operation records.
+    Private Sub sTab_Jn_SelectedTabChanged(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles sTab_Jn.SelectedTabChanged
+        If sTab_Jn.SelectedTab Is tabi_Jindan Then PORead(Format(Schedule, "yyyyMMdd"))
+    End Sub
 End Class

@@ -382,4 +382,19 @@ Public Class EMRJinchalTests
             Close(f)
         End Try
     End Sub
+
+    ' 참고 tab picked: the visit's reference notes open beside the screen and the tab stays where it was.
+    <Fact>
+    Public Sub ReferenceTabOpensTheNotesBeside()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim tabs = Field(f, "_sTab_sp"), before = tabs.SelectedTab
+            tabs.SelectedTab = Field(f, "_tabi_Chamgo")
+            Assert.Same(before, tabs.SelectedTab)
+            Assert.True(f.frmChamgo.Visible)
+        Finally
+            Close(f)
+        End Try
+    End Sub
 End Class
