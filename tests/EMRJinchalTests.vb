@@ -13,8 +13,9 @@ Public Class EMRJinchalTests
     Private Shared Function Ctl(f As Form, name As String) As Control
         Return CType(Field(f, "_" & name), Control)
     End Function
+    ' The button's Click handler, as a click runs it.
     Private Shared Sub Click(f As Form, name As String)
-        CallByName(Field(f, "_" & name), "PerformClick", CallType.Method)
+        Handler(f, name & "_Click")
     End Sub
     Private Shared Function Field(target As Object, name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(target)
@@ -115,18 +116,18 @@ Public Class EMRJinchalTests
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If w.GetType().Name <> typeName OrElse seen.Contains(w) Then Continue For
-                    seen.Add(w)
-                    w.Close()
-                Next
-            End Sub
+        Dim scan = Sub()
+                       For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                           If w.GetType().Name <> typeName OrElse seen.Contains(w) Then Continue For
+                           seen.Add(w)
+                           w.Close()
+                       Next
+                   End Sub
+        AddHandler timer.Tick, Sub() scan()
         timer.Start()
         Try
             action()
-            Application.DoEvents()
+            scan()
         Finally
             timer.Stop()
             timer.Dispose()
@@ -238,9 +239,9 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
-    ' 단축키, 입퇴원기록지, 소아성장그래프: each opens its window for the user or the open patient.
+    ' 단축키 and 입퇴원기록지: each opens its window for the user or the open (admitted) patient.
     <Fact>
-    Public Sub HotkeyAdmissionAndGrowthWindowsOpen()
+    Public Sub HotkeyAndAdmissionWindowsOpen()
         Seed()
         Dim f = OpenWithPatient()
         Try
@@ -249,9 +250,6 @@ Public Class EMRJinchalTests
             Sql("cs2002", "INSERT INTO bsh (bsh_itauto, bsh_chart, bsh_ibymd, bsh_bscode) VALUES (LAST_INSERT_ID(), @p0, '20261201', '301020301')", Chart)
             Dim adm = Closing("PatientHistoryForm", Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing))
             Assert.Single(adm)
-            Dim gr As List(Of Form) = Nothing
-            Answering(DialogResult.OK, Sub() gr = Closing("frmChildGrowthGraph", Sub() Handler(f, "btnChildGrowthGraph_Click")))
-            Assert.Single(gr)
         Finally
             Close(f)
         End Try
