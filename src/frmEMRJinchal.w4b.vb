@@ -213,4 +213,11 @@ Partial Public Class frmEMRJinchal
     Private Sub sTab_Jn_SelectedTabChanged(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles sTab_Jn.SelectedTabChanged
         If sTab_Jn.SelectedTab Is tabi_Jindan Then PORead(Format(Schedule, "yyyyMMdd"))
     End Sub
+
+    ' 설정: the screen's settings panel (kept hidden over 과거력) shown, or hidden again.
+    Private Sub bBtn설정_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bBtn설정.ItemClick
+        sTab_List.SelectedTabIndex = 0
+        setting.Visible = Not setting.Visible
+        setting.BringToFront()
+    End Sub
 End Class

@@ -395,4 +395,22 @@ Public Class EMRJinchalTests
             Close(f)
         End Try
     End Sub
+
+    ' 설정: the settings panel shows over 과거력, and hides on a second click.
+    <Fact>
+    Public Sub SettingsItemTogglesTheSettingsPanel()
+        Session()
+        Dim f As frmEMRJinchal = Nothing
+        Answering(DialogResult.OK, Sub() f = CType(melriLin.Program.Screens("EMR진료실")(), frmEMRJinchal))
+        f.Show()
+        Try
+            Dim panel As Control = Field(f, "_setting")
+            Handler2(f, "bBtn설정_ItemClick", Nothing)
+            Assert.True(panel.Visible)
+            Handler2(f, "bBtn설정_ItemClick", Nothing)
+            Assert.False(panel.Visible)
+        Finally
+            Close(f)
+        End Try
+    End Sub
 End Class
