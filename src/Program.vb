@@ -17,7 +17,12 @@ Public Module Program
                      Dim f As New frmNewJinchal With {.PGNAME = "진료실", .JINSU = True, .HANBANG = False, .Weibgu = "2", .mUsrR = mUsrR}
                      f.FirstSetting(True, "", "", "", "2")
                      Return f
-                 End Function}
+                 End Function},
+        {"EMR진료실", Function()
+                         Dim f As New frmEMRJinchal With {.PGNAME = "EMR진료실", .JINSU = True, .Weibgu = "2", .UserRecord = mUsrR}
+                         f.FirstSetting()
+                         Return f
+                     End Function}
     }
 
     <STAThread>

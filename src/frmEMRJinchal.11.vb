@@ -327,6 +327,7 @@ Partial Public Class frmEMRJinchal
         End If
         If Ymd = "" Then Ymd = Format(Schedule, "yyyyMMdd")
         If Not cls열람.CanReading(UserRecord, Chart, Weibgu, Ymd) Then GoTo JrReadFalse
+        If Not Methods.WjRead(WjtRecord, Chart, Yuhyung, Ymd) Then GoTo JrReadFalse
         If jTime = "" Then jTime = Format(DateTime.Now, "HHmm")
 
         Dim saup As String = ""
@@ -377,7 +378,7 @@ Partial Public Class frmEMRJinchal
         txt_Suname.Text = JrRecord.Suname
         lab_SexAge.Text = JrRecord.Sex & "/" & JrRecord.Age
         com_Yuhyung.SelectedValue = Trim(JrRecord.Yuhyung)
-        com_Chojae.SelectedValue = JrRecord.Chojae
+        com_Chojae.SelectedValue = JrRecord.Chojae & ""
         com_Jinchal.SelectedValue = JrRecord.Jinchal
         lbl_Juso.Text = WjtRecord.juso
         lbl_Jumin.Text = sFormat(Mid(WjtRecord.Jumin, 1, 7), "000000-0") & "******"
