@@ -238,7 +238,6 @@ Partial Public Class frmEMRJinchal
         WjtRecord.Initialize()
         careR.Initialize()
         GanhoRecord = New Methods.GanhoRec
-        Methods.FirstChartLoad(Me, UserRecord, JrRecord, PGNAME, EMRSignAuto)
     End Sub
 
     Public Sub Clear_IB()

@@ -26,9 +26,12 @@ Public Module Methods
         Return New MySqlParameter(name, If(value, ""))
     End Function
 
-    ' The first-visit chart of the patient (none without a patient, as after Clear_Data): the product's chart module, opened through cspModules.
+    ' The first-visit chart of the patient: the product's chart module, opened through cspModules.
     Public Sub FirstChartLoad(frm As Object, usr As userRecord, jr As jrRecord, pgName As String, emrSignAuto As String)
-        If Trim(jr.Chart) = "" Then Return
+        If Trim(jr.Chart) = "" Then
+            Msg("환자를 선택하세요.!!")
+            Return
+        End If
         Dim m As Object = DllReflection("cspModules.dll", "clsModules")
         If m IsNot Nothing Then m.Show("초진차트", usr, jr.Chart)
     End Sub
