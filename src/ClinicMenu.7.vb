@@ -92,6 +92,13 @@ Partial Public Class ClinicMenu
     End Sub
 
     ' The other items open screens of the product's other modules.
+    ' 인적사항조회: the patient's identity card, as the screen's own chart label opens it (lblTop2_차트, lab_Chart on frmEMRJinchal).
+    Private Sub tsmi접수_인적사항조회_Click(sender As Object, e As EventArgs) Handles tsmi접수_인적사항조회.Click
+        Const flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim opener = If(main.GetType().GetMethod("lblTop2_차트_Click", flags), main.GetType().GetMethod("lab_Chart_Click", flags))
+        opener?.Invoke(main, {sender, e})
+    End Sub
+
     Private Sub tsmiModule_Click(sender As Object, e As EventArgs) Handles _
             tsmi기초_공휴일등록.Click,
             tsmi기초_약수가등록.Click,
@@ -141,7 +148,6 @@ Partial Public Class ClinicMenu
             tsmi기타업무_첩약관리시스템_첩약동의리스트.Click,
             tsmi기타업무_마약류투약내역조회약품리스트.Click,
             tsmi접수_접수.Click,
-            tsmi접수_인적사항조회.Click,
             tsmi접수_입퇴원조회.Click,
             tsmi접수_접수대기출력.Click,
             tsmi접수_가족조회.Click,

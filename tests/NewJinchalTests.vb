@@ -172,19 +172,22 @@ Public Class NewJinchalTests
 
     ' The chart label opens the identity card of the patient (modal).
     <Fact>
-    Public Sub ChartLabelShowsTheIdentityCard()
+    Public Sub ChartLabelAndMenuShowTheIdentityCard()
         OpenChart(Chart)
-        Dim seen As wjForm = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   seen = Application.OpenForms.OfType(Of wjForm)().FirstOrDefault()
-                                   If seen IsNot Nothing Then timer.Stop() : seen.Close()
-                               End Sub
-        timer.Start()
-        Run("lblTop2_차트_Click", Nothing, EventArgs.Empty)
-        timer.Dispose()
-        Assert.Equal(Chart, seen.CurrentRecord.Chart)
-        Assert.Equal("8001011234567", seen.CurrentRecord.Jumin)
+        Dim menuItem = CType(Field(Ctl(Of ClinicMenu)("Menu1"), "tsmi접수_인적사항조회"), ToolStripMenuItem)
+        For Each open As Action In {Sub() Run("lblTop2_차트_Click", Nothing, EventArgs.Empty), Sub() menuItem.PerformClick()}
+            Dim seen As wjForm = Nothing
+            Dim timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       seen = Application.OpenForms.OfType(Of wjForm)().FirstOrDefault()
+                                       If seen IsNot Nothing Then timer.Stop() : seen.Close()
+                                   End Sub
+            timer.Start()
+            open()
+            timer.Dispose()
+            Assert.Equal(Chart, seen.CurrentRecord.Chart)
+            Assert.Equal("8001011234567", seen.CurrentRecord.Jumin)
+        Next
     End Sub
 
     ' The 참고 tab shows the reference notes beside the screen and keeps the tab where it was.
