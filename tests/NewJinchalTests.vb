@@ -170,6 +170,16 @@ Public Class NewJinchalTests
         End Try
     End Sub
 
+    ' The growth-graph button opens the patient's graph window (a patient without measurements is told so first).
+    <Fact>
+    Public Sub GrowthButtonOpensThePatientsGraph()
+        OpenChart(Chart)
+        Answering(DialogResult.OK, Sub() Run("btnChildGrowthGraph_Click", Nothing, EventArgs.Empty))
+        Dim g = Application.OpenForms.OfType(Of frmChildGrowthGraph)().Single()
+        Assert.Equal(Chart, Field(g, "Chart"))
+        g.Close() : g.Dispose()
+    End Sub
+
     ' The chart label opens the identity card of the patient (modal).
     <Fact>
     Public Sub ChartLabelAndMenuShowTheIdentityCard()
