@@ -87,8 +87,8 @@ case "${1:-}" in
   start)
     shift
     install_packages; build
-    start_db "$ROOT/.data" 3307
-    write_ini "$ROOT/bin" 3307
+    start_db "$ROOT/.data" "${MELRI_PORT:-3307}"
+    write_ini "$ROOT/bin" "${MELRI_PORT:-3307}"
     cd "$ROOT/bin" && with_display mono melriLin.exe "$@"
     ;;
   *) echo "usage: $0 test | start <screen> <user id>"; exit 2 ;;
