@@ -509,4 +509,25 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' Two codes typed into the order grid one after the other (each ended with Enter) make two order lines.
+    <Fact>
+    Public Sub TypedCodesGoIntoLinesOfTheirOwn()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim presc As ComPublic.frmPrescriptions = Field(f, "frmPrescription")
+            Dim grid = presc.sprCb, flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            presc.LastFocus(Nothing, True)
+            For Each code In {"W4NHYS1", "W4NHYS1"}
+                GetType(FarPoint.Win.Spread.FpSpread).GetMethod("BeginEdit", flags).Invoke(grid, {code})
+                Dim editor = grid.Controls.OfType(Of TextBox)().Single()
+                GetType(FarPoint.Win.Spread.FpSpread).GetMethod("EditorKeyDown", flags).Invoke(grid, {editor, New KeyEventArgs(Keys.Enter)})
+            Next
+            Dim s = grid.Sheets(0), col = s.Columns("코드").Index
+            Assert.Equal({"W4NHYS1", "W4NHYS1", ""}, Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, col).Value & "").ToArray())
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class

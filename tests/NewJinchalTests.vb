@@ -276,4 +276,33 @@ Public Class NewJinchalTests
         Assert.Contains("작성중인 경과기록지", shown.Single())
         Assert.Equal("기침 호전", Scalar("cs2002", "SELECT prog_memo FROM progressnote WHERE prog_chart = @p0 AND prog_gubun = 'A'", Chart))
     End Sub
+
+    ' EMR 뷰어: the EMR viewer module, for the user and the patient's visit.
+    <Fact>
+    Public Sub EMRViewerButtonOpensTheViewerForTheVisit()
+        OpenChart(Chart)
+        Ctl(Of Object)("btnTop_EMR뷰어").PerformClick()
+        Dim w = Application.OpenForms.Cast(Of Form)().Single(Function(o) o.Text = "EMR 뷰어")
+        Try
+            Assert.Contains(Chart & vbCrLf & Ymd, w.Controls(0).Text)
+            Assert.Contains("doctor1", w.Controls(0).Text)
+        Finally
+            w.Close() : w.Dispose()
+        End Try
+    End Sub
+
+    ' The header's flags are saved with the visit and shown again when it is reopened.
+    <Fact>
+    Public Sub HeaderFlagsComeBackWithTheSavedVisit()
+        OpenChart(Chart)
+        Ctl(Of ComboBox)("com_Chojae").SelectedValue = "1"
+        Ctl(Of Object)("chk_Pregnant").Checked = True
+        Ctl(Of Object)("chk_Restrict").Checked = True
+        AddOrderAndDiagnosis()
+        Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
+        Assert.False(Ctl(Of Object)("chk_Pregnant").Checked)
+        OpenChart(Chart)
+        Assert.True(Ctl(Of Object)("chk_Pregnant").Checked)
+        Assert.True(Ctl(Of Object)("chk_Restrict").Checked)
+    End Sub
 End Class

@@ -295,16 +295,20 @@ Namespace ComPublic
             head.AddRange({New MySqlParameter("@suname", jr.Suname & ""), New MySqlParameter("@sex", jr.Sex & ""), New MySqlParameter("@birthday", jr.birthDay & ""),
                            New MySqlParameter("@gongsang", jr.Gongsang & ""), New MySqlParameter("@jongbl", jr.Jongbl & ""), New MySqlParameter("@kwamok", jr.Kwamok & ""),
                            New MySqlParameter("@chojae", jr.Chojae & ""), New MySqlParameter("@time", jr.Time & ""), New MySqlParameter("@chong", jr.Chong),
-                           New MySqlParameter("@bon", jr.Bon), New MySqlParameter("@gyobu", jr.Gyobu)})
+                           New MySqlParameter("@bon", jr.Bon), New MySqlParameter("@gyobu", jr.Gyobu), New MySqlParameter("@toyak", jr.Toyak), New MySqlParameter("@gongje", jr.Gongje & ""),
+                           New MySqlParameter("@etc13", jr.Etc13 & ""), New MySqlParameter("@disnumber", jr.disNumber & ""), New MySqlParameter("@joje", jr.jojeNotCalculate & ""),
+                           New MySqlParameter("@jr1", jr.Jr1 & "")})
             Dim auto = My_SELECT(myCon, "SELECT jr_auto FROM " & jrT & Where("jr"), d, k())
             If auto.Rows.Count > 0 Then
                 head.Add(New MySqlParameter("@auto", auto.Rows(0)(0)))
                 Execute(myCon, "UPDATE " & jrT & " SET jr_suname = @suname, jr_sex = @sex, jr_birthday = @birthday, jr_gongsang = @gongsang, jr_jongbl = @jongbl, jr_kwamok = @kwamok, " &
-                        "jr_chojae = @chojae, jr_time = @time, jr_chong = @chong, jr_bon = @bon, jr_gyobu = @gyobu WHERE jr_auto = @auto", d, head.ToArray())
+                        "jr_chojae = @chojae, jr_time = @time, jr_chong = @chong, jr_bon = @bon, jr_gyobu = @gyobu, jr_toyak = @toyak, jr_gongje = @gongje, jr_etc13 = @etc13, " &
+                        "jr_disnumber = @disnumber, jr_jojenotcalculate = @joje, jr_jr1 = @jr1 WHERE jr_auto = @auto", d, head.ToArray())
                 jr.Auto = myVal(auto.Rows(0)(0))
             Else
-                Execute(myCon, "INSERT INTO " & jrT & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_dc, jr_suname, jr_sex, jr_birthday, jr_gongsang, jr_jongbl, jr_kwamok, jr_chojae, jr_time, jr_chong, jr_bon, jr_gyobu) " &
-                        "VALUES (@saup, @weibgu, @chart, @yuhyung, @jinchal, @ymd, '', @suname, @sex, @birthday, @gongsang, @jongbl, @kwamok, @chojae, @time, @chong, @bon, @gyobu)", d, head.ToArray())
+                Execute(myCon, "INSERT INTO " & jrT & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_dc, jr_suname, jr_sex, jr_birthday, jr_gongsang, jr_jongbl, jr_kwamok, jr_chojae, jr_time, jr_chong, jr_bon, jr_gyobu, " &
+                        "jr_toyak, jr_gongje, jr_etc13, jr_disnumber, jr_jojenotcalculate, jr_jr1) VALUES (@saup, @weibgu, @chart, @yuhyung, @jinchal, @ymd, '', @suname, @sex, @birthday, " &
+                        "@gongsang, @jongbl, @kwamok, @chojae, @time, @chong, @bon, @gyobu, @toyak, @gongje, @etc13, @disnumber, @joje, @jr1)", d, head.ToArray())
                 jr.Auto = myVal(My_SELECT(myCon, "SELECT LAST_INSERT_ID()", d).Rows(0)(0))
             End If
 
@@ -422,6 +426,15 @@ Namespace ComPublic
                         r("jy_yongbup") & "", r("jy_chamgo") & "", r("jy_danga"))
                 s.Cells(i, C(s, "예")).Value = "*"
             Next
+        End Sub
+
+        ' Enter on a code that filled its line offers the next empty row, as a side list's pick does.
+        Private Sub sprCb_DialogKey(sender As Object, e As DialogKeyEventArgs) Handles sprCb.DialogKey
+            Dim s = sprCb.ActiveSheet
+            If e.KeyCode <> System.Windows.Forms.Keys.Enter OrElse s Is Nothing OrElse s.ActiveRowIndex < 0 OrElse s.ActiveColumnIndex <> C(s, "코드") Then Return
+            If Trim(s.Cells(s.ActiveRowIndex, C(s, "코드")).Value & "") = "" Then Return
+            LastFocus(Nothing, True)
+            e.Handled = True
         End Sub
 
         ' A code typed into the code column fills its line; a changed amount recalculates it.

@@ -128,6 +128,8 @@ Public Module Methods
             jr.Auto = Val(r("jr_auto") & "") : jr.Kwamok = r("jr_kwamok") & "" : jr.Gongsang = r("jr_gongsang") & "" : jr.Jongbl = r("jr_jongbl") & ""
             jr.Etc12 = r("jr_etc12") & "" : jr.Chojae = r("jr_chojae") & "" : jr.Time = r("jr_time") & "" : jr.Yewe = r("jr_yewe") & ""
             jr.bohunGubun = r("jr_bohungubun") & "" : jr.examIndex = r("jr_examindex") & ""
+            jr.Toyak = Val(r("jr_toyak") & "") : jr.Gongje = r("jr_gongje") & "" : jr.Etc13 = r("jr_etc13") & "" : jr.disNumber = r("jr_disnumber") & ""
+            jr.jojeNotCalculate = r("jr_jojenotcalculate") & "" : jr.Jr1 = r("jr_jr1") & ""
         Else
             jr.Kwamok = kwamok : jr.Gongsang = gongsang : jr.Chojae = chojae : jr.Time = If(Trim(jTime) <> "", jTime, Trim(tdbTime)) : jr.Yewe = yewe
             jr.bohunGubun = bohunGubun : jr.examIndex = examIndex

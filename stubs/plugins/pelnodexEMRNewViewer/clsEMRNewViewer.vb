@@ -15,6 +15,10 @@ Public Class clsEMRNewViewer
         ShowAsked("EMR 서식 작성", user, saup, weibgu, chart, yuhyung, jinchal, ymd, suname, ibymd, emrSignAuto)
     End Sub
 
+    Public Sub EMRViewerLoad(ws As Object, wks As Object, con As Object, user As Object, chart As String, ymd As String, weibgu As String, isAuto As Boolean)
+        ShowAsked("EMR 뷰어", user, chart, ymd, weibgu, isAuto)
+    End Sub
+
     Public Sub EMRFieldList(user As Object, ymd As String)
         ShowAsked("EMR 필드 목록", user, ymd)
     End Sub
