@@ -200,7 +200,7 @@ Partial Public Class frmNewJinchal
     End Sub
 
     Private Sub btnTop_EMR뷰어_Click(sender As Object, e As EventArgs) Handles btnTop_EMR뷰어.Click
-        jMod.Forms.Show_EMRViewerLoad(Nothing, True, JR.Weibgu)
+        jMod.Forms.Show_EMRViewerLoad(Me, False, JR.Weibgu)
     End Sub
 
     Private Sub btnTop_Pacs_Click(sender As Object, e As EventArgs) Handles btnTop_Pacs.Click

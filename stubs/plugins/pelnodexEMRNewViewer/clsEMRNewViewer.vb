@@ -15,7 +15,11 @@ Public Class clsEMRNewViewer
         ShowAsked("EMR 서식 작성", user, saup, weibgu, chart, yuhyung, jinchal, ymd, suname, ibymd, emrSignAuto)
     End Sub
 
+    ' The viewer of the patient's visit; isAuto (a patient opened on the screen): only a viewer already open follows him.
     Public Sub EMRViewerLoad(ws As Object, wks As Object, con As Object, user As Object, chart As String, ymd As String, weibgu As String, isAuto As Boolean)
+        Dim open = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "EMR 뷰어")
+        If isAuto AndAlso open Is Nothing Then Return
+        open?.Close()
         ShowAsked("EMR 뷰어", user, chart, ymd, weibgu, isAuto)
     End Sub
 
