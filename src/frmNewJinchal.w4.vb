@@ -256,7 +256,11 @@ Partial Public Class frmNewJinchal
         frmSkcodes.KcRead()
     End Sub
 
+    ' The admission and discharge record, for a patient with an admission (it/bsh) only.
     Private Sub bBtn입퇴원기록지_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn입퇴원기록지.ItemClick
+        Dim ibYmd As String = "", teYmd As String = "", bsCode As String = ""
+        Call New EMRSsAadController().ibYmdSeek(JR.Chart & "", ibYmd, teYmd, bsCode)
+        If ibYmd = "" Then Msg("입원내역이 없습니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         Dim f As New PatientHistoryForm(New EMRSsAadModel With {.pChart = JR.Chart, .PatientType = JR.Yuhyung, .pJinchal = JR.Jinchal, .pName = JR.Suname,
                                                                 .pGender = JR.Sex, .pAge = CStr(JR.Age), .Hanbang = HANBANG})
         f.sUsrR = mUsrR
@@ -268,6 +272,7 @@ Partial Public Class frmNewJinchal
     End Sub
 
     Private Sub bBtn진료수정이력조회_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn진료수정이력조회.ItemClick
+        If Trim(JR.Chart) = "" Then Exit Sub
         Call New frm진료수정이력조회(mUsrR, JR.Saup, JR.Weibgu, JR.Chart, JR.Yuhyung, JR.Jinchal, JR.Ymd, HANBANG).Show()
     End Sub
 

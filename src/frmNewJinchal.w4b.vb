@@ -6,8 +6,11 @@ Imports pelnodexModCommon.modCommon
 
 Partial Public Class frmNewJinchal
     ' ---- patient search (chart / name) ----
+    ' A number typed short is made eight digits long first, as Enter does.
     Private Sub txt_Chart_DoubleClick(sender As Object, e As EventArgs) Handles txt_Chart.DoubleClick
-        Transaction(myCon, Sub() hotkey(Keys.V, 4, "차트", Trim(txt_Chart.Text)))
+        Dim chart As String = Trim(txt_Chart.Text)
+        If IsNumeric(chart) Then chart = Format(Val(chart), "00000000")
+        Transaction(myCon, Sub() hotkey(Keys.V, 4, "차트", chart))
     End Sub
 
     Private Sub txt_Suname_DoubleClick(sender As Object, e As EventArgs) Handles txt_Suname.DoubleClick
@@ -47,7 +50,7 @@ Partial Public Class frmNewJinchal
     ' ---- header ----
     Private Sub ReloadVisit()
         Clear_Sub()
-        JrSet(txt_Chart.Text, CStr(com_Yuhyung.SelectedValue), CStr(com_Jinchal.SelectedValue), Format(Schedule, "yyyyMMdd"), CStr(com_Chojae.SelectedValue))
+        JrSet(txt_Chart.Text, CStr(com_Yuhyung.SelectedValue), CStr(com_Jinchal.SelectedValue), Format(Schedule, "yyyyMMdd"), com_Chojae.SelectedValue & "")
     End Sub
 
     Private Sub com_Jinchal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Jinchal.SelectedIndexChanged

@@ -276,4 +276,34 @@ Public Class NewJinchalTests
         Assert.Contains("작성중인 경과기록지", shown.Single())
         Assert.Equal("기침 호전", Scalar("cs2002", "SELECT prog_memo FROM progressnote WHERE prog_chart = @p0 AND prog_gubun = 'A'", Chart))
     End Sub
+
+    ' A chart number typed short and double-clicked finds the patient, as Enter does.
+    <Fact>
+    Public Sub ChartDoubleClickFindsANumberTypedShort()
+        Ctl(Of Control)("txt_Chart").Text = "904141"
+        Answering(DialogResult.OK, Sub() Run("txt_Chart_DoubleClick", Nothing, EventArgs.Empty))
+        Assert.Equal(Chart, f.JR.Chart)
+    End Sub
+
+    ' Another visit type picked while 초재진 is empty: the patient's visit of that type opens.
+    <Fact>
+    Public Sub TypePickedWithoutFirstOrRepeatReloadsTheVisit()
+        Sql("cs2002", "INSERT INTO bh (bh_chart, bh_chymd, bh_yuhyung) VALUES (@p0, '20190101', '06')", Chart)
+        OpenChart(Chart)
+        Assert.Null(Ctl(Of ComboBox)("com_Chojae").SelectedValue)
+        Ctl(Of ComboBox)("com_Yuhyung").SelectedValue = "06"
+        Answering(DialogResult.OK, Sub() Run("ReloadVisit"))
+        Assert.Equal("06", f.JR.Yuhyung)
+        Assert.Equal(Chart, f.JR.Chart)
+    End Sub
+
+    ' Without a patient the edit history opens nothing; without an admission the admission record is refused.
+    <Fact>
+    Public Sub BarItemsWithoutPatientOrAdmissionOpenNothing()
+        Run("bBtn진료수정이력조회_ItemClick", Nothing, Nothing)
+        OpenChart(Chart)
+        Dim shown = Answering(DialogResult.OK, Sub() Run("bBtn입퇴원기록지_ItemClick", Nothing, Nothing))
+        Assert.Contains("입원내역이 없습니다", shown.Single())
+        Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(o) TypeOf o Is PatientHistoryForm OrElse TypeOf o Is frm진료수정이력조회))
+    End Sub
 End Class
