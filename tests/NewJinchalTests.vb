@@ -27,6 +27,7 @@ Public Class NewJinchalTests
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'NJ4ORD1'")
@@ -305,5 +306,20 @@ Public Class NewJinchalTests
         Dim shown = Answering(DialogResult.OK, Sub() Run("bBtn입퇴원기록지_ItemClick", Nothing, Nothing))
         Assert.Contains("입원내역이 없습니다", shown.Single())
         Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(o) TypeOf o Is PatientHistoryForm OrElse TypeOf o Is frm진료수정이력조회))
+    End Sub
+
+    ' 입원으로저장 of an outpatient visit: saved as the admission's first visit (초진); the admission takes its time and
+    ' 초재진, and the day's list gets the patient.
+    <Fact>
+    Public Sub SaveAsAdmissionUpdatesTheAdmission()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, @p1, '')", Chart, Ymd)
+        OpenChart(Chart)
+        Ctl(Of ComboBox)("com_Chojae").SelectedValue = "2"
+        AddOrderAndDiagnosis()
+        Answering(DialogResult.Yes, Sub() Run("bBtn입원으로저장_ItemClick", Nothing, Nothing))
+        Assert.Equal("1", Scalar("csjinryo1", $"SELECT jr_chojae FROM jr{Ym} WHERE jr_chart = @p0", Chart))
+        Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
+        Assert.Equal("진료환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
+        Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
     End Sub
 End Class
