@@ -13,6 +13,11 @@ Partial Public Class frmNewJinchal
         Transaction(myCon, Sub() hotkey(Keys.V, 4, "차트", chart))
     End Sub
 
+    ' A click in the chart or name box selects what it holds, so the next patient is typed over it.
+    Private Sub PatientBox_Click(sender As Object, e As EventArgs) Handles txt_Chart.Click, txt_Suname.Click
+        CType(sender, TextBoxBase).SelectAll()
+    End Sub
+
     Private Sub txt_Suname_DoubleClick(sender As Object, e As EventArgs) Handles txt_Suname.DoubleClick
         Transaction(myCon, Sub() hotkey(Keys.V, 4, "수진자명", Trim(txt_Suname.Text)))
     End Sub
@@ -138,6 +143,17 @@ Partial Public Class frmNewJinchal
         com_Gyobu.Text = frmPrescription.MaxGyobuQuery(Format(Schedule, "yyyyMMdd")) & ":0"
     End Sub
 
+    ' 일수: the days of the chosen prescription number go into the period box.
+    Private Sub btnTop2_일수_Click(sender As Object, e As EventArgs) Handles btnTop2_일수.Click
+        Dim days As Integer = CherbangIlsu(Val(com_Gyobu.Text))
+        If days > 0 Then txt_Gigan.Text = days
+    End Sub
+
+    ' A note box entered: the font bar above the notes works on it.
+    Private Sub NoteBox_Enter(sender As Object, e As EventArgs) Handles txt_FirstCC.Enter, txt_Joje.Enter, txt_Jungsang.Enter, txt_Special.Enter, txt_WardMemo.Enter
+        RichTextBoxFontControler1.SetTarget(CType(sender, RichTextBox))
+    End Sub
+
     ' ---- tabs ----
     Private Sub stab_Main_SelectedTabChanged(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles stab_Main.SelectedTabChanged
         If tabMoving?.IsWorking = True OrElse OpenFlag Then Exit Sub
@@ -177,6 +193,24 @@ Partial Public Class frmNewJinchal
             Case tabi_묶음별.Name : jMod.uCtrl.DataLoad(JinModule.UserControlLib.Kind.묶음별)
             Case tabi_증상.Name : jMod.uCtrl.DataLoad(JinModule.UserControlLib.Kind.증상)
         End Select
+    End Sub
+
+    Private Sub tab_주요증상_SelectedTabChanged(sender As Object, e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles tab_주요증상.SelectedTabChanged
+        If tab_주요증상.SelectedTab Is tabi_진단 Then PORead()
+    End Sub
+
+    ' The operation of the patient's admission (table po, the newest row): its date, the days since it, the diagnosis
+    ' and the operation (a day count of 0 leaves the box as it was, as the sibling's).
+    Private Sub PORead()
+        Dim dt As DataTable = My_SELECT(myCon, "SELECT po_susulymd, po_remark, po_operation FROM po WHERE po_chart = @c AND po_ibymd = @i ORDER BY po_ymd DESC LIMIT 1",
+                                        WSREC.DBDir, New MySql.Data.MySqlClient.MySqlParameter("@c", JR.Chart & ""), New MySql.Data.MySqlClient.MySqlParameter("@i", It.Ibymd & ""))
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim opYmd As String = Dtrim(dt.Rows(0)!po_susulymd)
+        Dim pod As Long = If(IsDate(opYmd), DateDiff(DateInterval.Day, CDate(opYmd), Schedule.Date), 0)
+        txt_Opymd.Text = opYmd
+        If pod <> 0 Then txt_Pod.Text = pod
+        txt_Diagnosis.Text = Trim(dt.Rows(0)!po_remark & "")
+        txt_Operation.Text = Trim(dt.Rows(0)!po_operation & "")
     End Sub
 
     ' ---- top buttons ----
@@ -231,6 +265,12 @@ Partial Public Class frmNewJinchal
         안과검사Load()
     End Sub
 
+    ' 검안저장 (eye clinics): the visit's eye examination of the 안과검사 tab is saved.
+    Private Sub btnTop검안저장_Click(sender As Object, e As EventArgs) Handles btnTop검안저장.Click
+        If Trim(JR.Chart) = "" Then Exit Sub
+        User안과검사1.Save()
+    End Sub
+
     Private Sub btnTop_호출_Click(sender As Object, e As EventArgs) Handles btnTop_호출.Click
         tts.CallTTS(JR.Chart, JR.Suname, JR.Ymd, JR.Yuhyung, JR.Jinchal, False, clsGoodoc, False, True)
     End Sub
@@ -253,8 +293,8 @@ Partial Public Class frmNewJinchal
     ' The screens of the product's other modules, for the user and the patient on the screen.
     Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_수혈.Click,
             btnTop_Consult.Click, btnTop_지참약.Click, btnTop_캡쳐.Click, btnTop_수술예약.Click, btnTop_당직일지.Click, btnTop_화상진료.Click,
-            btnTop_Forum.Click, btnTop환자안전사고보고.Click, btnTop출생신고.Click, btnTop영수증.Click
-        ShowModule(CType(sender, Control).Text.Replace("&", ""))
+            btnTop_Forum.Click, btnTop환자안전사고보고.Click, btnTop출생신고.Click, btnTop영수증.Click, btnTop_당직인계사항입력.Click, btnTop_src.Click
+        ShowModule(Replace(sender.Text, "&", ""))
     End Sub
 
     Private Sub OtherModule_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn처방.ItemClick, bBtn예방접종.ItemClick,

@@ -27,7 +27,9 @@ Public Class NewJinchalTests
         Sql("cs2002", "DELETE FROM bh WHERE bh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM it WHERE it_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM po WHERE po_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM eyeexam WHERE ee_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'NJ4ORD1'")
@@ -298,6 +300,32 @@ Public Class NewJinchalTests
         Assert.Equal(Chart, f.JR.Chart)
     End Sub
 
+    ' 일수: the days of the chosen prescription number go into the period box.
+    <Fact>
+    Public Sub DaysButtonTakesTheNumbersDays()
+        OpenChart(Chart)
+        Dim gyobu = Ctl(Of ComboBox)("com_Gyobu")
+        gyobu.Items.Add("2:7")
+        gyobu.Text = "2:7"
+        Ctl(Of Object)("btnTop2_일수").PerformClick()
+        Assert.Equal("7", Ctl(Of Control)("txt_Gigan").Text)
+    End Sub
+
+    ' 진단 of an inpatient: the operation of his admission (po), and the days since it.
+    <Fact>
+    Public Sub DiagnosisTabReadsTheOperation()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_jinchal, it_gubun) VALUES (@p0, @p1, '', '01', '1')", Chart, Ymd)
+        Sql("cs2002", "INSERT INTO po (po_chart, po_ibymd, po_ymd, po_susulymd, po_remark, po_operation) VALUES (@p0, @p1, @p2, @p2, '충수염', '충수절제술')",
+            Chart, Ymd, Format(Date.Now.AddDays(-2), "yyyyMMdd"))
+        f.frmCalendar.opt_Ib.Checked = True
+        Answering(DialogResult.OK, Sub() f.Main_Display(True))
+        OpenChart(Chart)
+        Ctl(Of DevComponents.DotNetBar.TabControl)("tab_주요증상").SelectedTab = Ctl(Of DevComponents.DotNetBar.TabItem)("tabi_진단")
+        Assert.Equal("충수절제술", Ctl(Of Control)("txt_Operation").Text)
+        Assert.Equal("충수염", Ctl(Of Control)("txt_Diagnosis").Text)
+        Assert.Equal("2", Ctl(Of Control)("txt_Pod").Text)
+    End Sub
+
     ' Without a patient the edit history opens nothing; without an admission the admission record is refused.
     <Fact>
     Public Sub BarItemsWithoutPatientOrAdmissionOpenNothing()
@@ -321,5 +349,16 @@ Public Class NewJinchalTests
         Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
         Assert.Equal("진료환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
         Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
+    End Sub
+
+    ' 검안저장: the eye examination written on the 안과검사 tab is saved for the visit.
+    <Fact>
+    Public Sub EyeExamSaveWritesTheExamination()
+        OpenChart(Chart)
+        Run("안과검사Load")
+        Dim spr = CType(Field(Ctl(Of Object)("User안과검사1"), "spr"), FarPoint.Win.Spread.FpSpread)
+        spr.ActiveSheet.Cells(0, 1).Value = "1.0"
+        Answering(DialogResult.OK, Sub() Run("btnTop검안저장_Click", Nothing, EventArgs.Empty))
+        Assert.Equal("1.0", Scalar("cs2002", "SELECT ee_od FROM eyeexam WHERE ee_chart = @p0 AND ee_ymd = @p1 AND ee_item = '나안시력'", Chart, Ymd))
     End Sub
 End Class

@@ -43,6 +43,11 @@ Namespace pelnodexControls
             Controls.Add(bar)
         End Sub
 
+        ' The box the bar works on while no rich box holds the focus (a screen hands it over as the box is entered).
+        Public Sub SetTarget(box As RichTextBox)
+            last = box
+        End Sub
+
         ' The rich text box holding the focus on the form, or Nothing.
         Private Function FocusedBox() As RichTextBox
             Dim c As Control = FindForm()

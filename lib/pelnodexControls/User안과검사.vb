@@ -72,7 +72,7 @@ Namespace pelnodexControls.안과검사
             End With
         End Sub
 
-        Private Sub Save()
+        Public Sub Save()
             If Trim(chart) = "" OrElse Not AuthChk(mUsrR, programName, "I") Then Return
             With spr.ActiveSheet
                 For r = 0 To .RowCount - 1
