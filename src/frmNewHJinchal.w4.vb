@@ -10,7 +10,7 @@ Partial Public Class frmNewHJinchal
     ' What the start gives the screen before FirstSetting: its name (한방수납등록 is the one that is no consultation
     ' room: JINSU False) and the user.
     Friend Sub SetEntry(pgName As String, user As pelnodexVarSetup.clsVarSetup.userRecord)
-        PGNAME = pgName
+        Me.PGNAME = pgName
         JINSU = pgName <> "한방수납등록"
         _currentUser = user
     End Sub

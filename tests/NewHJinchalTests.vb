@@ -107,6 +107,19 @@ Public Class NewHJinchalTests
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, New KeyEventArgs(keyData)})
     End Sub
 
+    ' The screen keeps the name the start gives it: the title and the consultation room's 첩약처방 button follow it.
+    <Fact>
+    Public Sub TheScreenKeepsItsName()
+        Dim f = Open()
+        Try
+            Assert.True(CType(Ctl(f, "btnTop_첩약처방"), Control).Visible)
+            Answering(DialogResult.OK, Sub() Load(f))
+            Assert.StartsWith("한방진료실[doctor1]", f.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ' A patient picked loads his visit; with 진료실_바이탈사인분리 on, the vital-signs window opens on him.
     <Fact>
     Public Sub LoadsTheVisitAndTheSeparateVitalSigns()
