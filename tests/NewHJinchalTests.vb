@@ -522,4 +522,24 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' A name typed and Enter: of two patients of that name, the one picked in the list opens.
+    <Fact>
+    Public Sub NameTypedOffersThePatientsOfThatName()
+        Sql("cs2002", "REPLACE INTO wj (wj_chart, wj_suname, wj_jumin) VALUES ('48410002', '한방환자', '8202021234567')")
+        Sql("cs2002", "REPLACE INTO bh (bh_chart, bh_yuhyung, bh_chymd) VALUES ('48410002', '06', '20000101')")
+        Dim f = Open()
+        Try
+            CType(Ctl(f, "txt_Suname"), Control).Text = "한방환자"
+            Modal(Sub(w)
+                      CType(w.Controls(0), ListBox).SelectedIndex = 1
+                      w.DialogResult = DialogResult.OK
+                  End Sub, Sub() Answering(DialogResult.OK, Sub() Key(f, "txt_Suname_KeyDown", Keys.Enter)))
+            Assert.Equal("48410002", f._mainRecord.Chart)
+        Finally
+            Done(f)
+            Sql("cs2002", "DELETE FROM wj WHERE wj_chart = '48410002'")
+            Sql("cs2002", "DELETE FROM bh WHERE bh_chart = '48410002'")
+        End Try
+    End Sub
 End Class
