@@ -31,4 +31,31 @@ Partial Public Class frmNewHJinchal
         CType(sender, TextBoxBase).SelectAll()
     End Sub
 
+    ' ---- header: the visit takes the pick, and the fee is worked out again ----
+    Private Sub com_Gongsang_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Gongsang.SelectedIndexChanged
+        If OpenFlag Or Not com_Gongsang.Focused Then Exit Sub
+        _mainRecord.Gongsang = CStr(com_Gongsang.SelectedValue)
+        frmPrescription.LeaveRow(_mainRecord, False, False)
+    End Sub
+
+    Private Sub com_InOut_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_InOut.SelectedIndexChanged
+        If OpenFlag Or Not com_InOut.Focused Then Exit Sub
+        jMod.SaveRtn.SetJr1(com_InOut, _mainRecord)
+        jMod.Combo.SetConsult(com_Consult)
+    End Sub
+
+    Private Sub com_Consult_Enter(sender As Object, e As EventArgs) Handles com_Consult.Enter
+        jMod.Combo.SetConsult(com_Consult)
+    End Sub
+
+    Private Sub HeaderChecks_CheckedChanged(sender As Object, e As EventArgs) Handles chk_NotIbwon.CheckedChanged, chk_Pregnant.CheckedChanged,
+            chk_Restrict.CheckedChanged, chkdiff.CheckedChanged
+        If OpenFlag Or Not CType(sender, Control).Focused Then Exit Sub
+        _mainRecord.Toyak = IIf(chk_NotIbwon.Checked, 1, 0)
+        _mainRecord.Gongje = IIf(chk_Pregnant.Checked, "1", "0")
+        _mainRecord.Etc13 = IIf(chk_Restrict.Checked, "1", "0")
+        _mainRecord.disNumber = IIf(chkdiff.Checked, "1", "0")
+        frmPrescription.LeaveRow(_mainRecord, False, False)
+    End Sub
+
 End Class

@@ -74,7 +74,7 @@ Partial Public Class frmNewHJinchal
     End Sub
 
     ' 초재진 picked: the visit takes it, the exam-index list follows it and the fees are worked out again.
-    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged
+    Private Sub com_Chojae_SelectedValueChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedValueChanged
         If OpenFlag Or Not com_Chojae.Focused Then Exit Sub
         _mainRecord.Chojae = CStr(com_Chojae.SelectedValue)
         jMod.Combo.Exam(com_ExamIndex, _mainRecord.Chojae)

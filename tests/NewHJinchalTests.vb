@@ -542,4 +542,24 @@ Public Class NewHJinchalTests
             Sql("cs2002", "DELETE FROM bh WHERE bh_chart = '48410002'")
         End Try
     End Sub
+
+    ' Header picks go into the visit: 임부 ticked, 구분 C picked (적용 then offers D).
+    <Fact>
+    Public Sub HeaderPicksGoIntoTheVisit()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim chk As CheckBox = Ctl(f, "chk_Pregnant")
+            f.Activate() : chk.Focus() : Application.DoEvents()
+            chk.Checked = True
+            Assert.Equal("1", f._mainRecord.Gongje)
+            Dim inOut As ComboBox = Ctl(f, "com_InOut")
+            inOut.Focus() : Application.DoEvents()
+            inOut.SelectedValue = "C"
+            Assert.Equal("C", f._mainRecord.Jr1)
+            Assert.Contains(CType(Ctl(f, "com_Consult"), ComboBox).Items.Cast(Of Object)(), Function(i) i.Key = "D")
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class
