@@ -31,6 +31,11 @@ Partial Public Class frmNewHJinchal
         CType(sender, TextBoxBase).SelectAll()
     End Sub
 
+    ' The font bar works on the note box entered last.
+    Private Sub NoteBox_Enter(sender As Object, e As EventArgs) Handles txt_FirstCC.Enter, txt_Special.Enter
+        RichTextBoxFontControler1.TargetControl = CType(sender, RichTextBox)
+    End Sub
+
     ' ---- header: the visit takes the pick, and the fee is worked out again ----
     Private Sub com_Gongsang_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Gongsang.SelectedIndexChanged
         If OpenFlag Or Not com_Gongsang.Focused Then Exit Sub

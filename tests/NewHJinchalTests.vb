@@ -562,4 +562,22 @@ Public Class NewHJinchalTests
             Done(f)
         End Try
     End Sub
+
+    ' The font bar works on the note box entered last, also once the cursor has left it.
+    <Fact>
+    Public Sub FontBarWorksOnTheNoteBoxEntered()
+        Dim f = Open()
+        Try
+            Dim special As RichTextBox = Ctl(f, "txt_Special")
+            special.Text = "특이사항"
+            f.Activate() : special.Focus() : Application.DoEvents()
+            special.SelectAll()
+            f.txt_Chart.Focus() : Application.DoEvents()
+            Dim bar As ToolStrip = CType(Ctl(f, "RichTextBoxFontControler1"), Control).Controls(0)
+            bar.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "B").PerformClick()
+            Assert.True(special.SelectionFont.Bold)
+        Finally
+            Done(f)
+        End Try
+    End Sub
 End Class

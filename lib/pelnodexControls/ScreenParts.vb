@@ -27,7 +27,8 @@ Namespace pelnodexControls
         Inherits UserControl
 
         ReadOnly bar As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden}
-        Private last As RichTextBox
+        ' The box worked on when none has the focus: the one the screen entered last, or the mouse came to the bar from.
+        Public Property TargetControl As RichTextBox
 
         Sub New()
             Dim size As New ToolStripDropDownButton("크기")
@@ -39,7 +40,7 @@ Namespace pelnodexControls
             bar.Items.Add("I", Nothing, Sub() Apply(Function(f) New Font(f, f.Style Xor FontStyle.Italic)))
             bar.Items.Add("U", Nothing, Sub() Apply(Function(f) New Font(f, f.Style Xor FontStyle.Underline)))
             bar.Items.Add("색", Nothing, AddressOf PickColor)
-            AddHandler bar.MouseEnter, Sub() last = If(FocusedBox(), last)
+            AddHandler bar.MouseEnter, Sub() TargetControl = If(FocusedBox(), TargetControl)
             Controls.Add(bar)
         End Sub
 
@@ -53,14 +54,14 @@ Namespace pelnodexControls
         End Function
 
         Private Sub Apply(change As Func(Of Font, Font))
-            Dim box = If(FocusedBox(), last)
+            Dim box = If(FocusedBox(), TargetControl)
             If box Is Nothing Then Return
             box.SelectionFont = change(If(box.SelectionFont, box.Font))
             box.Focus()
         End Sub
 
         Private Sub PickColor(sender As Object, e As EventArgs)
-            Dim box = If(FocusedBox(), last)
+            Dim box = If(FocusedBox(), TargetControl)
             If box Is Nothing Then Return
             Using dlg As New ColorDialog With {.Color = box.SelectionColor}
                 If dlg.ShowDialog() = DialogResult.OK Then box.SelectionColor = dlg.Color
