@@ -63,4 +63,9 @@ Partial Public Class frmNewHJinchal
         frmPrescription.LeaveRow(_mainRecord, False, False)
     End Sub
 
+    ' ---- top buttons ----
+    ' The button's own part opens the common forms' main screen (서식메인); its arrow drops the common-form menu.
+    Private Sub btnTop_공통서식_Click(sender As Object, e As EventArgs) Handles btnTop_공통서식.Click
+        OtherModule_ItemClick(bBtn서식메인, New DevExpress.XtraBars.ItemClickEventArgs(bBtn서식메인))
+    End Sub
 End Class

@@ -205,7 +205,7 @@ Partial Public Class frmNewHJinchal
 
     ' The product's other modules this screen opens for the patient (receipts, ledgers, results, certificates …).
     Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop영수증.Click, btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_차트.Click, btnTop_열람관리.Click,
-            btnTop환자안전사고보고.Click, btnTop_당직일지.Click, btnTop_당직인계사항입력.Click, bBtn당직일지작성리스트.Click, btnTop_첩약처방.Click
+            btnTop환자안전사고보고.Click, btnTop_당직일지.Click, btnTop_당직인계사항입력.Click, bBtn당직일지작성리스트.Click, btnTop_첩약처방.Click, btnHerbs.Click
         DllReflection("cspModules.dll", "clsModules").Show(Replace(sender.Text, "&", ""), _currentUser, _mainRecord.Chart)
     End Sub
 

@@ -563,6 +563,22 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
+    ' 첩약처방(시범) and the 공통서식 button open their modules for the patient.
+    <Fact>
+    Public Sub HerbsAndCommonFormButtonsOpenTheirModules()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            For Each name In {"btnHerbs", "btnTop_공통서식"}
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(f, name), {EventArgs.Empty})
+            Next
+            Assert.NotNull(Opened("첩약처방(시범)"))
+            Assert.NotNull(Opened("서식메인"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ' The font bar works on the note box entered last, also once the cursor has left it.
     <Fact>
     Public Sub FontBarWorksOnTheNoteBoxEntered()
