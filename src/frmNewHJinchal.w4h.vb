@@ -161,6 +161,7 @@ Partial Public Class frmNewHJinchal
     End Sub
 
     Private Sub bBtn진료수정이력조회_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn진료수정이력조회.ItemClick
+        If Trim(_mainRecord.Chart) = "" Then Msg("환자를 선택후 작업하세요.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         With _mainRecord
             Call New frm진료수정이력조회(_currentUser, .Saup, .Weibgu, .Chart, .Yuhyung, .Jinchal, .Ymd, HANBANG).Show()
         End With

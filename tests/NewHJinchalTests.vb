@@ -226,11 +226,12 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
-    ' 진료수정이력조회 opens the edit history of the visit.
+    ' 진료수정이력조회 asks for a patient when none is loaded, else opens the edit history of the visit.
     <Fact>
     Public Sub EditHistoryOpensForTheVisit()
         Dim f = Open()
         Try
+            Assert.Contains("환자를 선택", Answering(DialogResult.OK, Sub() ItemClick(f, "bBtn진료수정이력조회")).Single())
             Answering(DialogResult.OK, Sub() Load(f))
             ItemClick(f, "bBtn진료수정이력조회")
             Assert.NotNull(Application.OpenForms("frm진료수정이력조회"))
