@@ -580,6 +580,33 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
+    ' The batch-order list's lines count in the visit's total: re-saved, jr_chong is the three lines' 6,500, not 3,500.
+    <Fact>
+    Public Sub BatchOrderLinesCountInTheTotal()
+        For Each t In {"jr", "jy"}
+            Sql("csmis1", "CREATE TABLE IF NOT EXISTS " & t & Ym & " LIKE cstemplate." & t)
+        Next
+        Sql("csmis1", "INSERT INTO jr" & Ym & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_chojae, jr_suname, jr_dc, jr_chong) VALUES ('1','2',@p0,'06','80',@p1,'1','한방환자','',3500)", Chart, Ymd)
+        Sql("csmis1", "INSERT INTO jy" & Ym & " (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_yscode, jy_myung, jy_dup, jy_dc, jy_danga, jy_ilto, jy_chongto) VALUES ('1','2',@p0,'06','80',@p1,'W4NHYS1','한방침술',1,'',3500,1,1)", Chart, Ymd)
+        Sql("cs2002", "REPLACE INTO hys (ys_code, ys_kormyung, ys_gu, ys_danga, ys_ilto, ys_chongto) VALUES ('W4NHYS2', '뜸', '40', 2000, 1, 1), ('W4NHYS3', '부항', '40', 1000, 1, 1)")
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).SkInsert("U2000", "한방상병")
+            CType(Ctl(f, "sTab_과거력"), DevComponents.DotNetBar.TabControl).SelectedTab = Ctl(f, "tabi_order")
+            Dim batch = Field(f, "frmHsubOrder")
+            For Each r As DataGridViewRow In CType(Field(batch, "grid"), DataGridView).Rows
+                r.Cells(0).Value = r.Cells(1).Value Like "W4NHYS[23]"
+            Next
+            CType(Field(batch, "btnInput"), Button).PerformClick()
+            Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop재저장").PerformClick())
+            Assert.Equal(6500D, CDec(Scalar("csmis1", "SELECT jr_chong FROM jr" & Ym & " WHERE jr_chart = @p0", Chart)))
+        Finally
+            Done(f)
+            Sql("cs2002", "DELETE FROM hys WHERE ys_code IN ('W4NHYS2', 'W4NHYS3')")
+        End Try
+    End Sub
+
     ' The font bar works on the note box entered last, also once the cursor has left it.
     <Fact>
     Public Sub FontBarWorksOnTheNoteBoxEntered()
