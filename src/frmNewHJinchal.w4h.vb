@@ -74,7 +74,7 @@ Partial Public Class frmNewHJinchal
     End Sub
 
     ' 초재진 picked: the visit takes it, the exam-index list follows it and the fees are worked out again.
-    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged
+    Private Sub com_Chojae_SelectedValueChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedValueChanged
         If OpenFlag Or Not com_Chojae.Focused Then Exit Sub
         _mainRecord.Chojae = CStr(com_Chojae.SelectedValue)
         jMod.Combo.Exam(com_ExamIndex, _mainRecord.Chojae)
@@ -161,6 +161,7 @@ Partial Public Class frmNewHJinchal
     End Sub
 
     Private Sub bBtn진료수정이력조회_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn진료수정이력조회.ItemClick
+        If Trim(_mainRecord.Chart) = "" Then Msg("환자를 선택후 작업하세요.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         With _mainRecord
             Call New frm진료수정이력조회(_currentUser, .Saup, .Weibgu, .Chart, .Yuhyung, .Jinchal, .Ymd, HANBANG).Show()
         End With
@@ -205,7 +206,7 @@ Partial Public Class frmNewHJinchal
 
     ' The product's other modules this screen opens for the patient (receipts, ledgers, results, certificates …).
     Private Sub OtherModule_Click(sender As Object, e As EventArgs) Handles btnTop영수증.Click, btnTop_검사.Click, btnTop_방사.Click, btnTop_판독.Click, btnTop_차트.Click, btnTop_열람관리.Click,
-            btnTop환자안전사고보고.Click, btnTop_당직일지.Click, btnTop_당직인계사항입력.Click, bBtn당직일지작성리스트.Click, btnTop_첩약처방.Click
+            btnTop환자안전사고보고.Click, btnTop_당직일지.Click, btnTop_당직인계사항입력.Click, bBtn당직일지작성리스트.Click, btnTop_첩약처방.Click, btnHerbs.Click
         DllReflection("cspModules.dll", "clsModules").Show(Replace(sender.Text, "&", ""), _currentUser, _mainRecord.Chart)
     End Sub
 

@@ -6,11 +6,8 @@ Imports pelnodexModCommon.modCommon
 
 Partial Public Class frmNewJinchal
     ' ---- patient search (chart / name) ----
-    ' A number typed short is made eight digits long first, as Enter does.
     Private Sub txt_Chart_DoubleClick(sender As Object, e As EventArgs) Handles txt_Chart.DoubleClick
-        Dim chart As String = Trim(txt_Chart.Text)
-        If IsNumeric(chart) Then chart = Format(Val(chart), "00000000")
-        Transaction(myCon, Sub() hotkey(Keys.V, 4, "차트", chart))
+        Transaction(myCon, Sub() hotkey(Keys.V, 4, "차트", Trim(txt_Chart.Text)))
     End Sub
 
     ' A click in the chart or name box selects what it holds, so the next patient is typed over it.
@@ -30,24 +27,8 @@ Partial Public Class frmNewJinchal
 
     ' The patient search (Keys.V, 4): wj patients by chart or name; one match opens, several are listed.
     Private Sub hotkey(key As Keys, kind As Integer, field As String, text As String)
-        Dim dt As DataTable = My_SELECT(myCon, "SELECT wj_chart, wj_suname FROM wj WHERE " & If(field = "차트", "wj_chart", "wj_suname") & " LIKE @t ORDER BY wj_chart LIMIT 500",
-                                        WSREC.DBDir, New MySql.Data.MySqlClient.MySqlParameter("@t", text & "%"))
-        If dt.Rows.Count = 0 Then txt_Chart.Focus() : Exit Sub
-        Dim chart As String = dt.Rows(0)("wj_chart")
-        If dt.Rows.Count > 1 Then
-            Using f As New Form With {.Text = "환자 조회", .StartPosition = FormStartPosition.CenterParent, .Size = New Size(300, 400)}
-                Dim lst As New ListBox With {.Dock = DockStyle.Fill}
-                For Each r As DataRow In dt.Rows
-                    lst.Items.Add(r("wj_chart") & "  " & r("wj_suname"))
-                Next
-                lst.SelectedIndex = 0
-                f.Controls.Add(lst)
-                AddHandler lst.DoubleClick, Sub() f.DialogResult = DialogResult.OK
-                AddHandler lst.KeyDown, Sub(s, ev) If ev.KeyCode = Keys.Enter Then f.DialogResult = DialogResult.OK
-                If f.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                chart = dt.Rows(lst.SelectedIndex)("wj_chart")
-            End Using
-        End If
+        Dim chart As String = PatientSeek.PickChart(Me, field, text)
+        If chart = "" Then txt_Chart.Focus() : Exit Sub
         txt_Chart.Text = chart
         txt_Chart_KeyDown(txt_Chart, New KeyEventArgs(Keys.Enter))
     End Sub
@@ -151,7 +132,7 @@ Partial Public Class frmNewJinchal
 
     ' A note box entered: the font bar above the notes works on it.
     Private Sub NoteBox_Enter(sender As Object, e As EventArgs) Handles txt_FirstCC.Enter, txt_Joje.Enter, txt_Jungsang.Enter, txt_Special.Enter, txt_WardMemo.Enter
-        RichTextBoxFontControler1.SetTarget(CType(sender, RichTextBox))
+        RichTextBoxFontControler1.TargetControl = CType(sender, RichTextBox)
     End Sub
 
     ' ---- tabs ----

@@ -107,6 +107,19 @@ Public Class NewHJinchalTests
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, New KeyEventArgs(keyData)})
     End Sub
 
+    ' The screen keeps the name the start gives it: the title and the consultation room's 첩약처방 button follow it.
+    <Fact>
+    Public Sub TheScreenKeepsItsName()
+        Dim f = Open()
+        Try
+            Assert.True(CType(Ctl(f, "btnTop_첩약처방"), Control).Visible)
+            Answering(DialogResult.OK, Sub() Load(f))
+            Assert.StartsWith("한방진료실[doctor1]", f.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ' A patient picked loads his visit; with 진료실_바이탈사인분리 on, the vital-signs window opens on him.
     <Fact>
     Public Sub LoadsTheVisitAndTheSeparateVitalSigns()
@@ -213,11 +226,12 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
-    ' 진료수정이력조회 opens the edit history of the visit.
+    ' 진료수정이력조회 asks for a patient when none is loaded, else opens the edit history of the visit.
     <Fact>
     Public Sub EditHistoryOpensForTheVisit()
         Dim f = Open()
         Try
+            Assert.Contains("환자를 선택", Answering(DialogResult.OK, Sub() ItemClick(f, "bBtn진료수정이력조회")).Single())
             Answering(DialogResult.OK, Sub() Load(f))
             ItemClick(f, "bBtn진료수정이력조회")
             Assert.NotNull(Application.OpenForms("frm진료수정이력조회"))
@@ -526,6 +540,107 @@ Public Class NewHJinchalTests
             Next
             Dim s = grid.Sheets(0), col = s.Columns("코드").Index
             Assert.Equal({"W4NHYS1", "W4NHYS1", ""}, Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, col).Value & "").ToArray())
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' A name typed and Enter: of two patients of that name, the one picked in the list opens.
+    <Fact>
+    Public Sub NameTypedOffersThePatientsOfThatName()
+        Sql("cs2002", "REPLACE INTO wj (wj_chart, wj_suname, wj_jumin) VALUES ('48410002', '한방환자', '8202021234567')")
+        Sql("cs2002", "REPLACE INTO bh (bh_chart, bh_yuhyung, bh_chymd) VALUES ('48410002', '06', '20000101')")
+        Dim f = Open()
+        Try
+            CType(Ctl(f, "txt_Suname"), Control).Text = "한방환자"
+            Modal(Sub(w)
+                      CType(w.Controls(0), ListBox).SelectedIndex = 1
+                      w.DialogResult = DialogResult.OK
+                  End Sub, Sub() Answering(DialogResult.OK, Sub() Key(f, "txt_Suname_KeyDown", Keys.Enter)))
+            Assert.Equal("48410002", f._mainRecord.Chart)
+        Finally
+            Done(f)
+            Sql("cs2002", "DELETE FROM wj WHERE wj_chart = '48410002'")
+            Sql("cs2002", "DELETE FROM bh WHERE bh_chart = '48410002'")
+        End Try
+    End Sub
+
+    ' Header picks go into the visit: 임부 ticked, 구분 C picked (적용 then offers D).
+    <Fact>
+    Public Sub HeaderPicksGoIntoTheVisit()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim chk As CheckBox = Ctl(f, "chk_Pregnant")
+            f.Activate() : chk.Focus() : Application.DoEvents()
+            chk.Checked = True
+            Assert.Equal("1", f._mainRecord.Gongje)
+            Dim inOut As ComboBox = Ctl(f, "com_InOut")
+            inOut.Focus() : Application.DoEvents()
+            inOut.SelectedValue = "C"
+            Assert.Equal("C", f._mainRecord.Jr1)
+            Assert.Contains(CType(Ctl(f, "com_Consult"), ComboBox).Items.Cast(Of Object)(), Function(i) i.Key = "D")
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' 첩약처방(시범) and the 공통서식 button open their modules for the patient.
+    <Fact>
+    Public Sub HerbsAndCommonFormButtonsOpenTheirModules()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            For Each name In {"btnHerbs", "btnTop_공통서식"}
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(f, name), {EventArgs.Empty})
+            Next
+            Assert.NotNull(Opened("첩약처방(시범)"))
+            Assert.NotNull(Opened("서식메인"))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ' The batch-order list's lines count in the visit's total: re-saved, jr_chong is the three lines' 6,500, not 3,500.
+    <Fact>
+    Public Sub BatchOrderLinesCountInTheTotal()
+        For Each t In {"jr", "jy"}
+            Sql("csmis1", "CREATE TABLE IF NOT EXISTS " & t & Ym & " LIKE cstemplate." & t)
+        Next
+        Sql("csmis1", "INSERT INTO jr" & Ym & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_chojae, jr_suname, jr_dc, jr_chong) VALUES ('1','2',@p0,'06','80',@p1,'1','한방환자','',3500)", Chart, Ymd)
+        Sql("csmis1", "INSERT INTO jy" & Ym & " (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_yscode, jy_myung, jy_dup, jy_dc, jy_danga, jy_ilto, jy_chongto) VALUES ('1','2',@p0,'06','80',@p1,'W4NHYS1','한방침술',1,'',3500,1,1)", Chart, Ymd)
+        Sql("cs2002", "REPLACE INTO hys (ys_code, ys_kormyung, ys_gu, ys_danga, ys_ilto, ys_chongto) VALUES ('W4NHYS2', '뜸', '40', 2000, 1, 1), ('W4NHYS3', '부항', '40', 1000, 1, 1)")
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).SkInsert("U2000", "한방상병")
+            CType(Ctl(f, "sTab_과거력"), DevComponents.DotNetBar.TabControl).SelectedTab = Ctl(f, "tabi_order")
+            Dim batch = Field(f, "frmHsubOrder")
+            For Each r As DataGridViewRow In CType(Field(batch, "grid"), DataGridView).Rows
+                r.Cells(0).Value = r.Cells(1).Value Like "W4NHYS[23]"
+            Next
+            CType(Field(batch, "btnInput"), Button).PerformClick()
+            Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop재저장").PerformClick())
+            Assert.Equal(6500D, CDec(Scalar("csmis1", "SELECT jr_chong FROM jr" & Ym & " WHERE jr_chart = @p0", Chart)))
+        Finally
+            Done(f)
+            Sql("cs2002", "DELETE FROM hys WHERE ys_code IN ('W4NHYS2', 'W4NHYS3')")
+        End Try
+    End Sub
+
+    ' The font bar works on the note box entered last, also once the cursor has left it.
+    <Fact>
+    Public Sub FontBarWorksOnTheNoteBoxEntered()
+        Dim f = Open()
+        Try
+            Dim special As RichTextBox = Ctl(f, "txt_Special")
+            special.Text = "특이사항"
+            f.Activate() : special.Focus() : Application.DoEvents()
+            special.SelectAll()
+            f.txt_Chart.Focus() : Application.DoEvents()
+            Dim bar As ToolStrip = CType(Ctl(f, "RichTextBoxFontControler1"), Control).Controls(0)
+            bar.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "B").PerformClick()
+            Assert.True(special.SelectionFont.Bold)
         Finally
             Done(f)
         End Try
