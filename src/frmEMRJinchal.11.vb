@@ -271,7 +271,8 @@ Partial Public Class frmEMRJinchal
         If Trim(Weibgu) = "2" And JINSU = True And Trim(UCase(WSREC.Setup86)) = "Y" Then
             jinryoIngUpdate(com_Jinchal.SelectedValue, myymd, "0", "", "", clsGoodoc, False)
         End If
-        jMod.Combo.SetJinchal(com_Jinchal, PJINCHAL, myymd)
+        ' The Western rooms of the day, as FirstSetting lists them; the room picked stays picked.
+        Methods.ComboSet_Jinchal(com_Jinchal, If(Trim(PJINCHAL) <> "", PJINCHAL, CStr(com_Jinchal.SelectedValue)), myymd, UserRecord)
         UserPatientBunryu1.Clear()
     End Sub
 

@@ -112,6 +112,21 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' After a clear the rooms are the Western ones FirstSetting lists (not the oriental room 80 alone), and the visit is saved in one.
+    <Fact>
+    Public Sub VisitIsSavedInAWesternRoom()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            AddDiagnosisAndOrder(f)
+            Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
+            Assert.Equal("01", Scalar("csjinryo1", "SELECT jr_kwamok FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal("01", CType(Ctl(f, "com_Jinchal"), ComboBox).SelectedValue)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' Runs action while every window of the given type that opens is closed; returns the windows seen.
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
