@@ -358,7 +358,10 @@ Partial Public Class frmEMRJinchal
         modDataSeek.jinryoTableCheck(FromEntry, saup, Ymd, False, Chart)
         KBYS = Methods.KibonRead(saup, Ymd, Yuhyung, False)
         txt_Special.Text = Trim(WjtRecord.Chamgo)
+        ' The note's fonts come from its RTF when it reads back as the note (Mono's RichTextBox writes Hangul into it as bytes it cannot read back).
         If WjtRecord.Rtf <> "" Then txt_Special.Rtf = WjtRecord.Rtf
+        If (GetStr(txt_Special.Text, 0) & "").Trim() <> (WjtRecord.Chamgo & "").Trim() Then txt_Special.Text = Trim(WjtRecord.Chamgo)
+        txt_Special.Tag = clsWj.GetData_Log(Chart, New String() {"wj_logauto"}).logAuto
         result = Methods.Message4Check(careR, WjtRecord, Yuhyung, Weibgu, Ymd, saup, Chart, Jinchal)
         If UCase(Strings.Left(result, 1)) = "N" Then Msg(Mid(result, 3), MessageBoxButtons.OK, 1, "") : GoTo JrReadFalse
 

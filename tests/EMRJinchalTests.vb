@@ -112,6 +112,19 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' The font bar's 저장 over a note box (주요증상 _LegacyFontContextCc, 특이사항 _LegacyFontContextSpecial); gives the messages shown.
+    Private Shared Function SaveByFontBar(f As Form, bar As String) As List(Of String)
+        Dim b = Field(f, bar)
+        Dim save As ToolStripButton = b.GetType().GetField("btnSave", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b)
+        Return Answering(DialogResult.OK, Sub() save.PerformClick())
+    End Function
+
+    ' The patient opened again from the chart box, clearing the screen first as Enter does.
+    Private Shared Sub Reopen(f As frmEMRJinchal)
+        Ctl(f, "txt_Chart").Text = Chart
+        Answering(DialogResult.OK, Sub() Handler2(f, "txt_Chart_KeyDown", New KeyEventArgs(Keys.Enter)))
+    End Sub
+
     ' After a clear the rooms are the Western ones FirstSetting lists (not the oriental room 80 alone), and the visit is saved in one.
     <Fact>
     Public Sub VisitIsSavedInAWesternRoom()
@@ -122,6 +135,25 @@ Public Class EMRJinchalTests
             Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
             Assert.Equal("01", Scalar("csjinryo1", "SELECT jr_kwamok FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
             Assert.Equal("01", CType(Ctl(f, "com_Jinchal"), ComboBox).SelectedValue)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 특이사항 in Hangul saved by its font bar reads back as written when the patient is opened again, and the visit then saves without asking.
+    <Fact>
+    Public Sub SpecialNoteReadsBackAndTheVisitSaves()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            CType(Ctl(f, "txt_Special"), RichTextBox).Text = "페니실린 알레르기"
+            SaveByFontBar(f, "_LegacyFontContextSpecial")
+            Reopen(f)
+            Assert.Equal("페니실린 알레르기", Ctl(f, "txt_Special").Text)
+            AddDiagnosisAndOrder(f)
+            Dim shown = Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
+            Assert.DoesNotContain(shown, Function(m) m.Contains("다른 곳에서"))
+            Assert.True(1 = Scalar("csjinryo1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), String.Join("|", shown))
         Finally
             Close(f)
         End Try
@@ -153,8 +185,7 @@ Public Class EMRJinchalTests
     Private Sub SaveVisit(f As frmEMRJinchal)
         AddDiagnosisAndOrder(f)
         Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
-        Ctl(f, "txt_Chart").Text = Chart
-        Answering(DialogResult.OK, Sub() Handler2(f, "txt_Chart_KeyDown", New KeyEventArgs(Keys.Enter)))
+        Reopen(f)
     End Sub
 
     ' 삭제 (answered Yes): the day's visit and its lines are marked deleted; the screen is cleared.
@@ -229,9 +260,7 @@ Public Class EMRJinchalTests
         Dim f = OpenWithPatient()
         Try
             CType(Ctl(f, "txt_FirstCC"), RichTextBox).Text = "두통 3일"
-            Dim bar = Field(f, "_LegacyFontContextCc")
-            Dim save As ToolStripButton = bar.GetType().GetField("btnSave", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(bar)
-            Dim shown = Answering(DialogResult.OK, Sub() save.PerformClick())
+            Dim shown = SaveByFontBar(f, "_LegacyFontContextCc")
             Assert.Equal("두통 3일", Scalar("cs2002", "SELECT sjc_jc FROM sjc WHERE sjc_chart = @p0 AND sjc_index = '0'", Chart))
             Assert.Contains(shown, Function(m) m.Contains("주요증상이 저장되었습니다"))
         Finally
