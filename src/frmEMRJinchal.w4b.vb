@@ -92,7 +92,7 @@ Partial Public Class frmEMRJinchal
     Private Sub bBtn서식메인_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bBtn서식메인.ItemClick
         EMRFormChartShow()
     End Sub
-    Private Sub btnCommonForm_Main_Click(sender As Object, e As EventArgs) Handles btnCommonForm_Main.Click
+    Private Sub btnCommonForm_Main_Click(sender As Object, e As EventArgs) Handles btnCommonForm_Main.Click, btnCommonForm.Click
         EMRFormChartShow()
     End Sub
 
@@ -188,12 +188,42 @@ Partial Public Class frmEMRJinchal
     End Sub
 
     ' 초재진 picked from the list (ChojaeRe, set on DropDown): the visit takes it, the exam list follows it, the fee is recalculated.
-    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged
+    Private Sub com_Chojae_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Chojae.SelectedIndexChanged, com_Chojae.SelectedValueChanged
         If OpenFlag OrElse Not ChojaeRe Then Exit Sub
         ChojaeRe = False
         JrRecord.Chojae = com_Chojae.SelectedValue
         jMod.Combo.Exam(com_ExamIndex, CStr(com_Chojae.SelectedValue))
         frmPrescription.LeaveRow(JrRecord, False, False)
+    End Sub
+
+    ' The visit's flags the fee rests on, and 투석 (buBCode), picked: the visit takes them and the fee pane follows.
+    Private Sub HeaderChecks_CheckedChanged(sender As Object, e As EventArgs) Handles chk_NotIbwon.CheckedChanged, chk_Pregnant.CheckedChanged,
+            chk_Restrict.CheckedChanged, chkdiff.CheckedChanged, chk조제료미산정.CheckedChanged, chk투석.CheckedChanged
+        If OpenFlag OrElse Not CType(sender, Control).Focused Then Exit Sub
+        JrRecord.Toyak = IIf(chk_NotIbwon.Checked, 1, 0)
+        JrRecord.Gongje = IIf(chk_Pregnant.Checked, "1", "0")
+        JrRecord.Etc13 = IIf(chk_Restrict.Checked, "1", "0")
+        JrRecord.disNumber = IIf(chkdiff.Checked, "1", "0")
+        JrRecord.jojeNotCalculate = IIf(chk조제료미산정.Checked, "1", "0")
+        frmPrescription.LeaveRow(JrRecord, False, False)
+    End Sub
+
+    ' 공상 and 내원경로 picked: the visit takes them and the fee pane follows.
+    Private Sub com_Gongsang_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_Gongsang.SelectedIndexChanged
+        If OpenFlag OrElse Not com_Gongsang.Focused Then Exit Sub
+        JrRecord.Gongsang = com_Gongsang.SelectedValue
+        frmPrescription.LeaveRow(JrRecord, False, False)
+    End Sub
+    Private Sub com_InOut_SelectedIndexChanged(sender As Object, e As EventArgs) Handles com_InOut.SelectedIndexChanged
+        If OpenFlag OrElse Not com_InOut.Focused Then Exit Sub
+        jMod.SaveRtn.SetJr1(com_InOut, JrRecord)
+        jMod.Combo.SetConsult(com_Consult)
+        frmPrescription.LeaveRow(JrRecord, False, False)
+    End Sub
+
+    ' A click in the chart or name box selects what it holds, for the next chart or name to be typed over it.
+    Private Sub txt_Chart_Click(sender As Object, e As EventArgs) Handles txt_Chart.Click, txt_Suname.Click
+        CType(sender, TextBoxBase).SelectAll()
     End Sub
 
     ' 참고 opens the visit's reference notes beside the screen instead of the tab; 식이 loads the diet list. No patient: the tab stays.

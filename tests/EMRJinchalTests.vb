@@ -159,6 +159,21 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' A flag ticked in the header (미입원) goes into the visit record.
+    <Fact>
+    Public Sub HeaderFlagTickedSetsTheVisit()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim chk As CheckBox = Ctl(f, "chk_NotIbwon")
+            f.Activate() : chk.Focus() : Application.DoEvents()
+            chk.Checked = True
+            Assert.Equal(1, CInt(f.JrRecord.Toyak))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' Runs action while every window of the given type that opens is closed; returns the windows seen.
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
