@@ -174,6 +174,22 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' Two order lines put in the grid show in the payment pane at once.
+    <Fact>
+    Public Sub OrderLinesShowInThePaymentPane()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim pr As ComPublic.frmPrescriptions = Field(f, "frmPrescription")
+            pr.OrderInsert_Ys("E4WYS1", "", "", 1, 3, 1, "", "", "", False, "", "", "", "", "", "", "")
+            pr.OrderInsert_Ys("E4WYS1", "", "", 1, 1, 1, "", "", "", False, "", "", "", "", "", "", "")
+            Dim pane As Control = Field(f, "frmsprSunap")
+            Assert.Contains(pane.Controls.Cast(Of Control), Function(c) c.Text = "처방 2건")
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' Runs action while every window of the given type that opens is closed; returns the windows seen.
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
