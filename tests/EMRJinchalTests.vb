@@ -190,6 +190,21 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' 입퇴원기록지 for a patient without an admission: told so, and no record window.
+    <Fact>
+    Public Sub AdmissionRecordNeedsAnAdmission()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim shown As List(Of String) = Nothing
+            Dim adm = Closing("PatientHistoryForm", Sub() shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing)))
+            Assert.Empty(adm)
+            Assert.Contains(shown, Function(m) m.Contains("입원내역이 없는"))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' Runs action while every window of the given type that opens is closed; returns the windows seen.
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
