@@ -41,6 +41,7 @@ Public Class EMRJinchalTests
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM inroll WHERE ir_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sk WHERE sk_code = 'E4W01'")
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'E4WYS1'")
@@ -200,6 +201,22 @@ Public Class EMRJinchalTests
             Dim adm = Closing("PatientHistoryForm", Sub() shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing)))
             Assert.Empty(adm)
             Assert.Contains(shown, Function(m) m.Contains("입원내역이 없는"))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 입원으로저장: the visit is saved as an inpatient one and the admission takes it (its first-day kind).
+    <Fact>
+    Public Sub SaveAsAdmissionMakesTheVisitAnInpatientOne()
+        Seed()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_jinchal) VALUES (@p0, @p1, '', '01')", Chart, Format(Now, "yyyyMMdd"))
+        Dim f = OpenWithPatient()
+        Try
+            AddDiagnosisAndOrder(f)
+            Dim shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입원으로저장_ItemClick", Nothing))
+            Assert.True("1" = Scalar("csjinryo1", "SELECT jr_weibgu FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), String.Join("|", shown))
+            Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
         Finally
             Close(f)
         End Try

@@ -284,6 +284,7 @@ Namespace ComPublic
         Public Function JrSave(jyR As jyRecord(), jsR As jsRecord(), jcR As jcRecord(), ByRef jr As jrRecord, dto As JrSaveDto) As Boolean
             Dim gigan As Integer
             If Public_Main IsNot Nothing AndAlso Not Public_Main.JrRecordSetting(jr, dto.Ymd, dto.Jinchal, gigan, dto.SaveGubun, dto.DaegiYn) Then Return False
+            If dto.WereToIbwon Then jr.Weibgu = "1"
             If Trim(jr.Ymd) = "" Then jr.Ymd = dto.Ymd
             If Trim(jr.Jinchal) = "" Then jr.Jinchal = dto.Jinchal
             If Trim(jr.Chart) = "" Then Return False
