@@ -271,7 +271,8 @@ Partial Public Class frmEMRJinchal
         If Trim(Weibgu) = "2" And JINSU = True And Trim(UCase(WSREC.Setup86)) = "Y" Then
             jinryoIngUpdate(com_Jinchal.SelectedValue, myymd, "0", "", "", clsGoodoc, False)
         End If
-        jMod.Combo.SetJinchal(com_Jinchal, PJINCHAL, myymd)
+        ' The Western rooms of the day, as FirstSetting lists them; the room picked stays picked.
+        Methods.ComboSet_Jinchal(com_Jinchal, If(Trim(PJINCHAL) <> "", PJINCHAL, CStr(com_Jinchal.SelectedValue)), myymd, UserRecord)
         UserPatientBunryu1.Clear()
     End Sub
 
@@ -357,7 +358,10 @@ Partial Public Class frmEMRJinchal
         modDataSeek.jinryoTableCheck(FromEntry, saup, Ymd, False, Chart)
         KBYS = Methods.KibonRead(saup, Ymd, Yuhyung, False)
         txt_Special.Text = Trim(WjtRecord.Chamgo)
+        ' The note's fonts come from its RTF when it reads back as the note (Mono's RichTextBox writes Hangul into it as bytes it cannot read back).
         If WjtRecord.Rtf <> "" Then txt_Special.Rtf = WjtRecord.Rtf
+        If (GetStr(txt_Special.Text, 0) & "").Trim() <> (WjtRecord.Chamgo & "").Trim() Then txt_Special.Text = Trim(WjtRecord.Chamgo)
+        txt_Special.Tag = clsWj.GetData_Log(Chart, New String() {"wj_logauto"}).logAuto
         result = Methods.Message4Check(careR, WjtRecord, Yuhyung, Weibgu, Ymd, saup, Chart, Jinchal)
         If UCase(Strings.Left(result, 1)) = "N" Then Msg(Mid(result, 3), MessageBoxButtons.OK, 1, "") : GoTo JrReadFalse
 

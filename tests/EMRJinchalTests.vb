@@ -41,6 +41,7 @@ Public Class EMRJinchalTests
         Sql("cs2002", "DELETE FROM bsh WHERE bsh_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM inroll WHERE ir_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM loginacclog WHERE lal_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM sk WHERE sk_code = 'E4W01'")
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'E4WYS1'")
@@ -112,6 +113,115 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
+    ' The font bar's 저장 over a note box (주요증상 _LegacyFontContextCc, 특이사항 _LegacyFontContextSpecial); gives the messages shown.
+    Private Shared Function SaveByFontBar(f As Form, bar As String) As List(Of String)
+        Dim b = Field(f, bar)
+        Dim save As ToolStripButton = b.GetType().GetField("btnSave", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b)
+        Return Answering(DialogResult.OK, Sub() save.PerformClick())
+    End Function
+
+    ' The patient opened again from the chart box, clearing the screen first as Enter does.
+    Private Shared Sub Reopen(f As frmEMRJinchal)
+        Ctl(f, "txt_Chart").Text = Chart
+        Answering(DialogResult.OK, Sub() Handler2(f, "txt_Chart_KeyDown", New KeyEventArgs(Keys.Enter)))
+    End Sub
+
+    ' After a clear the rooms are the Western ones FirstSetting lists (not the oriental room 80 alone), and the visit is saved in one.
+    <Fact>
+    Public Sub VisitIsSavedInAWesternRoom()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            AddDiagnosisAndOrder(f)
+            Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
+            Assert.Equal("01", Scalar("csjinryo1", "SELECT jr_kwamok FROM jr" & Ym & " WHERE jr_chart = @p0", Chart))
+            Assert.Equal("01", CType(Ctl(f, "com_Jinchal"), ComboBox).SelectedValue)
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 특이사항 in Hangul saved by its font bar reads back as written when the patient is opened again, and the visit then saves without asking.
+    <Fact>
+    Public Sub SpecialNoteReadsBackAndTheVisitSaves()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            CType(Ctl(f, "txt_Special"), RichTextBox).Text = "페니실린 알레르기"
+            SaveByFontBar(f, "_LegacyFontContextSpecial")
+            Reopen(f)
+            Assert.Equal("페니실린 알레르기", Ctl(f, "txt_Special").Text)
+            AddDiagnosisAndOrder(f)
+            Dim shown = Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
+            Assert.DoesNotContain(shown, Function(m) m.Contains("다른 곳에서"))
+            Assert.True(1 = Scalar("csjinryo1", "SELECT COUNT(*) FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), String.Join("|", shown))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' A flag ticked in the header (미입원) goes into the visit record.
+    <Fact>
+    Public Sub HeaderFlagTickedSetsTheVisit()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim chk As CheckBox = Ctl(f, "chk_NotIbwon")
+            f.Activate() : chk.Focus() : Application.DoEvents()
+            chk.Checked = True
+            Assert.Equal(1, CInt(f.JrRecord.Toyak))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' Two order lines put in the grid show in the payment pane at once.
+    <Fact>
+    Public Sub OrderLinesShowInThePaymentPane()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim pr As ComPublic.frmPrescriptions = Field(f, "frmPrescription")
+            pr.OrderInsert_Ys("E4WYS1", "", "", 1, 3, 1, "", "", "", False, "", "", "", "", "", "", "")
+            pr.OrderInsert_Ys("E4WYS1", "", "", 1, 1, 1, "", "", "", False, "", "", "", "", "", "", "")
+            Dim pane As Control = Field(f, "frmsprSunap")
+            Assert.Contains(pane.Controls.Cast(Of Control), Function(c) c.Text = "처방 2건")
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 입퇴원기록지 for a patient without an admission: told so, and no record window.
+    <Fact>
+    Public Sub AdmissionRecordNeedsAnAdmission()
+        Seed()
+        Dim f = OpenWithPatient()
+        Try
+            Dim shown As List(Of String) = Nothing
+            Dim adm = Closing("PatientHistoryForm", Sub() shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing)))
+            Assert.Empty(adm)
+            Assert.Contains(shown, Function(m) m.Contains("입원내역이 없는"))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' 입원으로저장: the visit is saved as an inpatient one and the admission takes it (its first-day kind).
+    <Fact>
+    Public Sub SaveAsAdmissionMakesTheVisitAnInpatientOne()
+        Seed()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_jinchal) VALUES (@p0, @p1, '', '01')", Chart, Format(Now, "yyyyMMdd"))
+        Dim f = OpenWithPatient()
+        Try
+            AddDiagnosisAndOrder(f)
+            Dim shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입원으로저장_ItemClick", Nothing))
+            Assert.True("1" = Scalar("csjinryo1", "SELECT jr_weibgu FROM jr" & Ym & " WHERE jr_chart = @p0", Chart), String.Join("|", shown))
+            Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' Runs action while every window of the given type that opens is closed; returns the windows seen.
     Private Shared Function Closing(typeName As String, action As Action) As List(Of Form)
         Dim seen As New List(Of Form)
@@ -138,8 +248,7 @@ Public Class EMRJinchalTests
     Private Sub SaveVisit(f As frmEMRJinchal)
         AddDiagnosisAndOrder(f)
         Answering(DialogResult.OK, Sub() Click(f, "btnTop저장"))
-        Ctl(f, "txt_Chart").Text = Chart
-        Answering(DialogResult.OK, Sub() Handler2(f, "txt_Chart_KeyDown", New KeyEventArgs(Keys.Enter)))
+        Reopen(f)
     End Sub
 
     ' 삭제 (answered Yes): the day's visit and its lines are marked deleted; the screen is cleared.
@@ -214,9 +323,7 @@ Public Class EMRJinchalTests
         Dim f = OpenWithPatient()
         Try
             CType(Ctl(f, "txt_FirstCC"), RichTextBox).Text = "두통 3일"
-            Dim bar = Field(f, "_LegacyFontContextCc")
-            Dim save As ToolStripButton = bar.GetType().GetField("btnSave", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(bar)
-            Dim shown = Answering(DialogResult.OK, Sub() save.PerformClick())
+            Dim shown = SaveByFontBar(f, "_LegacyFontContextCc")
             Assert.Equal("두통 3일", Scalar("cs2002", "SELECT sjc_jc FROM sjc WHERE sjc_chart = @p0 AND sjc_index = '0'", Chart))
             Assert.Contains(shown, Function(m) m.Contains("주요증상이 저장되었습니다"))
         Finally
