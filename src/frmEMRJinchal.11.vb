@@ -392,6 +392,13 @@ Partial Public Class frmEMRJinchal
         lblSagoYmd.Text = WjtRecord.Sagoymd
         lbl_Jongbl.Text = JrRecord.Jongbl
         chkPulv.Checked = JrRecord.Pulv = "1"
+        ' The header's flags as saved with the visit (as frmNewJinchal's InjukSetting).
+        com_InOut.SelectedValue = JrRecord.Jr1 & ""
+        chk_Pregnant.Checked = Trim(JrRecord.Gongje) = "1"
+        chk_NotIbwon.Checked = JrRecord.Toyak = 1
+        chkdiff.Checked = Trim(JrRecord.disNumber) = "1"
+        chk_Restrict.Checked = Trim(JrRecord.Etc13) = "1"
+        chk조제료미산정.Checked = JrRecord.jojeNotCalculate = "1"
         UserPatientBunryu1.ChartLoad(JrRecord.Chart)
 
         Dim prevJinratextUse As Boolean = Methods.prevJinryoAdd(frmPrescription, JrRecord, False)
@@ -412,28 +419,8 @@ JrReadFalse:
 
     ' The patient search of the chart and name boxes (Keys.V, 4): wj patients by chart or name; one match opens, several are listed.
     Private Sub hotkey(key As Keys, kind As Integer, field As String, text As String)
-        Dim col As String = If(field = "차트", "wj_chart", "wj_suname")
-        Dim dt As DataTable = My_SELECT(myCon, "SELECT wj_chart, wj_suname FROM wj WHERE " & col & " LIKE @t ORDER BY wj_chart LIMIT 500",
-                                        WSREC.DBDir, New MySql.Data.MySqlClient.MySqlParameter("@t", text & "%"))
-        If dt.Rows.Count = 0 Then
-            txt_Chart.Focus()
-            Exit Sub
-        End If
-        Dim chart As String = dt.Rows(0)("wj_chart")
-        If dt.Rows.Count > 1 Then
-            Using f As New Form With {.Text = "환자 조회", .StartPosition = FormStartPosition.CenterParent, .Size = New Size(300, 400)}
-                Dim lst As New ListBox With {.Dock = DockStyle.Fill}
-                For Each r As DataRow In dt.Rows
-                    lst.Items.Add(r("wj_chart") & "  " & r("wj_suname"))
-                Next
-                lst.SelectedIndex = 0
-                f.Controls.Add(lst)
-                AddHandler lst.DoubleClick, Sub() f.DialogResult = DialogResult.OK
-                AddHandler lst.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then f.DialogResult = DialogResult.OK
-                If f.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                chart = dt.Rows(lst.SelectedIndex)("wj_chart")
-            End Using
-        End If
+        Dim chart As String = PatientSeek.PickChart(Me, field, text)
+        If chart = "" Then txt_Chart.Focus() : Exit Sub
         ChartCheck(chart)
     End Sub
 

@@ -148,7 +148,7 @@ Partial Public Class frmEMRJinchal
     Private Sub bBtn입퇴원기록지_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bBtn입퇴원기록지.ItemClick
         Dim ibYmd As String = "", teYmd As String = "", bsCode As String = ""
         Call New EMRSsAadController().ibYmdSeek(JrRecord.Chart & "", ibYmd, teYmd, bsCode)
-        If ibYmd = "" Then Msg("입원내역이 없는 환자입니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
+        If ibYmd = "" Then Msg("입원내역이 없습니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         Dim f As New PatientHistoryForm(New EMRSsAadModel With {.pChart = JrRecord.Chart, .PatientType = JrRecord.Yuhyung, .pJinchal = JrRecord.Jinchal,
                                         .pName = JrRecord.Suname, .pGender = JrRecord.Sex, .pAge = CStr(JrRecord.Age), .Hanbang = HANBANG})
         f.sUsrR = UserRecord

@@ -160,9 +160,9 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
-    ' A flag ticked in the header (미입원) goes into the visit record.
+    ' A flag ticked in the header (미입원) goes into the visit record, is saved with it and shows again when it is reopened.
     <Fact>
-    Public Sub HeaderFlagTickedSetsTheVisit()
+    Public Sub HeaderFlagTickedSetsTheVisitAndComesBack()
         Seed()
         Dim f = OpenWithPatient()
         Try
@@ -170,6 +170,8 @@ Public Class EMRJinchalTests
             f.Activate() : chk.Focus() : Application.DoEvents()
             chk.Checked = True
             Assert.Equal(1, CInt(f.JrRecord.Toyak))
+            SaveVisit(f)
+            Assert.True(CType(Ctl(f, "chk_NotIbwon"), CheckBox).Checked)
         Finally
             Close(f)
         End Try
@@ -200,7 +202,7 @@ Public Class EMRJinchalTests
             Dim shown As List(Of String) = Nothing
             Dim adm = Closing("PatientHistoryForm", Sub() shown = Answering(DialogResult.OK, Sub() Handler2(f, "bBtn입퇴원기록지_ItemClick", Nothing)))
             Assert.Empty(adm)
-            Assert.Contains(shown, Function(m) m.Contains("입원내역이 없는"))
+            Assert.Contains(shown, Function(m) m.Contains("입원내역이 없습니다"))
         Finally
             Close(f)
         End Try
