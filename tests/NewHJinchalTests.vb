@@ -524,9 +524,11 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
-    ' Two codes typed into the order grid one after the other (each ended with Enter) make two order lines.
+    ' Two codes typed into the order grid one after the other (each ended with Enter) make two order lines, and the
+    ' visit's total follows them.
     <Fact>
     Public Sub TypedCodesGoIntoLinesOfTheirOwn()
+        Sql("cs2002", "UPDATE hys SET ys_danga = 1000, ys_ilto = 1, ys_chongto = 1 WHERE ys_code = 'W4NHYS1'")
         Dim f = Open()
         Try
             Answering(DialogResult.OK, Sub() Load(f))
@@ -540,6 +542,7 @@ Public Class NewHJinchalTests
             Next
             Dim s = grid.Sheets(0), col = s.Columns("코드").Index
             Assert.Equal({"W4NHYS1", "W4NHYS1", ""}, Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, col).Value & "").ToArray())
+            Assert.Equal(2000.0, f._mainRecord.Chong)
         Finally
             Done(f)
         End Try

@@ -1,6 +1,6 @@
 ' Stands in for the in-house ComPublic.frmHsubOrder, the oriental screen's batch-order list (탭 오더): the oriental
 ' order codes (table hys, not stopped today) with a tick each; 일괄입력 puts the ticked codes in the host's order
-' grid and has the host work the visit's fee out again, batchOrderClear clears the ticks.
+' grid, batchOrderClear clears the ticks.
 Imports pelnodexModCommon.modCommon
 Imports ComPublic.Prescription.Models
 
@@ -36,7 +36,6 @@ Namespace ComPublic
             For Each r As DataGridViewRow In grid.Rows
                 If CBool(r.Cells(0).Value) Then f.SprInput(New SprInputDto With {.ysCode = r.Cells(1).Value & "", .row = -1, .orderChk = "N"})
             Next
-            Public_Main.Read_JinryoGaesan()
             batchOrderClear()
         End Sub
 

@@ -194,6 +194,7 @@ Namespace ComPublic
             Dim s = If(sprCb.ActiveSheet, MainSheet())
             Dim r = NewRow(s, dto.row)
             SetLine(s, r, dr("code") & "", dr("myung") & "", dr("hcode") & "", dr("wecode") & "", dr("ilto"), dr("haesu"), dr("chongto"), dr("yongbup") & "", "", dr("danga"))
+            HostBill()
         End Sub
 
         ' An empty row at row (moving the lines below it down), or after the last line.
@@ -217,6 +218,7 @@ Namespace ComPublic
             Dim r = NewRow(s, -1)
             SetLine(s, r, dr("code") & "", dr("myung") & "", If(Trim(gu & "") = "", dr("hcode") & "", gu), wecode, ilto, haesu, chongto, yongbup, chamgo, dr("danga"))
             s.Cells(r, C(s, "구분")).Value = gubun
+            HostBill()
         End Sub
 
         Public Function IRYsDupChk(ysCode As String, hmCode As String) As Boolean
@@ -251,6 +253,11 @@ Namespace ComPublic
                 Next
             Next
             jr.Chong = total
+            HostBill()
+        End Sub
+
+        ' The screen works its bill out again (a line put in or changed), so the payment pane and the visit's total follow the grid.
+        Private Sub HostBill()
             If Public_Main IsNot Nothing Then Public_Main.Read_JinryoGaesan()
         End Sub
 
@@ -451,7 +458,10 @@ Namespace ComPublic
                 SetLine(s, r, dr("code") & "", dr("myung") & "", dr("hcode") & "", dr("wecode") & "", dr("ilto"), dr("haesu"), dr("chongto"), dr("yongbup") & "", s.Cells(r, C(s, "참고")).Value & "", dr("danga"))
             ElseIf col = C(s, "일투") OrElse col = C(s, "횟수") OrElse col = C(s, "총투") Then
                 RowAmount(s, r)
+            Else
+                Return
             End If
+            HostBill()
         End Sub
     End Class
 End Namespace

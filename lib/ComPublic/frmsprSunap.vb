@@ -9,7 +9,6 @@ Namespace ComPublic
         Inherits UserControl
 
         Public Public_Main As Object
-        Private _grid As FarPoint.Win.Spread.FpSpread
         ReadOnly lblCount As New Label With {.Dock = DockStyle.Top, .Height = 22}
         ReadOnly lblTotal As New Label With {.Dock = DockStyle.Top, .Height = 22, .Font = New Font(SystemFonts.DefaultFont, FontStyle.Bold)}
 
@@ -22,20 +21,7 @@ Namespace ComPublic
         Public Sub JinryoGaesan(ByRef jr As jrRecord, jy As jyRecord(), js As jsRecord(), careR As careSupplyRecord, it As ittRecord, wjt As wjtRecord,
                                 Optional SdCheck As Boolean = False, Optional preCheckStart As Boolean = False, Optional ByRef preCheckMessage As String = "")
             Dim f = FindPrescription(Public_Main)
-            If f IsNot Nothing Then jy = f.GridRecords() : Follow(f)
-            jr.Chong = ShowBill(jy)
-            preCheckMessage = ""
-        End Sub
-
-        ' From the first bill on, the pane follows the host's order grid: a line put in, changed or taken out shows at once.
-        Private Sub Follow(f As frmPrescriptions)
-            If _grid Is f.sprCb Then Return
-            _grid = f.sprCb
-            AddHandler _grid.Invalidated, Sub() If Not IsDisposed Then ShowBill(f.GridRecords())
-        End Sub
-
-        ' Shows the count and the total of the lines; gives the total.
-        Private Function ShowBill(jy As jyRecord()) As Double
+            If f IsNot Nothing Then jy = f.GridRecords()
             Dim total As Double, n As Integer
             If jy IsNot Nothing Then
                 For i = 1 To UBound(jy)
@@ -44,10 +30,11 @@ Namespace ComPublic
                     total += jy(i).Kumak
                 Next
             End If
+            jr.Chong = total
             lblCount.Text = "처방 " & n & "건"
             lblTotal.Text = "총진료비 " & Format(total, "#,##0") & "원"
-            Return total
-        End Function
+            preCheckMessage = ""
+        End Sub
 
         Public Sub mCancel()
             lblCount.Text = "처방 0건"
