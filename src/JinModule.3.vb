@@ -143,6 +143,19 @@ AND prog_ymd = '{JR.Ymd}' "
             My_EXECUTE(myCon, SqlErr, WSREC.DBDir)
         End Sub
 
+        ' 입원으로저장: the medical-benefit check and the order grid's conversion, then the screen's own save (save), and
+        ' after it the admission, the day's list, the payments and the progress notes; False when a step stops it.
+        Public Function IbwonSave(ymd As String, save As Func(Of Boolean)) As Boolean
+            If Not IbwonSave_CheckMedicalBenefit() Then Return False
+            IbwonSave_SetSpread(IbwonSave_GetInOut())
+            If Not save() Then Return False
+            ItSave(ymd, "1")
+            JsdSave()
+            SunapSave(ymd)
+            ProgressReSave()
+            Return True
+        End Function
+
         Public Function IbwonSave_CheckMedicalBenefit() As Boolean
             If Trim(CareR.Gubun) = "1" Then
                 If Msg("의료급여 승인내역이 존재합니다.!!" & vbCrLf & "그래도 계속하시겠습니까?",

@@ -15,15 +15,7 @@ Partial Public Class frmEMRJinchal
     ' 입원으로저장: the outpatient visit is saved as the first day of the admission (SaveRtn's SaveGubun 3), then the
     ' admission, the day's list, the payments and the progress notes follow it (as 한방진료실's).
     Private Sub bBtn입원으로저장_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bBtn입원으로저장.ItemClick
-        Dim save As New JinModule.SaveLib(Me)
-        If Not save.IbwonSave_CheckMedicalBenefit() Then Exit Sub
-        save.IbwonSave_SetSpread(save.IbwonSave_GetInOut())
-        Dim ymd As String = Format(Schedule, "yyyyMMdd")
-        If Not Transaction(myCon, Function() SaveRtn(3)) Then Exit Sub
-        save.ItSave(ymd, "1")
-        save.JsdSave()
-        save.SunapSave(ymd)
-        save.ProgressReSave()
+        If Not New JinModule.SaveLib(Me).IbwonSave(Format(Schedule, "yyyyMMdd"), Function() Transaction(myCon, Function() SaveRtn(3))) Then Exit Sub
         ClearAll()
         JdIbForm.mSearch()
     End Sub

@@ -11,16 +11,7 @@ Partial Public Class frmNewHJinchal
     ' 입원으로저장: an outpatient visit saved as the first day of the admission, then the admission, the day's list,
     ' the payments and the progress notes follow it.
     Private Sub bBtn입원으로저장_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn입원으로저장.ItemClick
-        Dim save As New JinModule.SaveLib(Me)
-        If Not save.IbwonSave_CheckMedicalBenefit() Then Exit Sub
-        save.IbwonSave_SetSpread(save.IbwonSave_GetInOut())
-        Dim ymd As String = Format(Schedule, "yyyyMMdd")
-        If Not SaveRtn(3) Then Exit Sub
-        save.ItSave(ymd, "1")
-        save.JsdSave()
-        save.SunapSave(ymd)
-        save.ProgressReSave()
-        ClearForNext()
+        If New JinModule.SaveLib(Me).IbwonSave(Format(Schedule, "yyyyMMdd"), Function() SaveRtn(3)) Then ClearForNext()
     End Sub
 
     Private Sub SaveAndClear(saveGubun As Integer)

@@ -192,18 +192,7 @@ Partial Public Class frmNewJinchal
     ' 입원으로저장: the outpatient visit saved as the admission's first visit, then the admission, the day's list, the
     ' payments and the progress notes follow it (JinModule.SaveLib's steps, as 한방진료실's).
     Private Sub bBtn입원으로저장_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn입원으로저장.ItemClick
-        Dim save As New JinModule.SaveLib(Me)
-        If Not save.IbwonSave_CheckMedicalBenefit() Then Exit Sub
-        save.IbwonSave_SetSpread(save.IbwonSave_GetInOut())
-        Dim ymd As String = Format(Schedule, "yyyyMMdd")
-        If Transaction(myCon, Function()
-                                  If Not (CanDataUpdate AndAlso SaveRtn(3)) Then Return False
-                                  save.ItSave(ymd, "1")
-                                  save.JsdSave()
-                                  save.SunapSave(ymd)
-                                  save.ProgressReSave()
-                                  Return True
-                              End Function) Then
+        If Transaction(myCon, Function() New JinModule.SaveLib(Me).IbwonSave(Format(Schedule, "yyyyMMdd"), Function() CanDataUpdate AndAlso SaveRtn(3))) Then
             Clear_IB() : Clear_Sub() : Clear_Data()
         End If
     End Sub
