@@ -360,7 +360,7 @@ Partial Public Class frmEMRJinchal
         txt_Special.Text = Trim(WjtRecord.Chamgo)
         ' The note's fonts come from its RTF when it reads back as the note (Mono's RichTextBox writes Hangul into it as bytes it cannot read back).
         If WjtRecord.Rtf <> "" Then txt_Special.Rtf = WjtRecord.Rtf
-        If (GetStr(txt_Special.Text, 0) & "").Trim() <> (WjtRecord.Chamgo & "").Trim() Then txt_Special.Text = Trim(WjtRecord.Chamgo)
+        Methods.RtfCheck(txt_Special, WjtRecord.Chamgo)
         txt_Special.Tag = clsWj.GetData_Log(Chart, New String() {"wj_logauto"}).logAuto
         result = Methods.Message4Check(careR, WjtRecord, Yuhyung, Weibgu, Ymd, saup, Chart, Jinchal)
         If UCase(Strings.Left(result, 1)) = "N" Then Msg(Mid(result, 3), MessageBoxButtons.OK, 1, "") : GoTo JrReadFalse
@@ -403,7 +403,7 @@ Partial Public Class frmEMRJinchal
 
         Dim prevJinratextUse As Boolean = Methods.prevJinryoAdd(frmPrescription, JrRecord, False)
         frmCalendar.CalSet(JrRecord.Saup, JrRecord.Weibgu, JrRecord.Chart, JrRecord.Yuhyung, JrRecord.Jinchal, "")
-        Methods.sjcRead(JrRecord.Ymd, JrRecord.Chart, txt_FirstCC, txt_WardMemo, True)
+        Methods.sjcRead(JrRecord.Ymd, JrRecord.Chart, txt_FirstCC, txt_WardMemo, HANBANG)
         frmSkcodes.mSearch(Ymd)
         frmSkcodes.KcRead()
         frmHistory.mSearch(New ComPublicMSearchArgs() With {.Ymd = Ymd, .FormClear = True,

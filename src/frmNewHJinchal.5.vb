@@ -78,6 +78,7 @@ Partial Public Class frmNewHJinchal
         ' loading.
         txt_Special.Tag = clsWj.GetData_Log(Chart, "wj_logauto".Split(","c)).logAuto
 850:    If _workRecord.Rtf <> "" Then txt_Special.Rtf = _workRecord.Rtf
+        Methods.RtfCheck(txt_Special, _workRecord.Chamgo)
 
 900:    chkMsg = Message4Check(careR, _workRecord, Yuhyung, Weibgu, Ymd, Saup, Chart, Jinchal)
 

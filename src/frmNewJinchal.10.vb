@@ -150,7 +150,7 @@ Partial Public Class frmNewJinchal
         Dim prevJinratextUse As Boolean = Methods.prevJinryoAdd(frmPrescription, JR, False)
         InjukSetting()
         frmCalendar.CalSet(JR.Saup, JR.Weibgu, JR.Chart, JR.Yuhyung, JR.Jinchal, "")
-        Methods.sjcRead(JR.Ymd, JR.Chart, txt_FirstCC, txt_WardMemo, True)
+        Methods.sjcRead(JR.Ymd, JR.Chart, txt_FirstCC, txt_WardMemo, HANBANG)
         frmSkcodes.mSearch(Ymd)
         frmSkcodes.KcRead()
         frmHistory.mSearch(New ComPublicMSearchArgs() With {.Ymd = Ymd, .FormClear = True,

@@ -79,8 +79,9 @@ Partial Public Class frmNewJinchal
         KBYS = Methods.KibonRead(Saup, Ymd, Yuhyung, False)
         txt_Special.Text = Trim(WJ.Chamgo)
         txt_Special.Tag = clsWj.GetData_Log(Chart, New String() {"wj_logauto"}).logAuto
-        ' Stored RTF replaces the plain text set above whenever it is present.
+        ' Stored RTF replaces the plain text set above where it gives that text back.
         If WJ.Rtf <> "" Then txt_Special.Rtf = WJ.Rtf
+        Methods.RtfCheck(txt_Special, WJ.Chamgo)
 
         resultMsg = Methods.Message4Check(careR, WJ, Yuhyung, Weibgu, Ymd, Saup, Chart, Jinchal)
         ' Only an "N" result stops here, in any letter case. Any other text from Message4Check is

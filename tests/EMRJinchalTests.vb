@@ -160,9 +160,10 @@ Public Class EMRJinchalTests
         End Try
     End Sub
 
-    ' A flag ticked in the header (미입원) goes into the visit record, is saved with it and shows again when it is reopened.
+    ' A flag ticked in the header (미입원) goes into the visit record; it, 주요증상 and 특이사항 are saved with the visit and
+    ' show again when it is reopened.
     <Fact>
-    Public Sub HeaderFlagTickedSetsTheVisitAndComesBack()
+    Public Sub HeaderFlagAndNotesComeBackWithTheVisit()
         Seed()
         Dim f = OpenWithPatient()
         Try
@@ -170,8 +171,12 @@ Public Class EMRJinchalTests
             f.Activate() : chk.Focus() : Application.DoEvents()
             chk.Checked = True
             Assert.Equal(1, CInt(f.JrRecord.Toyak))
+            Ctl(f, "txt_FirstCC").Text = "가슴 답답함 2일"
+            Ctl(f, "txt_Special").Text = "조영제 과민"
             SaveVisit(f)
             Assert.True(CType(Ctl(f, "chk_NotIbwon"), CheckBox).Checked)
+            Assert.Equal("가슴 답답함 2일", Ctl(f, "txt_FirstCC").Text.Trim())
+            Assert.Equal("조영제 과민", Ctl(f, "txt_Special").Text.Trim())
         Finally
             Close(f)
         End Try

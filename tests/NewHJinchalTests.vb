@@ -157,6 +157,30 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
+    ' 주요증상, 특이사항 and 진찰상담 (D, offered with 구분 C) are saved with the visit and read back as typed.
+    <Fact>
+    Public Sub NotesAndConsultComeBackWithTheSavedVisit()
+        Dim f = Open()
+        Try
+            Answering(DialogResult.OK, Sub() Load(f))
+            Dim inOut As ComboBox = Ctl(f, "com_InOut"), consult As ComboBox = Ctl(f, "com_Consult")
+            f.Activate() : inOut.Focus() : Application.DoEvents()
+            inOut.SelectedValue = "C"
+            consult.SelectedValue = "D"
+            CType(Ctl(f, "txt_FirstCC"), Control).Text = "요통 3주"
+            CType(Ctl(f, "txt_Special"), Control).Text = "아스피린 과민"
+            CType(Field(f, "frmPrescription"), ComPublic.frmPrescriptions).OrderInsert_Ys("W4NHYS1", "", "", 1, 1, 1, "", "", "", False, "", "", "", "", "", "", "")
+            CType(Field(f, "frmSkcodes"), ComPublic.frmSkCodes).SkInsert("U2000", "한방상병")
+            Answering(DialogResult.Yes, Sub() Ctl(f, "btnTop저장").PerformClick())
+            Answering(DialogResult.OK, Sub() Load(f))
+            Assert.Equal("요통 3주", CType(Ctl(f, "txt_FirstCC"), Control).Text.Trim())
+            Assert.Equal("아스피린 과민", CType(Ctl(f, "txt_Special"), Control).Text.Trim())
+            Assert.Equal("D", consult.SelectedValue)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ' 삭제 answered No keeps the visit; answered Yes marks the day's visit and its lines deleted and empties the screen.
     <Fact>
     Public Sub DeleteMarksTheDayDeleted()

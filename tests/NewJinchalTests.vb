@@ -31,6 +31,7 @@ Public Class NewJinchalTests
         Sql("cs2002", "DELETE FROM jsd WHERE jsd_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM eyeexam WHERE ee_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM progressnote WHERE prog_chart = @p0", Chart)
+        Sql("cs2002", "DELETE FROM sjc WHERE sjc_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM proghis WHERE ph_chart = @p0", Chart)
         Sql("cs2002", "DELETE FROM ys WHERE ys_code = 'NJ4ORD1'")
         For Each t In {"jr", "jy", "js", "jn", "jc"}
@@ -294,19 +295,30 @@ Public Class NewJinchalTests
         End Try
     End Sub
 
-    ' The header's flags are saved with the visit and shown again when it is reopened.
+    ' The header (flags, 진찰상담, 검사지표), 주요증상 and 특이사항 are saved with the visit and shown again when it is reopened.
     <Fact>
-    Public Sub HeaderFlagsComeBackWithTheSavedVisit()
+    Public Sub HeaderAndNotesComeBackWithTheSavedVisit()
         OpenChart(Chart)
         Ctl(Of ComboBox)("com_Chojae").SelectedValue = "1"
         Ctl(Of Object)("chk_Pregnant").Checked = True
         Ctl(Of Object)("chk_Restrict").Checked = True
+        Ctl(Of ComboBox)("com_Consult").SelectedValue = "C"
+        Dim exam = Ctl(Of ComboBox)("com_ExamIndex")
+        f.Activate() : exam.Focus() : Application.DoEvents()
+        exam.SelectedValue = "1"
+        Ctl(Of Control)("txt_FirstCC").Text = "속쓰림 1주, 야간 악화"
+        Ctl(Of Control)("txt_Special").Text = "라텍스 알레르기"
         AddOrderAndDiagnosis()
         Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
         Assert.False(Ctl(Of Object)("chk_Pregnant").Checked)
+        Assert.Equal("라텍스 알레르기", Scalar("cs2002", "SELECT wj_chamgo FROM wj WHERE wj_chart = @p0", Chart))
         OpenChart(Chart)
         Assert.True(Ctl(Of Object)("chk_Pregnant").Checked)
         Assert.True(Ctl(Of Object)("chk_Restrict").Checked)
+        Assert.Equal("C", Ctl(Of ComboBox)("com_Consult").SelectedValue)
+        Assert.Equal("1", exam.SelectedValue)
+        Assert.Equal("속쓰림 1주, 야간 악화", Ctl(Of Control)("txt_FirstCC").Text.Trim())
+        Assert.Equal("라텍스 알레르기", Ctl(Of Control)("txt_Special").Text.Trim())
     End Sub
 
     ' A chart number typed short and double-clicked finds the patient, as Enter does.
@@ -365,15 +377,19 @@ Public Class NewJinchalTests
         Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(o) TypeOf o Is PatientHistoryForm OrElse TypeOf o Is frm진료수정이력조회))
     End Sub
 
-    ' 입원으로저장 of an outpatient visit: saved as the admission's first visit (초진); the admission takes its time and
-    ' 초재진, and the day's list gets the patient.
+    ' 입원으로저장 of a visit saved as an outpatient one: the day's one visit becomes the admission's first (초진), its
+    ' lines go with it; the admission takes its time and 초재진, and the day's list gets the patient.
     <Fact>
     Public Sub SaveAsAdmissionUpdatesTheAdmission()
         Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, @p1, '')", Chart, Ymd)
         OpenChart(Chart)
         Ctl(Of ComboBox)("com_Chojae").SelectedValue = "2"
         AddOrderAndDiagnosis()
+        Answering(DialogResult.OK, Sub() Ctl(Of Object)("btnTop저장").PerformClick())
+        OpenChart(Chart)
         Answering(DialogResult.Yes, Sub() Run("bBtn입원으로저장_ItemClick", Nothing, Nothing))
+        Assert.Equal("1", Scalar("csjinryo1", $"SELECT GROUP_CONCAT(jr_weibgu) FROM jr{Ym} WHERE jr_chart = @p0 AND jr_dc <> '1'", Chart))
+        Assert.Equal("1", Scalar("csjinryo1", $"SELECT GROUP_CONCAT(jy_weibgu) FROM jy{Ym} WHERE jy_chart = @p0 AND jy_dc <> '1'", Chart))
         Assert.Equal("1", Scalar("csjinryo1", $"SELECT jr_chojae FROM jr{Ym} WHERE jr_chart = @p0", Chart))
         Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
         Assert.Equal("진료환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))

@@ -299,25 +299,40 @@ Namespace ComPublic
             Dim jrT = Table("JR", jr.Saup, ymd), jyT = Table("JY", jr.Saup, ymd), jsT = Table("JS", jr.Saup, ymd), jcT = Table("JC", jr.Saup, ymd)
             Dim kjr = jr
             Dim k = Function() Keys(kjr, kjr.Weibgu, ymd)
+            If dto.WereToIbwon Then
+                ' 입원으로저장: the day's outpatient visit, with its lines, diagnoses and notes, becomes the inpatient one (as
+                ' SaveLib moves the day's payments and progress notes).
+                For Each kind In {"JR", "JY", "JS", "JC"}
+                    Dim p = LCase(kind)
+                    Execute(myCon, "UPDATE " & Table(kind, jr.Saup, ymd) & " SET " & p & "_weibgu = '1'" & Where(p), d, Keys(jr, "2", ymd))
+                Next
+            End If
+            ' The header as the screens set it (JrRecordSetting, SaveRtn, the header's handlers); 검사지표 is set as examIndex.
+            Dim cols As New Dictionary(Of String, Object) From {
+                {"suname", jr.Suname}, {"sex", jr.Sex}, {"birthday", jr.birthDay}, {"gongsang", jr.Gongsang}, {"jongbl", jr.Jongbl}, {"kwamok", jr.Kwamok},
+                {"chojae", jr.Chojae}, {"time", jr.Time}, {"chong", jr.Chong}, {"bon", jr.Bon}, {"gyobu", jr.Gyobu}, {"toyak", jr.Toyak}, {"gongje", jr.Gongje},
+                {"etc13", jr.Etc13}, {"disnumber", jr.disNumber}, {"jojenotcalculate", jr.jojeNotCalculate}, {"jr1", jr.Jr1}, {"yewe", jr.Yewe}, {"stat", jr.Stat},
+                {"gongdong", jr.Gongdong}, {"sjhuhyu", jr.sjHuhyu}, {"sjgubun", jr.sjGubun}, {"etc8", jr.Etc8}, {"bohungubun", jr.bohunGubun}, {"etc15", jr.Etc15},
+                {"jr2", jr.Jr2}, {"pulv", jr.Pulv}, {"examindex", jr.examIndex}}
             Dim head = k().ToList
-            head.AddRange({New MySqlParameter("@suname", jr.Suname & ""), New MySqlParameter("@sex", jr.Sex & ""), New MySqlParameter("@birthday", jr.birthDay & ""),
-                           New MySqlParameter("@gongsang", jr.Gongsang & ""), New MySqlParameter("@jongbl", jr.Jongbl & ""), New MySqlParameter("@kwamok", jr.Kwamok & ""),
-                           New MySqlParameter("@chojae", jr.Chojae & ""), New MySqlParameter("@time", jr.Time & ""), New MySqlParameter("@chong", jr.Chong),
-                           New MySqlParameter("@bon", jr.Bon), New MySqlParameter("@gyobu", jr.Gyobu), New MySqlParameter("@toyak", jr.Toyak), New MySqlParameter("@gongje", jr.Gongje & ""),
-                           New MySqlParameter("@etc13", jr.Etc13 & ""), New MySqlParameter("@disnumber", jr.disNumber & ""), New MySqlParameter("@joje", jr.jojeNotCalculate & ""),
-                           New MySqlParameter("@jr1", jr.Jr1 & "")})
+            head.AddRange(cols.Select(Function(c) New MySqlParameter("@" & c.Key, If(TypeOf c.Value Is Double, c.Value, c.Value & ""))))
             Dim auto = My_SELECT(myCon, "SELECT jr_auto FROM " & jrT & Where("jr"), d, k())
             If auto.Rows.Count > 0 Then
                 head.Add(New MySqlParameter("@auto", auto.Rows(0)(0)))
-                Execute(myCon, "UPDATE " & jrT & " SET jr_suname = @suname, jr_sex = @sex, jr_birthday = @birthday, jr_gongsang = @gongsang, jr_jongbl = @jongbl, jr_kwamok = @kwamok, " &
-                        "jr_chojae = @chojae, jr_time = @time, jr_chong = @chong, jr_bon = @bon, jr_gyobu = @gyobu, jr_toyak = @toyak, jr_gongje = @gongje, jr_etc13 = @etc13, " &
-                        "jr_disnumber = @disnumber, jr_jojenotcalculate = @joje, jr_jr1 = @jr1 WHERE jr_auto = @auto", d, head.ToArray())
+                Execute(myCon, "UPDATE " & jrT & " SET " & String.Join(", ", cols.Keys.Select(Function(c) $"jr_{c} = @{c}")) & " WHERE jr_auto = @auto", d, head.ToArray())
                 jr.Auto = myVal(auto.Rows(0)(0))
             Else
-                Execute(myCon, "INSERT INTO " & jrT & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_dc, jr_suname, jr_sex, jr_birthday, jr_gongsang, jr_jongbl, jr_kwamok, jr_chojae, jr_time, jr_chong, jr_bon, jr_gyobu, " &
-                        "jr_toyak, jr_gongje, jr_etc13, jr_disnumber, jr_jojenotcalculate, jr_jr1) VALUES (@saup, @weibgu, @chart, @yuhyung, @jinchal, @ymd, '', @suname, @sex, @birthday, " &
-                        "@gongsang, @jongbl, @kwamok, @chojae, @time, @chong, @bon, @gyobu, @toyak, @gongje, @etc13, @disnumber, @joje, @jr1)", d, head.ToArray())
+                Execute(myCon, "INSERT INTO " & jrT & " (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_dc, " & String.Join(", ", cols.Keys.Select(Function(c) "jr_" & c)) &
+                        ") VALUES (@saup, @weibgu, @chart, @yuhyung, @jinchal, @ymd, '', " & String.Join(", ", cols.Keys.Select(Function(c) "@" & c)) & ")", d, head.ToArray())
                 jr.Auto = myVal(My_SELECT(myCon, "SELECT LAST_INSERT_ID()", d).Rows(0)(0))
+            End If
+
+            ' 특이사항, where the screen's check (clsWj.CheckChamgoChanged) gave 1: written as EMR진료실's font bar writes it.
+            Dim note = HostValue(Public_Main, "txt_Special", Nothing)
+            If dto.WjChamgoIndex = 1 AndAlso note IsNot Nothing Then
+                Execute(myCon, "UPDATE wj SET wj_chamgo = @c, wj_rtf = @r WHERE wj_chart = @chart", WSREC.DBDir, New MySqlParameter("@c", GetStr(RTrim(note.Text), 0)),
+                        New MySqlParameter("@r", note.Rtf & ""), New MySqlParameter("@chart", jr.Chart & ""))
+                note.Tag = WjData.SaveLog(SaveLogKind.WJTUpdate, mUsrR.ID, HostValue(Public_Main, "PGNAME", "") & "", $"AND wj_chart = '{SqlText(jr.Chart)}'")
             End If
 
             Dim lines = If(jyR, GridRecords())

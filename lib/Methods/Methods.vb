@@ -129,7 +129,9 @@ Public Module Methods
             jr.Etc12 = r("jr_etc12") & "" : jr.Chojae = r("jr_chojae") & "" : jr.Time = r("jr_time") & "" : jr.Yewe = r("jr_yewe") & ""
             jr.bohunGubun = r("jr_bohungubun") & "" : jr.examIndex = r("jr_examindex") & ""
             jr.Toyak = Val(r("jr_toyak") & "") : jr.Gongje = r("jr_gongje") & "" : jr.Etc13 = r("jr_etc13") & "" : jr.disNumber = r("jr_disnumber") & ""
-            jr.jojeNotCalculate = r("jr_jojenotcalculate") & "" : jr.Jr1 = r("jr_jr1") & ""
+            jr.jojeNotCalculate = r("jr_jojenotcalculate") & "" : jr.Jr1 = r("jr_jr1") & "" : jr.Stat = r("jr_stat") & "" : jr.Gongdong = r("jr_gongdong") & ""
+            jr.sjHuhyu = r("jr_sjhuhyu") & "" : jr.sjGubun = r("jr_sjgubun") & "" : jr.Etc8 = r("jr_etc8") & "" : jr.Etc15 = r("jr_etc15") & ""
+            jr.Jr2 = r("jr_jr2") & "" : jr.Pulv = r("jr_pulv") & "" : jr.Etc7 = jr.examIndex
         Else
             jr.Kwamok = kwamok : jr.Gongsang = gongsang : jr.Chojae = chojae : jr.Time = If(Trim(jTime) <> "", jTime, Trim(tdbTime)) : jr.Yewe = yewe
             jr.bohunGubun = bohunGubun : jr.examIndex = examIndex
@@ -251,12 +253,18 @@ Public Module Methods
             boxes(i).Text = ""
             Dim dt As DataTable = MRows(WSREC.DBDir, "SELECT sjc_jc, sjc_rtf FROM " & If(hanbang, "hsjc", "sjc") & " WHERE sjc_index = @i AND sjc_chart = @c", MP("@i", CStr(i)), MP("@c", chart))
             If dt.Rows.Count = 0 Then Continue For
+            boxes(i).Text = dt.Rows(0)(0) & ""
             If Trim(dt.Rows(0)(1) & "") <> "" AndAlso TypeOf boxes(i) Is RichTextBox Then
                 boxes(i).Rtf = dt.Rows(0)(1) & ""
-            Else
-                boxes(i).Text = dt.Rows(0)(0) & ""
+                RtfCheck(boxes(i), dt.Rows(0)(0) & "")
             End If
         Next
+    End Sub
+
+    ' After a stored RTF was put into box: the saved plain text in its place where the RTF does not give it back (Mono's
+    ' RichTextBox writes Hangul into RTF in a form it cannot read).
+    Public Sub RtfCheck(box As Object, text As String)
+        If GetStr(Trim(box.Text & ""), 0) <> GetStr(Trim(text), 0) Then box.Text = Trim(text)
     End Sub
 
     ' Warns when the inpatient's planned discharge day (it_teymd) has come.
