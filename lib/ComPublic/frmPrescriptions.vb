@@ -302,9 +302,8 @@ Namespace ComPublic
             If dto.WereToIbwon Then
                 ' 입원으로저장: the day's outpatient visit, with its lines, diagnoses and notes, becomes the inpatient one (as
                 ' SaveLib moves the day's payments and progress notes).
-                For Each kind In {"JR", "JY", "JS", "JC"}
-                    Dim p = LCase(kind)
-                    Execute(myCon, "UPDATE " & Table(kind, jr.Saup, ymd) & " SET " & p & "_weibgu = '1'" & Where(p), d, Keys(jr, "2", ymd))
+                For Each t In {(jrT, "jr"), (jyT, "jy"), (jsT, "js"), (jcT, "jc")}
+                    Execute(myCon, "UPDATE " & t.Item1 & " SET " & t.Item2 & "_weibgu = '1'" & Where(t.Item2), d, Keys(jr, "2", ymd))
                 Next
             End If
             ' The header as the screens set it (JrRecordSetting, SaveRtn, the header's handlers); 검사지표 is set as examIndex.
