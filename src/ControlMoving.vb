@@ -14,6 +14,7 @@ Imports MySql.Data.MySqlClient
 Friend Class ControlMoving
 
     Private dragging As Boolean
+    Private dragStartY As Integer
     Private panel As Panel
     Private mybtn As myButton
     Private Hanbang As Boolean
@@ -62,10 +63,12 @@ Friend Class ControlMoving
 
     Private Sub startDrag(sender As Object, e As MouseEventArgs)
         dragging = True
+        dragStartY = e.Y
     End Sub
 
     Private Sub whileDragging(sender As Object, e As MouseEventArgs)
         If dragging Then
+            mybtn.Top += e.Y - dragStartY
             ControlLocationSetting(panel, mybtn)
         End If
     End Sub

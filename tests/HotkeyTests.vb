@@ -157,6 +157,13 @@ Public Class HotkeyTests
             Assert.Equal(0, Cnt("SELECT COUNT(*) FROM hotkey WHERE hot_id = @p0 AND hot_button = '기존'", U))
             Assert.Equal(1, Cnt("SELECT COUNT(*) FROM hotkeylist WHERE hotl_id = @p0 AND hotl_tab = '탭' AND hotl_button = '몸살'", U))
             Assert.Equal({"감기", "몸살"}, CType(Mem(f, "pnl2"), Panel).Controls.Cast(Of Control)().Select(Function(b) b.Text).OrderBy(Function(s) s).ToArray())
+
+            ' The top button dragged below the other one goes after it.
+            Dim first = CType(Mem(f, "pnl2"), Panel).Controls.OfType(Of Button)().OrderBy(Function(b) b.Top).First()
+            For Each ev In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                GetType(Control).GetMethod(ev, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(first, {New MouseEventArgs(MouseButtons.Left, 1, 5, If(ev = "OnMouseDown", 5, 45), 0)})
+            Next
+            Assert.Equal(1, Cnt("SELECT COUNT(*) FROM hotkey WHERE hot_id = @p0 AND hot_button = @p1 AND hot_seq = 2", U, first.Text))
         Finally
             f.Close()
         End Try
