@@ -28,13 +28,14 @@ Public Class EMRSsAadController
     Public sprObj As New FpSpread
 
     ''' <summary>
-    ''' Replaces the field model with a new one holding only address and phone. The mobile
+    ''' Replaces the field model with a new one holding only chart, address and phone. The mobile
     ''' number wins over wj_tel, and only digits are kept so TelDisplay can group them. If
     ''' several rows come back, the last one read wins.
     ''' </summary>
     Private Sub pData(Chart As String, ByRef Juso As String, ByRef Tel As String) Implements IAdmissionRecord.pData
 
         _EMRSsAadModel = New EMRSsAadModel
+        _EMRSsAadModel.pChart = Chart
 
         Dim pQuery As String = String.Format(" SELECT wj_juso, wj_bunji, wj_hptel, wj_tel " &
              " FROM wj WHERE wj_chart = '{0}' ", SqlEscape(Chart))
