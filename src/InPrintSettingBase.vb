@@ -25,7 +25,7 @@ Public Class InPrintSettingBase
     ''' </summary>
     Private Sub SetSetting(setting As InPrintSet, setup As String)
         Dim arr As String() = setup?.Split(",")
-        setting.Use = arr(0) = "Y"
+        setting.Use = arr.get(0) = "Y"
         setting.Kind = (
                 Function() As InPrintKind
                     Select Case arr.get(1)
