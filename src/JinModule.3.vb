@@ -92,9 +92,9 @@ REPLACE INTO jsd (
   jsd_yuhyung, jsd_jongbl, jsd_jinchal, jsd_suname, jsd_jumin,
   jsd_sex, jsd_nai, jsd_etc1, jsd_etc2, jsd_etc3 
 ) VALUES ( 
-  '{JR.Saup}', '{JR.Ymd}', '1', '0', '{SJsdTime}', '{JR.Chart}',
-  '{JR.Yuhyung}', '{JN.Jongbl}', '{JR.Jinchal}',  '{JR.Suname}', '',
-  '{JR.Sex}', '{JR.Age}', '', '', '' 
+  '{SqlText(JR.Saup)}', '{SqlText(JR.Ymd)}', '1', '0', '{SJsdTime}', '{SqlText(JR.Chart)}',
+  '{SqlText(JR.Yuhyung)}', '{SqlText(JN.Jongbl)}', '{SqlText(JR.Jinchal)}',  '{SqlText(JR.Suname)}', '',
+  '{SqlText(JR.Sex)}', '{SqlText(JR.Age)}', '', '', '' 
 ) "
                     My_EXECUTE(myCon, SqlErr, WSREC.DBDir)
                 End If
@@ -409,7 +409,6 @@ AND prog_ymd = '{JR.Ymd}' "
             End If
             FrmYsCode.PGName = PgName
             FrmYsCode.Saup = JR.Saup
-            FrmYsCode.Ymd = JR.Ymd
 
             FrmYsCode.textFocus()
             FrmYsCode.Tab_Click()

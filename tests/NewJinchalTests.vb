@@ -382,6 +382,7 @@ Public Class NewJinchalTests
     <Fact>
     Public Sub SaveAsAdmissionUpdatesTheAdmission()
         Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, @p1, '')", Chart, Ymd)
+        Sql("cs2002", "UPDATE wj SET wj_suname = 'O''Neil 진료환자' WHERE wj_chart = @p0", Chart)
         OpenChart(Chart)
         Ctl(Of ComboBox)("com_Chojae").SelectedValue = "2"
         AddOrderAndDiagnosis()
@@ -392,7 +393,7 @@ Public Class NewJinchalTests
         Assert.Equal("1", Scalar("csjinryo1", $"SELECT GROUP_CONCAT(jy_weibgu) FROM jy{Ym} WHERE jy_chart = @p0 AND jy_dc <> '1'", Chart))
         Assert.Equal("1", Scalar("csjinryo1", $"SELECT jr_chojae FROM jr{Ym} WHERE jr_chart = @p0", Chart))
         Assert.Equal("1", Scalar("cs2002", "SELECT it_chojae FROM it WHERE it_chart = @p0", Chart))
-        Assert.Equal("진료환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
+        Assert.Equal("O'Neil 진료환자", Scalar("cs2002", "SELECT jsd_suname FROM jsd WHERE jsd_chart = @p0 AND jsd_ymd = @p1", Chart, Ymd))
         Assert.Equal("", Ctl(Of Control)("txt_Chart").Text)
     End Sub
 
