@@ -71,6 +71,7 @@ Partial Public Class JinModule
                                                 JR = jrData
                                             End Sub
             frm.ShowDialog()
+            frm.Dispose()
 
 
         End Sub
