@@ -115,7 +115,7 @@ Partial Public Class PatientHistoryForm
                 TeDateEdit.EditValue = Nothing
             End If
         End If
-        string_value = _view.IlsuChk(ib, pList(0).DischargeDate)
+        string_value = _view.IlsuChk(ib, te)
         txtIlsu.Text = string_value
 
         If pList(0).TransferDate1 <> "" Then
@@ -471,6 +471,7 @@ Partial Public Class PatientHistoryForm
             CellX(SvYs, e.Row, "명칭").Value = cDn.Myung
             CellX(SvYs, e.Row, "코드").Value = cDn.Code
         End If
+        cDn.Dispose()
         cDn = Nothing
 
     End Sub
