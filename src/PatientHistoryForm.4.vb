@@ -47,10 +47,13 @@ Partial Public Class PatientHistoryForm
         End If
     End Sub
 
+    Private _saveOk As Boolean
+
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim EditList As List(Of EMRSsAadModel)
         If RecordHasChk() Then
             SaveRecord()
+            If Not _saveOk Then Exit Sub
             ' After saving, the record and the history list are reloaded from the stored data.
             EditList = _view.pDataList(_SSAADModel)
             pRecordSetting(EditList)
@@ -94,6 +97,7 @@ Partial Public Class PatientHistoryForm
         If _SSAADModel.Auto = 0 Then
             If RecordHasChk() Then
                 SaveRecord()
+                If Not _saveOk Then Exit Sub
                 EditList = _view.pDataList(_SSAADModel)
                 pRecordSetting(EditList)
                 HistoryLoad(_SSAADModel)
@@ -166,6 +170,7 @@ Partial Public Class PatientHistoryForm
 
     Private Sub SaveRecord()
         Dim NewRecord As New EMRSsAadModel
+        _saveOk = False
 
         '화면의 Control에 입력된 값을 변수에 담음(Model에 담음)
         With NewRecord
@@ -274,7 +279,8 @@ Partial Public Class PatientHistoryForm
             .Auto = _view.GetSsaadAuto(.NowYmd, .pChart)
         End With
 
-        If _view.Save(NewRecord) Then
+        _saveOk = _view.Save(NewRecord)
+        If _saveOk Then
             modCommon.Msg("저장이 완료되었습니다.", MessageBoxButtons.OK, 1, "")
         End If
     End Sub
@@ -398,6 +404,7 @@ Partial Public Class PatientHistoryForm
         sF.ShowDialog()
 
         ChoiceList = sF.ChoiceList
+        sF.Dispose()
 
         ' The grid is cleared only when something was chosen. A cancelled or empty search leaves
         ' existing rows untouched.

@@ -104,6 +104,14 @@ Public Class AdmissionRecordTests
             Assert.Equal("I8A01", Scalar("cs2002", "SELECT aad_skcode1 FROM ssaad WHERE aad_chart = @p0 AND aad_ymd = @p1 AND aad_ibymd = @p2 AND aad_recov = '1' AND aad_check = '1' AND aad_yuhyung = '04'", Chart, Today, IbYmd))
             Assert.Equal(1, X(f, "sprHistory_Sheet1").RowCount)
 
+            ' The same procedure code on both rows stops the save, and what was typed stays on the screen.
+            For r = 0 To 1
+                CellX(X(f, "sprYs_Sheet1"), r, "코드").Value = "I8Y1" : CellX(X(f, "sprYs_Sheet1"), r, "명칭").Value = "팔번절차"
+            Next
+            X(f, "chkIm").Checked = True
+            Assert.Contains("코드가 같습니다", String.Join("|", Answering(DialogResult.OK, Sub() X(f, "btnSave").PerformClick())))
+            Assert.True(X(f, "chkIm").Checked)
+
             X(f, "btnCancel").PerformClick()
             Assert.Equal("", Cell(X(f, "sprSk_Sheet1"), 0, "코드"))
             Assert.False(X(f, "chkRe").Checked)
