@@ -162,10 +162,10 @@ Public Class frmChamgoAdd
         If chkE.Checked = True Then tVals(4) = "E"
         tVals(5) = ""
         tVals(6) = ""
-        If chkF.Checked = True Then tVals(5) = "F" : tVals(6) = pelnodexModCommon.modCommon.GetStr(txtF.Text, 0)
+        If chkF.Checked = True Then tVals(5) = "F" : tVals(6) = Replace(pelnodexModCommon.modCommon.GetStr(txtF.Text, 0), "/", "／")
         tVals(7) = ""
         tVals(8) = ""
-        If chkG.Checked = True Then tVals(7) = "G" : tVals(8) = pelnodexModCommon.modCommon.GetStr(txtG.Text, 0)
+        If chkG.Checked = True Then tVals(7) = "G" : tVals(8) = Replace(pelnodexModCommon.modCommon.GetStr(txtG.Text, 0), "/", "／")
 
         ' The reason fields are not tested here because they stay empty unless F or G is ticked.
         If Trim(tVals(0)) = "" And Trim(tVals(1)) = "" And Trim(tVals(2)) = "" And Trim(tVals(3)) = "" And Trim(tVals(4)) = "" And Trim(tVals(5)) = "" And Trim(tVals(7)) = "" Then
