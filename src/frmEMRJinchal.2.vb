@@ -269,6 +269,8 @@ Partial Public Class frmEMRJinchal
                 IsuTemp0 = Temp(0)
                 If UBound(Temp) >= 1 Then
                     IsuTemp1 = Trim(Temp(1))
+                Else
+                    IsuTemp1 = ""
                 End If
 
                 If IsNumeric(IsuTemp0) And IsNumeric(IsuTemp1) Then
