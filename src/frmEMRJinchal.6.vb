@@ -152,7 +152,7 @@ Partial Public Class frmEMRJinchal
               WHERE wj_chart = @txtChart "
                     ' The wj lookup and update use the "cs2002" database, not WSREC.DBDir. If no
                     ' wj row exists for the chart, nothing is written, the Tag stays as it was,
-                    ' and the saved message below still appears.
+                    ' and a not-saved message appears instead of the saved message below.
                     If DpQueryFirst(Of String)(myCon, SqlStmt, New With {.txtChart = txtChart}, "cs2002") IsNot Nothing Then
                         SqlStmt = "UPDATE wj SET
                 wj_chamgo = @wValue,
@@ -166,6 +166,10 @@ Partial Public Class frmEMRJinchal
                         ' The Tag now holds the log value that SaveLog returned. The next
                         ' CheckChamgoChanged call compares against it after Val and CDec.
                         txt_Special.Tag = lg
+                    Else
+                        Msg("특이사항이 저장되지 않았습니다.", MessageBoxButtons.OK, 1, "")
+                        Saving = False
+                        Exit Sub
                     End If
                 Else
                     Saving = False
