@@ -60,7 +60,7 @@ Partial Public Class frmHotKey
                 .Cells(tRow, .Columns("코드").Index).Value = skCode
                 .Cells(tRow, .Columns("명칭").Index).Value = Trim(sdt.Rows(0)("sk_kormyung") & "")
                 .Cells(tRow, .Columns("영문명칭").Index).Value = Trim(sdt.Rows(0)("sk_engmyung") & "")
-            Else
+            ElseIf tRow > -1 Then
                 .Cells(tRow, .Columns("코드").Index).Value = Nothing
             End If
             sdt.Dispose()
