@@ -70,6 +70,7 @@ Public Class frmHotKeyPreview
     ''' 탭 선택시 버튼 콤보박스 세팅
     ''' </summary>
     Private Sub SetComboButton(hotTab As String)
+        Dim prevButton As String = hotButton
         cmbButton.Properties.Items.Clear()
         ' The text is cleared so the previous tab's button does not stay shown.
         Me.cmbButton.Text = ""
@@ -81,8 +82,8 @@ Public Class frmHotKeyPreview
         Next
 
         For i As Integer = 0 To cmbButton.Properties.Items.Count - 1
-            If hotButton = cmbButton.Properties.Items(i) Then
-                Me.cmbButton.SelectedItem = hotButton
+            If prevButton = cmbButton.Properties.Items(i) Then
+                Me.cmbButton.SelectedItem = prevButton
             End If
         Next
     End Sub
