@@ -23,8 +23,10 @@ Partial Public Class frmHotKey
         End If
 
         Dim pushValue As New List(Of String)
+        Dim rowKeys As New List(Of String())
         Dim addV = Sub(itemType As String, seq As Integer, code As String, myung As String, engMyung As String, gu As String, wecode As String, ilto As Double, haesu As Integer, chongto As Integer, yongbup As String, chamgo As String, chim As String, hyul1 As String, hyul2 As String, hyul3 As String, oneDose As String, interval As String, maxHaesu As Integer, junyong As String, jGubun As String, chongtoFix As String)
                        pushValue.Add(modSql.hkListQuerys(itemType, seq, code, myung, engMyung, gu, wecode, ilto, haesu, chongto, yongbup, chamgo, chim, hyul1, hyul2, hyul3, oneDose, interval, maxHaesu, junyong, jGubun, chongtoFix))
+                       rowKeys.Add({Trim("" & gu), Trim("" & code)})
                    End Sub
 
         With spr약수가.Sheets(0)
@@ -92,39 +94,38 @@ Partial Public Class frmHotKey
         Dim check As String = ""
         If chkChongtoFix.Checked Then
             For i = 0 To pushValue.Count - 1
-                ' Indices 9 and 6 are hotl_gu and hotl_code in the REPLACE column list below, so
-                ' the tuple from hkListQuerys must keep that column order. A gu of "M" marks a
-                ' bundle row set by mcCheck.
-                Dim data As List(Of String) = pushValue(i).Replace("(", "").Replace(")", "").Split(",").Select(Function(x) x.Trim.Trim("'")).ToList()
-                If (data.Count > 9) AndAlso (data(9) = "M") Then '묶음등록
+                ' Indices 0 and 1 are the gu and code recorded by addV for each row. A gu of "M"
+                ' marks a bundle row set by mcCheck.
+                Dim data As String() = rowKeys(i)
+                If data(0) = "M" Then '묶음등록
                     ' A Yes sets check, so later bundle rows are fixed without asking again. A No
                     ' leaves check empty, so the question repeats for the next bundle row.
                     If check <> "1" Then
                         If Msg("묶음등록이 포함된 핫키를 저장합니다. 묶음등록도 총투고정을 하시겠습니까?" & vbCrLf & vbCrLf &
                                "(묶음등록 안에 묶음이 있는 경우, 해당 묶음은 따로 총투고정 저장해야합니다.)", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                             '묶음등록 총투고정 하기.
-                            mcEtc5Save(data(6), "1")
+                            mcEtc5Save(data(1), "1")
                             check = "1"
                         End If
                     Else
                         '묶음등록 총투고정 하기.
-                        mcEtc5Save(data(6), "1")
+                        mcEtc5Save(data(1), "1")
                     End If
                 End If
             Next
         Else
             For i = 0 To pushValue.Count - 1
-                Dim data As List(Of String) = pushValue(i).Replace("(", "").Replace(")", "").Split(",").Select(Function(x) x.Trim.Trim("'")).ToList()
+                Dim data As String() = rowKeys(i)
                 ' Same parse as above, but here the bundle's fixed total is cleared with "0".
-                If (data.Count > 9) AndAlso (data(9) = "M") Then '묶음등록
+                If data(0) = "M" Then '묶음등록
                     If check <> "1" Then
                         If Msg("묶음등록이 포함된 핫키를 저장합니다. 묶음등록의 총투고정을 푸시겠습니까?" & vbCrLf & vbCrLf &
                                "(묶음등록 안에 묶음이 있는 경우, 해당 묶음은 따로 총투고정을 따로 풀어야합니다.)", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                            mcEtc5Save(data(6), "0")
+                            mcEtc5Save(data(1), "0")
                             check = "1"
                         End If
                     Else
-                        mcEtc5Save(data(6), "0")
+                        mcEtc5Save(data(1), "0")
                     End If
                 End If
             Next

@@ -247,6 +247,8 @@ Public Class HotkeyTests
     <Fact>
     Public Sub SaveWritesTheList_FixedTotalMarksBundles_DeleteClearsOnlyTheList()
         SeedButton(U, "탭", "감기")
+        ' A comma in the bundle's name must not keep its fixed total from being marked.
+        Sql("cs2002", "UPDATE mc SET mc_myung = '감기,몸살세트7' WHERE mc_code = 'HK7M1'")
         Dim f = Editor(False)
         Try
             ClickHotkey(f, "pnl1", "탭")
