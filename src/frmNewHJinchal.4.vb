@@ -71,7 +71,7 @@ Partial Public Class frmNewHJinchal
 
         Dim Bln As Boolean = (WSREC.Setup153 = "Y")
         btnTop_EMR뷰어.Visible = Bln
-        btnTop_서식관리.Visible = Bln
+        btnTop_서식관리.Visible = calIpNbool AndAlso Bln
 
         Dim blnReadingAuth As Boolean = (PGNAME = "한방수납등록") AndAlso WSREC.UseReading AndAlso _currentUser.ReadingAuth = "9"
         btnTop_열람관리.ShowSubItems = blnReadingAuth

@@ -472,11 +472,14 @@ Public Class NewHJinchalTests
         End Try
     End Sub
 
-    ' 서식관리 opens the EMR forms list on the patient.
+    ' 서식관리 (shown for inpatients) opens the EMR forms list on the patient.
     <Fact>
     Public Sub FormsButtonOpensTheFormList()
+        Sql("cs2002", "INSERT INTO it (it_chart, it_ibymd, it_teymd, it_gubun) VALUES (@p0, @p1, '', '1')", Chart, Ymd)
         Dim f = Open()
         Try
+            CType(Field(f, "frmCalendar"), ComPublic.frmCalendar).opt_Ib.Checked = True
+            Answering(DialogResult.OK, Sub() f.Main_Display(True))
             Answering(DialogResult.OK, Sub() Load(f))
             Ctl(f, "btnTop_서식관리").PerformClick()
             Assert.Contains(Chart, Opened("EMR 서식 목록").Controls(0).Text)
