@@ -207,7 +207,7 @@ Partial Public Class frmNewHJinchal
                 uOkymd = If(_workRecord.Okymd <> "", String.Format("사고시각: {0} ", _workRecord.Okymd), "")
             Case "08"
                 Sagoyn = If(_workRecord.Sagoymd <> "", String.Format("업 체 명:{0} ", _workRecord.Upchemyung), "")
-                sGubun = If(_workRecord.Sungkiho <> "", String.Format("성립기호:{0} ", _workRecord.SaupKiho), "")
+                sGubun = If(_workRecord.Sungkiho <> "", String.Format("성립기호:{0} ", _workRecord.Sungkiho), "")
                 Sagoymd = If(_workRecord.Sagoymd <> "", String.Format("발생일자:{0} ", _workRecord.Sagoymd), "")
                 uOkymd = If(_workRecord.Okymd <> "", String.Format("승인일자:{0} ", _workRecord.Okymd), "")
         End Select
