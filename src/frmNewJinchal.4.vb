@@ -133,8 +133,9 @@ Partial Public Class frmNewJinchal
     Public Sub Main_Display(Optional jdibLoad As Boolean = True) Implements IPublicMainJin.Main_Display
         Dim xTemp() As String = Split(clientSetupRead("0002", "152"), ",")
 
-        ' The consult list reads Weibgu as it stands now; Weibgu for this call is only set further
-        ' down, in the inpatient/outpatient branch.
+        ' The consult list reads Weibgu, so it is set here from the current mode before the lists
+        ' are built; the inpatient/outpatient branch below sets the same value.
+        Weibgu = If(frmCalendar.opt_Ib.Checked = True, "1", "2")
         Call ComBoxSet(Format(Schedule, "yyyyMMdd"))
 
         bBtn청구사전점검.Visibility = DevExpress.XtraBars.BarItemVisibility.Never

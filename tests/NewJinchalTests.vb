@@ -360,6 +360,9 @@ Public Class NewJinchalTests
             Chart, Ymd, Format(Date.Now.AddDays(-2), "yyyyMMdd"))
         f.frmCalendar.opt_Ib.Checked = True
         Answering(DialogResult.OK, Sub() f.Main_Display(True))
+        ' The switch to inpatients offers the inpatients' consult list.
+        Dim consult = Ctl(Of ComboBox)("com_Consult")
+        Assert.Contains("4 한방협진", consult.Items.Cast(Of Object)().Select(Function(i) consult.GetItemText(i)))
         OpenChart(Chart)
         Ctl(Of DevComponents.DotNetBar.TabControl)("tab_주요증상").SelectedTab = Ctl(Of DevComponents.DotNetBar.TabItem)("tabi_진단")
         Assert.Equal("충수절제술", Ctl(Of Control)("txt_Operation").Text)
