@@ -231,7 +231,7 @@ Partial Public Class frmReviewGetData
             If bMM > 12 Then bYY += 1 : bMM = 1
             tYM = Format(bYY, "0000") & Format(bMM, "00")
         Loop
-        Return uSql
+        Return If(Trim(uSql) = "", uSql, uSql & " ORDER BY jr_chart ASC, jr_ymd ASC, jr_yuhyung ASC, jr_jinchal ASC ")
     End Function
     Private Function jrSqlSeek(selR As selectRecord, jrTbl As String, Fymd As String, Lymd As String) As String
         Return " ( SELECT * FROM " & jrTbl & " 
