@@ -524,7 +524,7 @@ Partial Public Class frmNewJinchal
                 ' no item matches or either part is not numeric.
                 Dim xTemp() As String = Split(.Items(myInt), ":")
                 Gy = xTemp(0)
-                If UBound(xTemp) >= 1 Then Cb = Trim(xTemp(1))
+                If UBound(xTemp) >= 1 Then Cb = Trim(xTemp(1)) Else Cb = ""
                 If IsNumeric(Gy) And IsNumeric(Cb) Then
                     If CInt(Gy) = sGyobu Then
                         CherbangIlsu = Val(Cb)
