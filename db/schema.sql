@@ -296,7 +296,6 @@ USE cs2002;
 -- The certificate forms the 제증명 list offers (pelnodexControls.UserCertificateList).
 CREATE TABLE IF NOT EXISTS certform (cf_code VARCHAR(10) NOT NULL PRIMARY KEY, cf_name VARCHAR(100));
 
--- issue 12
 USE cs2002;
 -- The change history the saves of the records leave, one row per entry, change or cancel (<p>_action 입력/수정/삭제, by
 -- <p>_user at <p>_uptime yyyyMMddHHmmss, of the record of date <p>_ymd); read by the tabs of 진료수정이력조회.
@@ -324,15 +323,12 @@ CREATE TABLE IF NOT EXISTS formhis (
   fh_auto INT NOT NULL AUTO_INCREMENT PRIMARY KEY, fh_chart VARCHAR(100) DEFAULT '', fh_ymd VARCHAR(100) DEFAULT '', fh_code VARCHAR(100) DEFAULT '', fh_myung VARCHAR(100) DEFAULT '',
   fh_memo TEXT, fh_action VARCHAR(100) DEFAULT '', fh_user VARCHAR(100) DEFAULT '', fh_uptime VARCHAR(100) DEFAULT ''
 );
--- issue 9
 USE cs2002;
 -- The saved column order of a spread (pelnodexControls.cls스프레드칼럼수정), by user and spread.
 CREATE TABLE IF NOT EXISTS spreadcol (sc_id VARCHAR(100) NOT NULL DEFAULT '', sc_key VARCHAR(200) NOT NULL DEFAULT '', sc_seq INT NOT NULL DEFAULT 0,
   sc_column VARCHAR(100) DEFAULT '', PRIMARY KEY (sc_id, sc_key, sc_seq));
--- issue 8
 -- The diagnosis code of a visit's diagnosis row (the admission record's diagnosis pick reads it).
 ALTER TABLE cstemplate.js ADD COLUMN IF NOT EXISTS js_skcode VARCHAR(100) DEFAULT '';
--- issue 11
 -- The patients the review calculation (cspCalculate.dll) was given: rvinlist inpatients, rvlist outpatients.
 ALTER TABLE cstemplate.rvinlist ADD COLUMN IF NOT EXISTS rv_weibgu VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_yuhyung VARCHAR(100) DEFAULT '',
   ADD COLUMN IF NOT EXISTS rv_jinchal VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_suname VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_ibymd VARCHAR(100) DEFAULT '',
@@ -342,7 +338,6 @@ ALTER TABLE cstemplate.rvlist ADD COLUMN IF NOT EXISTS rv_weibgu VARCHAR(100) DE
   ADD COLUMN IF NOT EXISTS rv_jinchal VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_suname VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_ibymd VARCHAR(100) DEFAULT '',
   ADD COLUMN IF NOT EXISTS rv_teymd VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_symd VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_eymd VARCHAR(100) DEFAULT '',
   ADD COLUMN IF NOT EXISTS rv_hanbang VARCHAR(100) DEFAULT '', ADD COLUMN IF NOT EXISTS rv_time VARCHAR(100) DEFAULT '';
--- issue 13
 USE cs2002;
 CREATE TABLE IF NOT EXISTS inputtab (
   it_seq INT NOT NULL DEFAULT 0, it_name VARCHAR(100) NOT NULL DEFAULT '', PRIMARY KEY (it_name)
@@ -351,7 +346,6 @@ CREATE TABLE IF NOT EXISTS inputhistory (
   ih_chart VARCHAR(100) NOT NULL DEFAULT '', ih_ymd VARCHAR(100) NOT NULL DEFAULT '', ih_tab VARCHAR(100) NOT NULL DEFAULT '', ih_text TEXT,
   ih_user VARCHAR(100) DEFAULT '', PRIMARY KEY (ih_chart, ih_ymd, ih_tab)
 );
--- issue 7
 USE cs2002;
 -- The order codes the hotkey editor reads (ys western, hys Korean medicine) and the users' herbal (첩약) sets.
 CREATE TABLE IF NOT EXISTS ys (

@@ -3,7 +3,7 @@ Imports pelnodexModCommon.modCommon
 Imports pelnodexCalculateStructure.clsCalculateStructure
 Imports melriLin
 
-' The popups the consultation screens open (issue 13), each made as its opener would make it.
+' The popups the consultation screens open, each made as its opener would make it.
 Public Class PopupTests
     Private Shared Sub Handler(target As Object, name As String)
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
