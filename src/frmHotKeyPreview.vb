@@ -110,7 +110,6 @@ Public Class frmHotKeyPreview
     ''' 스프레드 이벤트
     ''' </summary>
     Private Sub SetSpreadEvent()
-        Dim Sv1 = Me.Sv1
         Me.SprEvent = New pelnodexModCommon.Event_SpreadCodeSearch(Me.spr약수가, 0)
         Me.SprEvent.SetEvent_Gu(Sv1.Columns("G").Index)
         Me.SprEvent.SetEvent_Yewe(Sv1.Columns("예").Index, HanbangBool)

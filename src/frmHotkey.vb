@@ -116,7 +116,7 @@ Partial Public Class frmHotKey
         Else
             For i = 0 To pushValue.Count - 1
                 Dim data As String() = rowKeys(i)
-                ' Same parse as above, but here the bundle's fixed total is cleared with "0".
+                ' Same check as above, but here the bundle's fixed total is cleared with "0".
                 If data(0) = "M" Then '묶음등록
                     If check <> "1" Then
                         If Msg("묶음등록이 포함된 핫키를 저장합니다. 묶음등록의 총투고정을 푸시겠습니까?" & vbCrLf & vbCrLf &
@@ -269,7 +269,7 @@ hotl_onedose, hotl_interval, hotl_maxhaesu, hotl_junyong, hotl_jgubun, hotl_chon
         If mcCheck(ysCode, tRow) Then Return
 
         Dim calc As Object = DllReflection("pelnodexCalculate.dll", "clsCalculate")
-        Dim ysR As clsCalculateStructure.wysRecord = CType(Nothing, clsCalculateStructure.wysRecord)
+        Dim ysR As clsCalculateStructure.wysRecord
         Dim ilja As String = Format(Now, "yyyyMMdd")
         If Hanbang Then
             ysR = CType(calc.ysReadFromCodeH(ysCode, ilja, "04", "", False), clsCalculateStructure.wysRecord)
