@@ -134,7 +134,7 @@ Partial Public Class frmNewJinchal
         Dim xTemp() As String = Split(clientSetupRead("0002", "152"), ",")
 
         ' The consult list reads Weibgu, so it is set here from the current mode before the lists
-        ' are built; the inpatient/outpatient branch below sets the same value.
+        ' are built.
         Weibgu = If(frmCalendar.opt_Ib.Checked = True, "1", "2")
         Call ComBoxSet(Format(Schedule, "yyyyMMdd"))
 
@@ -189,7 +189,6 @@ Partial Public Class frmNewJinchal
 
 
         If frmCalendar.opt_Ib.Checked = True Then
-            Weibgu = "1"
             lblTop_초재진.Text = "구분"
             lblTop_적용.Text = "협진"
             bBtn상급병실일괄미적용.SetVisible(True)
@@ -216,7 +215,6 @@ Partial Public Class frmNewJinchal
             If jdibLoad = True Then frmJd_ib.mSearch()
             frmPrescription.SheetDisplay()
         Else
-            Weibgu = "2"
             lblTop_초재진.Text = "초재진"
             lblTop_적용.Text = "적용"
             bBtn상급병실일괄미적용.SetVisible(False)
