@@ -47,13 +47,10 @@ Partial Public Class PatientHistoryForm
         End If
     End Sub
 
-    Private _saveOk As Boolean
-
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim EditList As List(Of EMRSsAadModel)
         If RecordHasChk() Then
-            SaveRecord()
-            If Not _saveOk Then Exit Sub
+            If Not SaveRecord() Then Exit Sub
             ' After saving, the record and the history list are reloaded from the stored data.
             EditList = _view.pDataList(_SSAADModel)
             pRecordSetting(EditList)
@@ -96,8 +93,7 @@ Partial Public Class PatientHistoryForm
         ' screen.
         If _SSAADModel.Auto = 0 Then
             If RecordHasChk() Then
-                SaveRecord()
-                If Not _saveOk Then Exit Sub
+                If Not SaveRecord() Then Exit Sub
                 EditList = _view.pDataList(_SSAADModel)
                 pRecordSetting(EditList)
                 HistoryLoad(_SSAADModel)
@@ -168,9 +164,8 @@ Partial Public Class PatientHistoryForm
 
     End Function
 
-    Private Sub SaveRecord()
+    Private Function SaveRecord() As Boolean
         Dim NewRecord As New EMRSsAadModel
-        _saveOk = False
 
         '화면의 Control에 입력된 값을 변수에 담음(Model에 담음)
         With NewRecord
@@ -238,12 +233,12 @@ Partial Public Class PatientHistoryForm
                 If .SuCode1 <> "" Or .SuCode2 <> "" Then
                     If .SuCode1 = .SuCode2 Then
                         modCommon.Msg("진단 및 치료절차 코드가 같습니다. 같은 내용은 삭제해주세요!", MessageBoxButtons.OK, 1, "")
-                        Exit Sub
+                        Exit Function
                     End If
                 Else
                     If .SuMyung1 = .SuMyung2 Then
                         modCommon.Msg("진단 및 치료절차 코드가 같습니다. 같은 내용은 삭제해주세요!", MessageBoxButtons.OK, 1, "")
-                        Exit Sub
+                        Exit Function
                     End If
                 End If
             End If
@@ -279,11 +274,11 @@ Partial Public Class PatientHistoryForm
             .Auto = _view.GetSsaadAuto(.NowYmd, .pChart)
         End With
 
-        _saveOk = _view.Save(NewRecord)
-        If _saveOk Then
+        SaveRecord = _view.Save(NewRecord)
+        If SaveRecord Then
             modCommon.Msg("저장이 완료되었습니다.", MessageBoxButtons.OK, 1, "")
         End If
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Unchecking autopsy clears and disables both answer options. YesNoAnswer can therefore be "1"
