@@ -1105,6 +1105,8 @@ Public Class ChildGrowthGraphController
             For I As Integer = 0 To Pdic.Count - 1
                 PatientList = New List(Of String)
                 PatientList = Pdic(I)
+                ' A visit without both measurements has no point here and gets no label either.
+                If PatientList(1) = "" Or PatientList(2) = "" Then Continue For
                 Double.TryParse(PatientList(1), ParseValue)
                 ConvertXValue = MROUND(ParseValue, 0.5)
                 YList.Add(ConvertXValue & "cm")
@@ -1165,8 +1167,10 @@ Public Class ChildGrowthGraphController
                 Dim AgeAll As Double = (Val(AgeY) * 12) + Val(NowAge(1))
                 Dim HeightCm As Double = 0
 
-                ' Records under 24 months add neither a label nor a value. This keeps the two
-                ' lists aligned and matches BMI categories that start at 24 months.
+                ' Records under 24 months, or without a height or weight, add neither a label nor a
+                ' value. This keeps the two lists aligned and matches BMI categories that start at
+                ' 24 months.
+                If PatientList(1) = "" Or PatientList(2) = "" Then Continue For
                 If AgeAll < 24 Then
 
                 Else
