@@ -186,6 +186,10 @@ Public Class ChildGrowthGraphController
         ' match. If TryParse fails, the height is 0 and nothing matches.
         ConvertXValue = MROUND(ParseValue, 1)
         If TypeGubun = "0" Then
+            If PDic(0)(1) = "" Or PDic(0)(2) = "" Then
+                Msg("등록된 데이터가 없습니다.", MessageBoxButtons.OK, 1, "")
+                Return
+            End If
             ' When no row matches, the lookup returns Nothing and XTickGubun is just "P". The
             ' Contains test below then fails and only the patient point is drawn.
             XTickGubun = "P" & PLocGetValueWbyH(PatientValue, ConvertXValue, Gender, AgeAll)
@@ -774,11 +778,14 @@ Public Class ChildGrowthGraphController
                             Return
                         End If
                     Case "04"
+                        If PatientList(1) = "" Or PatientList(2) = "" Then
+                            Msg("등록된 데이터가 없습니다.", MessageBoxButtons.OK, 1, "")
+                            Return
+                        End If
                         Dim HeightText As String = PatientList(1)
                         Dim WeightText As String = PatientList(2)
                         ' BMI is kilograms over metres squared: 15 kg at 100 cm gives 15 / 1.0² =
-                        ' 15. Empty height or weight text makes CDbl throw, and a height of 0
-                        ' gives Infinity.
+                        ' 15. A height of 0 gives Infinity.
                         Dim Height As Double = CDbl(HeightText) / 100 '(cm -> m로 변환)
                         Dim BMI As Double = CDbl(WeightText) / (Height * Height)
                         PatientYList.Add(BMI)
@@ -1432,10 +1439,10 @@ Public Class ChildGrowthGraphController
                 Return ""
             End If
 
-            PatientList = PDic(0)
-            ' Returns the first and last heights by date, not the minimum and maximum, e.g.
-            ' "80/95".
-            Dim PatientList1 As List(Of String) = PDic(PDic.Count - 1)
+            ' Returns the first and last stored heights by date, not the minimum and maximum, e.g.
+            ' "80/95"; visits without a height are passed over.
+            PatientList = PDic.Values.First(Function(p) p(1) <> "")
+            Dim PatientList1 As List(Of String) = PDic.Values.Last(Function(p) p(1) <> "")
             Dim MinRange As Double = PatientList(1)
             Dim MaxRange As Double = PatientList1(1)
 

@@ -5,8 +5,8 @@ Imports melriLin
 
 ' Reference rows of a made-up boys' growth table (the program ships none), the base-list rows naming the kc columns,
 ' and four boys: GRW10A (born 2020-01-15, records at 12, 25 and 38 months, the 25-month one without head size),
-' GRW10B (born 2022-01-10, one record at 9 months), GRW10C (born 2018-01-01, records at 50 and 62 months, and
-' between them one visit without a weight and one without a height) and GRW10D (no records).
+' GRW10B (born 2022-01-10, one record at 9 months), GRW10C (born 2018-01-01, records at 50 and 62 months, one
+' between them without a weight and a latest one at 65 months without a height) and GRW10D (no records).
 Public Class GrowthFixture
     Implements IDisposable
     Public Shared ReadOnly Z As Double() = {-2.33, -1.88, -1.64, -1.28, -1.04, -0.67, 0, 0.67, 1.04, 1.28, 1.64, 1.88, 2.33}
@@ -47,7 +47,7 @@ Public Class GrowthFixture
         Sql("cs2002", "REPLACE INTO baselist (bl_gubun, bl_code, bl_myung) VALUES ('소아과성장곡선신장', '신장', 'height'), ('소아과성장곡선체중', '체중', 'weight'), ('소아과성장곡선머리둘레', '머리둘레', 'head')")
         Sql("cs2002", "INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES ('GRW10A', '성장가', 'M', '20200115'), ('GRW10B', '성장나', 'M', '20220110'), ('GRW10C', '성장다', 'M', '20180101'), ('GRW10D', '성장라', 'M', '20230101')")
         Sql("cs2002", "INSERT INTO kc (kc_chart, kc_ymd, kc_height, kc_weight, kc_head) VALUES ('GRW10A', '20210115', '75.2', '9.6', '46'), ('GRW10A', '20220215', '86', '12.5', ''), ('GRW10A', '20230315', '98.4', '15.1', '49.8'), " &
-            "('GRW10B', '20221010', '71.3', '8.7', '45'), ('GRW10C', '20220301', '104.2', '17', '50.5'), ('GRW10C', '20220601', '106', '', ''), ('GRW10C', '20221001', '', '18', ''), ('GRW10C', '20230301', '110.6', '19.1', '51')")
+            "('GRW10B', '20221010', '71.3', '8.7', '45'), ('GRW10C', '20220301', '104.2', '17', '50.5'), ('GRW10C', '20220601', '106', '', ''), ('GRW10C', '20230301', '110.6', '19.1', '51'), ('GRW10C', '20230601', '', '19.5', '')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -113,9 +113,10 @@ Public Class ChildGrowthGraphTests
         Assert.Equal("2세", d("50th")(0).Key)
         Assert.Equal({"25개월", "3세2개월"}, d("환자기록").Select(Function(p) p.Key))
         Assert.Equal(Math.Round(15.1 / 0.984 ^ 2, 3), Math.Round(d("환자기록")(1).Value, 3))
-        ' The visits without a height or a weight are left out, not a failure.
+        ' The visits without a height or a weight are left out, not a failure; a latest one gets the message.
         Growth.GraphByDev(Pnl, "04", "GRW10C", 0, 0, False, "1")
         Assert.Equal({"4세2개월", "5세2개월"}, Drawn()("환자기록").Select(Function(p) p.Key))
+        Assert.Contains("등록된 데이터가 없습니다.", Assert.Single(Answering(DialogResult.OK, Sub() Growth.GraphByDev(Pnl, "04", "GRW10C"))))
     End Sub
 
     <Fact>
@@ -140,8 +141,10 @@ Public Class ChildGrowthGraphTests
         Growth.GraphWeightByHeight(Pnl, "GRW10C", 0, 0, False, "1")
         Dim d = Drawn()
         Assert.Equal(New KeyValuePair(Of String, Double)("104cm", GrowthFixture.P("5", 104, 6)), d("50th")(14))
-        ' The visits without a weight or a height get no point.
+        ' The visits without a weight or a height get no point; such a latest one gets the message and no chart.
         Assert.Equal({"104cm", "111cm"}, d("환자기록").Select(Function(p) p.Key))
+        Assert.Contains("등록된 데이터가 없습니다.", Assert.Single(Answering(DialogResult.OK, Sub() Growth.GraphWeightByHeight(Pnl, "GRW10C"))))
+        Assert.Empty(Pnl.Controls)
     End Sub
 
     <Fact>
